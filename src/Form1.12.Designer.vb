@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripMenuItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtrasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HilfeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SchnellhilfeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents KontaktToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AkkudatenToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LimitsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ModellToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MaxGeschwindigkeitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MaxFlughöheToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MaxEntfernungToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LetztePositionsmeldungToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StartHomepointToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SpeichernToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BMPToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GIFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PNGToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents JPGToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WMFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LadenUndAnzeigenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KeineToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BildanimationErtellenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LogdateiAnalysierenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem20 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents Label212 As System.Windows.Forms.Label
+    Friend WithEvents Label210 As System.Windows.Forms.Label
+    Friend WithEvents Label207 As System.Windows.Forms.Label
+    Friend WithEvents Label208 As System.Windows.Forms.Label
+    Friend WithEvents Label200 As System.Windows.Forms.Label
+    Friend WithEvents Label199 As System.Windows.Forms.Label
+    Friend WithEvents GaugeSat As System.Windows.Forms.PictureBox
+    Friend WithEvents Label197 As System.Windows.Forms.Label
+    Friend WithEvents GaugeDistance As System.Windows.Forms.PictureBox
+    Friend WithEvents Gauge_Speed As System.Windows.Forms.PictureBox
+    Friend WithEvents Label196 As System.Windows.Forms.Label
+    Friend WithEvents Gauge_Flughoehe As System.Windows.Forms.PictureBox
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label162 As System.Windows.Forms.Label
+    Friend WithEvents Label201 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Opt_I1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_P3P As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_P3A As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_P2VP As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_P2V As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+End Class

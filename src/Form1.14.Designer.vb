@@ -1,0 +1,67 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripMenuItem22 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ListeDerFlugkoordinatenImATTIModusToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ListeDerFlugkoordinatenImGoHomeModusToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label157 As System.Windows.Forms.Label
+    Friend WithEvents StepWert As System.Windows.Forms.TextBox
+    Friend WithEvents Button17 As System.Windows.Forms.Button
+    Friend WithEvents ToolStripMenuItem23 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label246 As System.Windows.Forms.Label
+    Friend WithEvents Label247 As System.Windows.Forms.Label
+    Friend WithEvents Label244 As System.Windows.Forms.Label
+    Friend WithEvents Label245 As System.Windows.Forms.Label
+    Friend WithEvents Label242 As System.Windows.Forms.Label
+    Friend WithEvents Label243 As System.Windows.Forms.Label
+    Friend WithEvents Label240 As System.Windows.Forms.Label
+    Friend WithEvents Label241 As System.Windows.Forms.Label
+    Friend WithEvents Label239 As System.Windows.Forms.Label
+    Friend WithEvents Label238 As System.Windows.Forms.Label
+    Friend WithEvents Label237 As System.Windows.Forms.Label
+    Friend WithEvents Label236 As System.Windows.Forms.Label
+    Friend WithEvents Label235 As System.Windows.Forms.Label
+    Friend WithEvents Label234 As System.Windows.Forms.Label
+    Friend WithEvents ListeDerFlugkoordinatenImUnbekanntenModusToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem24 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label253 As System.Windows.Forms.Label
+    Friend WithEvents Label249 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label252 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label251 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label250 As System.Windows.Forms.Label
+    Friend WithEvents Label248 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label254 As System.Windows.Forms.Label
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents Label256 As System.Windows.Forms.Label
+    Friend WithEvents Label255 As System.Windows.Forms.Label
+    Friend WithEvents Label258 As System.Windows.Forms.Label
+    Friend WithEvents Label257 As System.Windows.Forms.Label
+    Friend WithEvents Opt_ManualMode As System.Windows.Forms.RadioButton
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Label259 As System.Windows.Forms.Label
+    Friend WithEvents Label260 As System.Windows.Forms.Label
+    Friend WithEvents Label261 As System.Windows.Forms.Label
+    Friend WithEvents Label262 As System.Windows.Forms.Label
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Label263 As System.Windows.Forms.Label
+    Friend WithEvents ÜberPeldeniadeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents Label264 As System.Windows.Forms.Label
+    Friend WithEvents Label265 As System.Windows.Forms.Label
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents ListeDerFlugkoordinatenImGPSModusToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Sorry As System.Windows.Forms.Label
+    Friend WithEvents Panel15 As System.Windows.Forms.Panel
+    Friend WithEvents Label156 As System.Windows.Forms.Label
+    Friend WithEvents ProgressBar2 As System.Windows.Forms.ProgressBar
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label151 As System.Windows.Forms.Label
+    Friend WithEvents Label150 As System.Windows.Forms.Label
+
+End Class

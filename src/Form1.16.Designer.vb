@@ -1,0 +1,56 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel12 As System.Windows.Forms.Panel
+    Friend WithEvents Panel13 As System.Windows.Forms.Panel
+    Friend WithEvents GMap1 As GMap.NET.WindowsForms.GMapControl
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label426 As System.Windows.Forms.Label
+    Friend WithEvents Label427 As System.Windows.Forms.Label
+    Friend WithEvents Label428 As System.Windows.Forms.Label
+    Friend WithEvents Label429 As System.Windows.Forms.Label
+    Friend WithEvents Label430 As System.Windows.Forms.Label
+    Friend WithEvents Label431 As System.Windows.Forms.Label
+    Friend WithEvents Label432 As System.Windows.Forms.Label
+    Friend WithEvents Label433 As System.Windows.Forms.Label
+    Friend WithEvents Label435 As System.Windows.Forms.Label
+    Friend WithEvents Label436 As System.Windows.Forms.Label
+    Friend WithEvents VollbildToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KartenAnsichtToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HöhenmeterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AusToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtraFadenkreuzToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AnToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AusToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KartentypÄndernToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem17 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents VollbildansichtAusschaltenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VollbildansichtEinschaltenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Fadenkreuz_h As System.Windows.Forms.Label
+    Friend WithEvents GoogleSatelliteMapToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GoogleTerrainMapToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GoogleBasisMapToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BingBasisMapToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BingHypridMapToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BingSatelliteMapToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem19 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents OpenStreetMapToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WikimapiaMapToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem18 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents KopterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem25 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents StartStopAnimationsflugToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
+    Friend WithEvents ListView1 As System.Windows.Forms.ListView
+    Friend WithEvents Label462 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label463 As System.Windows.Forms.Label
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents Label464 As System.Windows.Forms.Label
+    Friend WithEvents KreuzDickToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KreuzGrossdickToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button20 As System.Windows.Forms.Button
+End Class

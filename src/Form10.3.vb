@@ -1,0 +1,187 @@
+Partial Public Class Form10
+    Inherits System.Windows.Forms.Form
+
+    Dim rs As New Resizer
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    ''' <summary>
+    ''' Moves the origin to the box centre before rotating, so the marker turns about its middle by
+    ''' angle degrees. The picture must be set before the first paint, and Load only sets it when
+    ''' PictureBox5 has an image.
+    ''' </summary>
+    Private Sub PictureBox40_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox40.Paint
+
+        Dim g As Graphics = e.Graphics
+
+        g.TranslateTransform(PictureBox40.Width \ 2, PictureBox40.Height \ 2)
+        g.RotateTransform(angle)
+
+        ' Draws the image centred on the new origin, shifted 5 pixels up and left.
+        g.DrawImage(picture, -picture.Width \ 2 - 5, -picture.Height \ 2 - 5)
+
+        g = Nothing
+    End Sub
+
+    Private Sub PictureBox5_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+
+    End Sub
+
+    Private Sub Form10_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The window stays hidden during layout and analysis and is shown only by MyBase.Show at
+        ' the end.
+        Me.Hide()
+
+        Me.Icon = Form1.Icon
+
+        Scalierung = "TRUE"
+
+        Me.Width = 1261
+        Me.Height = 768
+        Me.Update()
+
+        If Not PictureBox5.Image Is Nothing Then
+            picture = PictureBox5.Image
+        End If
+
+
+        ' With the map as parent, the marker's Left and Top are map coordinates and it draws over
+        ' the map.
+        PictureBox40.Parent = GMap1
+        PictureBox19.Parent = PictureBox18
+
+        ' Centres the marker on the crosshair lines, e.g. a 60 wide box on a line at 400 gives
+        ' Left 370.
+        PictureBox40.Left = Fadenkreuz_v.Left - PictureBox40.Width / 2
+        PictureBox40.Top = Fadenkreuz_h.Top - PictureBox40.Height / 2
+        PictureBox40.BringToFront()
+        PictureBox40.Refresh()
+
+
+        P3Hilfe.Left = 241
+        P3Hilfe.Top = 164
+
+        TextBox1.Left = 150
+
+        Hinweis_KML.Left = 432
+        Hinweis_KML.Top = 289
+
+        Panel16.Left = 58
+        Panel16.Top = 328
+
+        P_NoKoordinaten.Left = 232
+        P_NoKoordinaten.Top = 411
+
+
+        Button8.Enabled = False
+
+        Fadenkreuz_h.BackColor = var_KreuzFarbe
+        Fadenkreuz_v.BackColor = var_KreuzFarbe
+
+        Panel16.Top = 206
+        Panel16.Left = 210
+
+        Konvertiere.Left = 433
+        Konvertiere.Top = 269
+        Konvertiere.Update()
+
+        Zeitbereich.Left = 441
+        Zeitbereich.Top = 255
+        Zeitbereich.Update()
+
+        Try
+            ' Needs at least seven items, or the exception goes to the Catch below.
+            ComboBox1.SelectedIndex = 6
+            ComboBox1.Text = ComboBox1.SelectedItem
+            RadioButton13.Checked = True
+
+            Me.Text = "GPS LogAnalyzer " & PRG_Version & "  [ FLYxxx (CSV) ] "
+            Me.Update()
+
+
+            With GMap1
+                .MapProvider = GMap.NET.MapProviders.BingSatelliteMapProvider.Instance
+                ' The zoom of 19 set below must lie within 12 to 21.
+                .MaxZoom = 21
+                .MinZoom = 12
+
+                ' ServerOnly makes GMap.NET load tiles from the server only, not from its local
+                ' cache.
+                GMap.NET.Singleton(Of GMap.NET.GMaps).Instance.Mode = GMap.NET.AccessMode.ServerOnly
+
+                .MapProvider = GMap.NET.MapProviders.GMapProviders.BingHybridMap
+                .Zoom = 19
+                .Update()
+            End With
+
+            Schnellanalyse()
+
+            ' The analysis runs on the UI thread, so Update forces the notice panel to paint
+            ' before the work starts.
+            Form1.Panel9.Visible = True
+            Form1.Panel9.Update()
+            Form1.Label264.Text = "Daten werden analysiert !" & vbNewLine & "Bitte einen Moment Geduld!"
+            Form1.Label264.Update()
+            TiefenAnalysiere()
+            Form1.Panel9.Visible = False
+            Form1.Panel9.Update()
+            FixDaten = False
+        Catch ex As Exception
+            ' A failed analysis is only reported, and loading still goes on.
+            MsgBox(ex.ToString)
+        End Try
+        ' Runs whether or not the analysis succeeded.
+        Form1.Close()
+
+
+        ' The fixed sizes and positions above are set before this scaling step.
+        If UCase(Scalierung) = "TRUE" Then
+            Call SetDeviceIndependentWindow(Me)
+            rs.FindAllControls(Me)
+            Me.Update()
+        End If
+
+        Button13.PerformClick()
+
+        MyBase.Show()
+
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' Closes the three view windows before this one, then hands control back to the main
+        ' window.
+        Seitlich.Close()
+        Vorwaerts.Close()
+        Draufsicht.Close()
+        Me.Close()
+
+        Form1.Show()
+        PRGMode = 1
+        Form1.Update()
+
+
+    End Sub
+
+    Private Sub GMap1_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles GMap1.MouseDoubleClick
+
+        ' Double clicks are ignored while an animation or synchronised playback runs. Otherwise
+        ' they act as a click on Button2.
+        If Animation_Laeuft Or SyncronPlay Then
+            Exit Sub
+        End If
+
+        Button2.PerformClick()
+        Button2.Focus()
+
+    End Sub
+
+    Private Sub Form10_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+
+    End Sub
+
+    Private Sub HScrollBar1_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles HScrollBar1.Scroll
+
+    End Sub
+End Class
