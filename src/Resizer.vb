@@ -1,0 +1,2 @@
+Public Class Resizer
+End Class
