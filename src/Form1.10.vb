@@ -5,7 +5,6 @@ Imports GMap.NET.WindowsForms
 Imports GMap.NET.WindowsForms.Markers
 Imports System.Security.Permissions
 Imports System.Drawing.Drawing2D
-Imports System.Windows.Forms.DataVisualization.Charting
 Imports Microsoft.Win32
 
 Partial Public Class Form1

@@ -374,9 +374,9 @@ L1:
     Private Sub InfoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoToolStripMenuItem.Click
         AboutBox1.ShowDialog()
     End Sub
-    Private Sub PanelAldeFenDE_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PanelAldeFenDE.VisibleChanged
-        If PanelAldeFenDE.Visible = True Then
-            ' Sprache is 0 while PanelAldeFenDE is visible and 1 otherwise.
+    Private Sub PanelVCTechDE_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PanelVCTechDE.VisibleChanged
+        If PanelVCTechDE.Visible = True Then
+            ' Sprache is 0 while PanelVCTechDE is visible and 1 otherwise.
             Sprache = 0
         Else
             Sprache = 1

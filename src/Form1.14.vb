@@ -208,12 +208,12 @@ Partial Public Class Form1
 
                     .GMap1.Zoom = KartenZoomWert
                     .GMap1.MapProvider = GMap.NET.MapProviders.GMapProviders.BingHybridMap
-                    ' Overlays are cleared before FlyxxSetzeOverlays adds the route, so no route
+                    ' Overlays are cleared before FlyxxxOverlays adds the route, so no route
                     ' from an earlier log remains on the map.
                     .GMap1.Overlays.Clear()
                     .GMap1.ReloadMap()
                     'Route darstellen
-                    FlyxxSetzeOverlays()
+                    FlyxxxOverlays()
 
                     .GMap1.ReloadMap()
 

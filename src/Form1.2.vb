@@ -228,11 +228,11 @@ Partial Public Class Form1
         HB2.Top = Panel7.Top - 300 - 7
         Ballon1.Top = Panel7.Top - 350 - 7
 
-        PanelAldeFenDE.Top = 6
-        PanelAldeFenDE.Left = 9
+        PanelVCTechDE.Top = 6
+        PanelVCTechDE.Left = 9
 
-        PanelAldeFenUK.Top = 6
-        PanelAldeFenUK.Left = 9
+        PanelVCTechUK.Top = 6
+        PanelVCTechUK.Left = 9
 
 
         weiterENG.Top = 2

@@ -2,7 +2,6 @@ Imports System.Threading
 Imports System.Windows.Forms
 Imports System.Math
 
-Imports System.Windows.Forms.DataVisualization.Charting
 Imports WMPLib
 Imports GMap.NET
 Imports GMap.NET.MapProviders

@@ -63,13 +63,13 @@ Partial Class Form1
         Me.SchnellhilfeToolStripMenuItem.Text = "Lizenzvereinbarung"
         Me.ToolStripMenuItem7.Name = "ToolStripMenuItem7"
         Me.ToolStripMenuItem7.Size = New System.Drawing.Size(173, 6)
-        Me.KontaktToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ÜberKopterforumdeToolStripMenuItem})
+        Me.KontaktToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ÜberPeldeniadeToolStripMenuItem})
         Me.KontaktToolStripMenuItem.Name = "KontaktToolStripMenuItem"
         Me.KontaktToolStripMenuItem.Size = New System.Drawing.Size(176, 22)
         Me.KontaktToolStripMenuItem.Text = "Kontakt"
-        Me.ÜberKopterforumdeToolStripMenuItem.Name = "ÜberKopterforumdeToolStripMenuItem"
-        Me.ÜberKopterforumdeToolStripMenuItem.Size = New System.Drawing.Size(239, 22)
-        Me.ÜberKopterforumdeToolStripMenuItem.Text = "über http://www.flugdaten.example"
+        Me.ÜberPeldeniadeToolStripMenuItem.Name = "ÜberPeldeniadeToolStripMenuItem"
+        Me.ÜberPeldeniadeToolStripMenuItem.Size = New System.Drawing.Size(239, 22)
+        Me.ÜberPeldeniadeToolStripMenuItem.Text = "über http://www.flugdaten.example"
         Me.InfoToolStripMenuItem.Name = "InfoToolStripMenuItem"
         Me.InfoToolStripMenuItem.Size = New System.Drawing.Size(176, 22)
         Me.InfoToolStripMenuItem.Text = "Info"

@@ -133,7 +133,7 @@ Partial Public Class Form10
             MsgBox(ex.ToString)
         End Try
         ' Runs whether or not the analysis succeeded.
-        Form1.Close()
+        Form1.Hide()
 
 
         ' The fixed sizes and positions above are set before this scaling step.

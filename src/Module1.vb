@@ -248,7 +248,7 @@ Module Module1
         ''' HWND_TOPMOST is passed as hWndInsertAfter. SWP_NOSIZE Or SWP_NOMOVE keeps the window's
         ''' current size and position.
         ''' </summary>
-        Enum Flags As Integer
+        Enum SWP_WndFlags As Integer
             HWND_TOPMOST = -1
             SWP_NOSIZE = &H1
             SWP_NOMOVE = &H2
@@ -599,7 +599,7 @@ Module Module1
         ' The handler is attached before Application.Run so it sees exceptions from the UI message
         ' loop. It does not see exceptions on other threads.
         AddHandler Application.ThreadException, AddressOf GeneralErrorHandler
-        Application.Run(New Form1)
+        Application.Run(Form1)
     End Sub
 
     Public Function UmbennenenDateiFile(ByVal Datei As String, ByVal Video As String) As Boolean
