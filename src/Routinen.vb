@@ -43,10 +43,10 @@ Module Routinen
     End Function
 
     ''' <summary>
-    ''' Das Verzeichnis des Programms.
+    ''' Das Verzeichnis des Programms (sAppPath, dort liegt auch LogAnalyzer.Ini).
     ''' </summary>
     Public Function AppPath() As String
-        Return Application.StartupPath
+        Return sAppPath
     End Function
 
 End Module
