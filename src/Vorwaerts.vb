@@ -1,0 +1,7 @@
+''' <summary>
+''' Attitude view from the front: Form10 places and shows it and sets its BackgroundImage from GP's
+''' pictures as the record changes.
+''' </summary>
+Public Class Vorwaerts
+
+End Class
