@@ -321,7 +321,6 @@ Partial Class Form8
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Telemetriedaten"
-        Me.TopMost = True
         Me.ResumeLayout(False)
 
     End Sub
