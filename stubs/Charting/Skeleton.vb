@@ -1,5 +1,0 @@
-Namespace System.Windows.Forms.DataVisualization.Charting
-    Public Class Chart
-        Inherits Control
-    End Class
-End Namespace
