@@ -344,9 +344,9 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Form1_Activated(sender As Object, e As EventArgs) Handles Me.Activated
 
-        If MapMove = "True" Then GMap1.CanDragMap = True : Else GMap1.CanDragMap = False
+        If UCase(MapMove) = "TRUE" Then GMap1.CanDragMap = True : Else GMap1.CanDragMap = False
 
-        If Helikopter = "True" Then
+        If UCase(Helikopter) = "TRUE" Then
             HB1.Visible = True
             HB2.Visible = True
         Else
@@ -355,9 +355,9 @@ Partial Public Class Form1
         End If
 
 
-        If NoFlyZone = "True" Then PictureBox5.Visible = True : Else PictureBox5.Visible = False
+        If UCase(NoFlyZone) = "TRUE" Then PictureBox5.Visible = True : Else PictureBox5.Visible = False
 
-        If Ballons = "True" Then
+        If UCase(Ballons) = "TRUE" Then
             Ballon1.Visible = True
             Ballon2.Visible = True
         Else
@@ -407,7 +407,7 @@ Partial Public Class Form1
         End If
         ' When var_MapDoppelklick is "True", a double-click toggles playback. Otherwise it acts on
         ' CheckBox1's current state.
-        If var_MapDoppelklick = "True" Then
+        If UCase(var_MapDoppelklick) = "TRUE" Then
             CheckBox1.Checked = Not (CheckBox1.Checked)
         End If
         ' Playback needs a non-empty TextBox13. Otherwise the timer stops and the scrollbar

@@ -536,7 +536,7 @@ Partial Public Class Form1
                 TabControl1.Update()
 
                 ' Eliminierung von Limits_HighBatteryLevel
-                If Limitueberschreitung = "True" Then
+                If UCase(Limitueberschreitung) = "TRUE" Then
                     ' A limit counts as exceeded only by more than 5. With a height limit of 120,
                     ' a height of 126 warns and 125 does not. When both limits are exceeded, only
                     ' the third branch matches.

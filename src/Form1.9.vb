@@ -89,16 +89,16 @@ Partial Public Class Form1
 
         ' The options are strings compared with "True". If several are set, the later check wins,
         ' so TabPage7 takes priority over TabPage1, and TabPage1 over TabPage2.
-        If Opt_nichtsUnternehmen = "True" Then
+        If UCase(Opt_nichtsUnternehmen) = "TRUE" Then
         Else
-            If Opt_FlugAnsicht = "True" Then
+            If UCase(Opt_FlugAnsicht) = "TRUE" Then
                 TabControl1.SelectedTab = TabPage2
             End If
-            If Opt_InstrumentalAnsicht = "True" Then
+            If UCase(Opt_InstrumentalAnsicht) = "TRUE" Then
                 TabControl1.SelectedTab = TabPage1
             End If
 
-            If Opt_weitereDaten = "True" Then
+            If UCase(Opt_weitereDaten) = "TRUE" Then
                 TabControl1.SelectedTab = TabPage7
             End If
         End If
