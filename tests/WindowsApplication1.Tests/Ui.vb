@@ -68,7 +68,7 @@ Friend Module Ui
 
     Private Sub BeantworteMeldungen(sender As Object, e As EventArgs)
         For Each Fenster As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If Not Fenster.Modal Or Fenster.DialogResult <> DialogResult.None Then Continue For
+            If Not Fenster.Modal Then Continue For
             If Fenster.GetType().Name = "MessageBoxForm" Then
                 Dim Antwort As DialogResult = If(Antworten.Count > 0, Antworten.Dequeue(), DialogResult.Yes)
                 Dim Text = Fenster.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(Fenster)
