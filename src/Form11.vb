@@ -174,12 +174,12 @@ Public Class Form11
                     Chart3.Series(0).Points.AddXY(TimeSZ(x - 1), Stick1(x - 1))
                     Chart10.Series(0).Points.AddXY(TimeSZ(x - 1), Stick1(x - 1))
 
-                    Stick2(x - 1) = Val(TimeHH(22))
-                    ' Series 2 is named Yaw and takes field 22. Series 1 (Pitch) takes field 23.
+                    Stick2(x - 1) = Val(TimeHH(23))
+                    ' Series 2 is named Yaw and takes field 23 (Yaw). Series 1 (Pitch) takes field 22 (Pitch).
                     Chart3.Series(2).Points.AddXY(TimeSZ(x - 1), Stick2(x - 1))
                     Chart10.Series(2).Points.AddXY(TimeSZ(x - 1), Stick2(x - 1))
 
-                    Stick3(x - 1) = Val(TimeHH(23))
+                    Stick3(x - 1) = Val(TimeHH(22))
                     Chart3.Series(1).Points.AddXY(TimeSZ(x - 1), Stick3(x - 1))
                     Chart10.Series(1).Points.AddXY(TimeSZ(x - 1), Stick3(x - 1))
 
