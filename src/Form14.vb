@@ -159,7 +159,8 @@ Public Class Form14
             LZ = LogZeilen(i - 1)
             TempStrings = Split(LZ, ",")
             Label3.Text = Form10.ZeigeMAPZeit.Text
-            Label6.Text = TempStrings(29)
+            Label4.Text = TempStrings(29)
+            Label6.Text = TempStrings(5)
             Label8.Text = TempStrings(16)
             Label10.Text = TempStrings(27)
             Label12.Text = TempStrings(4)
