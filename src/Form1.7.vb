@@ -205,7 +205,7 @@ Partial Public Class Form1
         Dim z1(MaxSplits) As String
         ProgressBar2.Minimum = 0
         ProgressBar2.Maximum = zeilen_gesamt - 1
-        For i2 = 0 To zeilen_gesamt - 1
+        For i2 = 1 To zeilen_gesamt - 1
             ProgressBar2.Value = i2
             zeile = LogZeilen(i2)
             If zeile <> "" Then
