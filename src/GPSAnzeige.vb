@@ -14,7 +14,9 @@ Public Class GPSAnzeige
     
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Hide keeps the form instance alive, so the generated text and the button states are
-        ' still there when the form is shown again.
+        ' still there when the form is shown again. Shown modal (Klartext Logdatei zeigen), the
+        ' DialogResult ends ShowDialog first; under Mono, Hide alone leaves Form1 disabled.
+        Me.DialogResult = Windows.Forms.DialogResult.Cancel
         Me.Hide()
     End Sub
 
