@@ -94,7 +94,7 @@ Module Module1
     Public Opt_FlugAnsicht As String = "True"
     Public opt_ManualModellTyp As String
     Public opt_FensterVollbild As String = "True"
-    Public opt_BildschirmVollbild As String = ""
+    Public opt_BildschirmVollbild As String = "False"
     Public opt_StartMonitorDiesen As String = "True"
     Public opt_StartMonitor1 As String = ""
     Public opt_StartMonitor2 As String = ""
