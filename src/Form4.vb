@@ -35,7 +35,7 @@ Public Class Form4
     End Sub
 
     ''' <summary>
-    ''' Rebuilds each checked series from the first WegPoints entries of LogZeilen and clears
+    ''' Rebuilds each checked series from the data rows of LogZeilen (1 to WegPoints - 1) and clears
     ''' unchecked ones. It runs on load and on every checkbox change. Columns used are 2 altitude, 4
     ''' speed, 5 distance, 10 time, 16 voltage and 31 capacity.
     ''' </summary>
@@ -118,7 +118,7 @@ Public Class Form4
             '*************** Zeile für Zeile ins Chart-Array einlesen **********************
             Dim LogZeileChart As String
             Dim Split_Chart() As String
-            For z = 0 To i - 1
+            For z = 1 To i - 1
                 LogZeileChart = LogZeilen(z)
 
                 ReDim Split_Chart(AnzahlSplits)
