@@ -106,9 +106,6 @@ Partial Public Class Form1
         Button14.Enabled = False
 
 
-        ' This always resets the path to Documents\LogAnalyzer Animation, whatever value
-        ' Animationspfad had before.
-        Animationspfad = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "LogAnalyzer Animation")
         _ShotFile = System.IO.Path.GetFileName(T_OpenFileName.Text)
         ' Strips the last four characters, meaning a dot and a three-letter extension:
         ' "flight.txt" becomes "flight". Strings.Left throws on a negative length, so the file
@@ -206,7 +203,7 @@ Partial Public Class Form1
                             ' formats, ToString gives the extension text, for example
                             ' Animation0001.Png.
                             Dim ImgFormat As ImageFormat = CType(cmbSaveAs.SelectedItem, ImageFormat)
-                            bmp.Save(Animationspfad & "\" & _ShotFile & "\Animation" & AnimationsZähler.ToString("0000") & "." & ImgFormat.ToString(), ImgFormat)
+                            bmp.Save(Path.Combine(Animationspfad, _ShotFile, "Animation" & AnimationsZähler.ToString("0000") & "." & ImgFormat.ToString()), ImgFormat)
                         End Using
                     End Using
                 End If

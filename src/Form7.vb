@@ -91,7 +91,7 @@ Public Class Form7
 
 
         Me.ActiveControl = Button21
-        ' Frames play from Animation0001.png up to the folder's total file count minus one. Other
+        ' Frames play from Animation0001.Png up to the folder's total file count minus one. Other
         ' files in the folder also count toward that limit.
         For bildNummer = AniPos + 1 To dateiAnzahl - 1
 
@@ -103,7 +103,7 @@ Public Class Form7
             Label1.Text = "Bild  " & Format(bildNummer, "0000") & "  von  " & (Format(CDbl(dateiAnzahl - 1), "0000"))
 
             Try
-                PictureBox1.Image = System.Drawing.Bitmap.FromFile(PlayPfad & "\Animation" & Format(bildNummer, "0000") & ".png")
+                PictureBox1.Image = System.Drawing.Bitmap.FromFile(System.IO.Path.Combine(PlayPfad, "Animation" & Format(bildNummer, "0000") & ".Png"))
 
             Catch ex As IO.DirectoryNotFoundException
                 MsgBox("Der Ordner " & PathOnly(PictureBox1.Tag) & " existiert nicht!", MsgBoxStyle.Critical, "Ordner nicht gefunden !")
