@@ -248,6 +248,19 @@ Namespace GMap.NET.WindowsForms
             MyBase.OnMouseWheel(e)
         End Sub
 
+        ''' <summary>
+        ''' When Dock goes back to None, Mono restores the bounds from before docking but leaves the
+        ''' native window at its docked size and raises no Resize. A change of one pixel and back
+        ''' makes the window (and the Resize handlers) follow the restored bounds.
+        ''' </summary>
+        Protected Overrides Sub OnDockChanged(e As EventArgs)
+            MyBase.OnDockChanged(e)
+            If Dock = DockStyle.None Then
+                Width += 1
+                Width -= 1
+            End If
+        End Sub
+
     End Class
 
 End Namespace
