@@ -57,4 +57,23 @@ Public Class EinstellungenTests
                    Assert.False(File.ReadAllText(Path.Combine(Ordner, "LogAnalyzer.Ini")).Contains("Limits_maxHöhe=5"))
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub Extras_Einstellungen_neues_Hoehenlimit_gilt_im_naechsten_Bericht()
+        LitchiJobTests.MitLog(LitchiJobTests.Daten("flug.csv"),
+               Sub()
+                   Formen.Form1.TabControl1.SelectedTab = Formen.Form1.TabPage4
+                   Formen.Form1.Button27.PerformClick()
+                   Assert.Contains("FOTO NR.1", Formen.Form1.Flugbericht.Text)
+                   Assert.DoesNotContain("HÖHENLIMIT", Formen.Form1.Flugbericht.Text)
+                   Ui.Dialog = Sub(f)
+                                   CType(f, Einstellungen).TextBox7.Text = "50"
+                                   CType(f, Einstellungen).Button1.PerformClick()
+                               End Sub
+                   Formen.Form1.LogdateiAnalysierenToolStripMenuItem.PerformClick()
+                   Formen.Form1.Button27.PerformClick()
+                   Assert.Contains(" Limit(50) um 11m überschritten", Formen.Form1.Flugbericht.Text)
+                   Assert.Contains("Limits_maxHöhe=50", File.ReadAllText(Path.Combine(sAppPath, "LogAnalyzer.Ini")))
+               End Sub)
+    End Sub
 End Class

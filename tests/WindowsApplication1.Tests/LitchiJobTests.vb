@@ -11,13 +11,13 @@ Imports WindowsApplication1
 ''' </summary>
 Public Class LitchiJobTests
 
-    Private Shared Function Daten(ByVal Datei As String, <CallerFilePath> Optional ByVal Quelle As String = "") As String
+    Friend Shared Function Daten(ByVal Datei As String, <CallerFilePath> Optional ByVal Quelle As String = "") As String
         Return Path.Combine(Path.GetDirectoryName(Quelle), "Daten", Datei)
     End Function
 
     ''' <summary>Starts the program (settings as after the first start, plus Ini), loads the log
     ''' through the menu and runs Test in the main window.</summary>
-    Private Shared Sub MitLog(ByVal Log As String, ByVal Test As Action, ParamArray Ini() As String)
+    Friend Shared Sub MitLog(ByVal Log As String, ByVal Test As Action, ParamArray Ini() As String)
         Ui.Run(Sub()
                    NeuerProgrammOrdner({"Feetfaktor=0.3048", "Speedfaktor=1.609344", "Logverzeichnis=", "BildschirmVollbild=False", "PingPong=False",
                                         "Limits_maxHöhe=100", "Limits_CriticalBatteryLevel=15", "Limits_CriticalBatteryTemperatur=45"}.Concat(Ini).ToArray())
