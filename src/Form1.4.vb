@@ -588,10 +588,10 @@ Partial Public Class Form1
             Dim Limit As Integer = 0
 
             Dim x_wert As Long = 1
-            Dim ZWert As Long = 0
+            Dim ZWert As Double = 0
             Dim xPunkt As Integer = 0
             Dim x_alt As Integer = 0
-            Dim y_Wert As Long
+            Dim y_Wert As Double
             Dim Counter As Long = 0
             Dim pictureNr As Integer = 0
 
@@ -610,7 +610,7 @@ Partial Public Class Form1
             If Form10.HScrollBar1.Maximum > 1 Then
                 pictureNr = 1
                 xPunkt = 0
-                Limit = Form10.HScrollBar1.Maximum
+                Limit = Form10.HScrollBar1.Maximum - 1
                 For x_wert = 1 To Limit
                     Zeile = (LogZeilen(x_wert))
                     Werte = New String(78) {}
@@ -649,16 +649,16 @@ Partial Public Class Form1
                 Zeile = (LogZeilen(pictureNr))
                 Werte = New String(78) {}
                 Werte = Split(Zeile, ",", -1, CompareMethod.Binary)
-                Dim m1 As New Markers.GMarkerGoogle(New PointLatLng(y_Wert, ZWert), New Bitmap(PictureBox20.BackgroundImage))
+                Dim m1 As New Markers.GMarkerGoogle(New PointLatLng(Val(Werte(3)), Val(Werte(2))), New Bitmap(PictureBox20.BackgroundImage))
                 routes.Markers.Add(m1)
 
                 ' End Mark as POIB
 
-                pictureNr = Val(Label57.Text) - 1
+                pictureNr = Val(Form10.Label138.Text) - 1
                 Zeile = (LogZeilen(pictureNr))
                 Werte = New String(78) {}
                 Werte = Split(Zeile, ",", -1, CompareMethod.Binary) 'Kommaseparierte Sätze erstellen
-                Dim m0 As New Markers.GMarkerGoogle(New PointLatLng(y_Wert, ZWert), New Bitmap(PictureBox19.BackgroundImage))
+                Dim m0 As New Markers.GMarkerGoogle(New PointLatLng(Val(Werte(3)), Val(Werte(2))), New Bitmap(PictureBox19.BackgroundImage))
                 routes.Markers.Add(m0)
                 Form10.GMap1.Overlays.Add(routes)
 
