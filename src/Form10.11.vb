@@ -538,4 +538,232 @@ Partial Public Class Form10
         Panel15.Update()
 
     End Sub
+    ''' <summary>
+    ''' Lists the records flown in GPS-Atti: flightMode (field 73) is "2". Index 0, the header, is left out as in RadioButton9.
+    ''' </summary>
+    Private Sub RadioButton10_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton10.CheckedChanged
+        Panel15.Visible = True
+        Panel15.Update()
+
+        If RadioButton10.Checked = True Then
+            UnvisibleMode()
+            PictureBox25.Visible = True
+            PictureBox25.Update()
+            Label377.Text = "0"
+            With ListView1
+                .Clear()
+                .Columns.Add("Zeit", 50, HorizontalAlignment.Right)
+                .Columns.Add("Height", 60, HorizontalAlignment.Center)
+                .Columns.Add("Distance", 60, HorizontalAlignment.Center)
+                .Columns.Add("Speed(km/h)", 70, HorizontalAlignment.Center)
+                .Columns.Add("rem.Cap", 60, HorizontalAlignment.Center)
+                .Columns.Add("Batt Temp", 60, HorizontalAlignment.Center)
+                .Columns.Add("SATs", 60, HorizontalAlignment.Center)
+                .Columns.Add("flightmode", 120, HorizontalAlignment.Left)
+                .Columns.Add("Latitude", 120, HorizontalAlignment.Left)
+                .Columns.Add("Longlatitude", 120, HorizontalAlignment.Left)
+                .Columns.Add("ZNr", 0, HorizontalAlignment.Left)
+            End With
+            Dim AnzDateien As Integer = Val(Label138.Text)
+            Dim i As Integer = 0
+            Dim zeile As String = ""
+
+            Try
+                Dim SatInt() As String
+                ReDim SatInt(AnzDateien - 1)
+                For i = 0 To AnzDateien - 1
+                    zeile = LogZeilen(i)
+
+                    If zeile <> "" And i > 0 Then
+                        SatInt = Split(zeile, ",")
+                        If SatInt(73) = "2" Then
+                            With ListView1
+                                .View = View.Details
+                                Dim LvItem As ListViewItem
+                                LvItem = .Items.Add(SecToTime(Val(SatInt(30)) / 1000))
+                                LvItem.SubItems.Add(SatInt(29))
+                                LvItem.SubItems.Add(SatInt(27))
+                                LvItem.SubItems.Add(Format((Val(SatInt(20)) * 60 * 60) / 1000, "00"))
+                                LvItem.SubItems.Add(SatInt(42))
+                                LvItem.SubItems.Add(SatInt(40))
+                                LvItem.SubItems.Add(SatInt(4))
+                                LvItem.SubItems.Add(SatInt(73))
+                                LvItem.SubItems.Add(SatInt(3))
+                                LvItem.SubItems.Add(SatInt(2))
+                                LvItem.SubItems.Add(Format(i, "0000"))
+                            End With
+                        End If
+                    End If
+                Next
+                Label377.Text = Format(ListView1.Items.Count, "####0")
+                ListView1.Update()
+            Catch
+            End Try
+        End If
+        Panel15.Visible = False
+        Panel15.Update()
+    End Sub
+    ''' <summary>
+    ''' Lists the records flown in Atti: flightMode (field 73) is "1".
+    ''' </summary>
+    Private Sub RadioButton11_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton11.CheckedChanged
+        Panel15.Visible = True
+        Panel15.Update()
+
+        If RadioButton11.Checked = True Then
+            UnvisibleMode()
+            PictureBox26.Visible = True
+            PictureBox26.Update()
+            Label377.Text = "0"
+            With ListView1
+                .Clear()
+                .Columns.Add("Zeit", 50, HorizontalAlignment.Right)
+                .Columns.Add("Height", 60, HorizontalAlignment.Center)
+                .Columns.Add("Distance", 60, HorizontalAlignment.Center)
+                .Columns.Add("Speed(km/h)", 70, HorizontalAlignment.Center)
+                .Columns.Add("rem.Cap", 60, HorizontalAlignment.Center)
+                .Columns.Add("Batt Temp", 60, HorizontalAlignment.Center)
+                .Columns.Add("SATs", 60, HorizontalAlignment.Center)
+                .Columns.Add("flightmode", 120, HorizontalAlignment.Left)
+                .Columns.Add("Latitude", 120, HorizontalAlignment.Left)
+                .Columns.Add("Longlatitude", 120, HorizontalAlignment.Left)
+                .Columns.Add("ZNr", 0, HorizontalAlignment.Left)
+            End With
+            Dim AnzDateien As Integer = Val(Label138.Text)
+            Dim i As Integer = 0
+            Dim zeile As String = ""
+
+            Try
+                Dim SatInt() As String
+                ReDim SatInt(AnzDateien - 1)
+                For i = 0 To AnzDateien - 1
+                    zeile = LogZeilen(i)
+
+                    If zeile <> "" And i > 0 Then
+                        SatInt = Split(zeile, ",")
+                        If SatInt(73) = "1" Then
+                            With ListView1
+                                .View = View.Details
+                                Dim LvItem As ListViewItem
+                                LvItem = .Items.Add(SecToTime(Val(SatInt(30)) / 1000))
+                                LvItem.SubItems.Add(SatInt(29))
+                                LvItem.SubItems.Add(SatInt(27))
+                                LvItem.SubItems.Add(Format((Val(SatInt(20)) * 60 * 60) / 1000, "00"))
+                                LvItem.SubItems.Add(SatInt(42))
+                                LvItem.SubItems.Add(SatInt(40))
+                                LvItem.SubItems.Add(SatInt(4))
+                                LvItem.SubItems.Add(SatInt(73))
+                                LvItem.SubItems.Add(SatInt(3))
+                                LvItem.SubItems.Add(SatInt(2))
+                                LvItem.SubItems.Add(Format(i, "0000"))
+                            End With
+                        End If
+                    End If
+                Next
+                Label377.Text = Format(ListView1.Items.Count, "####0")
+                ListView1.Update()
+            Catch
+            End Try
+        End If
+        Panel15.Visible = False
+        Panel15.Update()
+    End Sub
+    ''' <summary>
+    ''' Lists the records with a failure (field 31). The header line, whose field 31 reads "failure", is left out.
+    ''' </summary>
+    Private Sub RadioButton13_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton13.CheckedChanged
+        Panel15.Visible = True
+        Panel15.Update()
+
+        If RadioButton13.Checked = True Then
+            UnvisibleMode()
+            PictureBox27.Visible = True
+            PictureBox27.Update()
+            Label377.Text = "0"
+            With ListView1
+                .Clear()
+                .Columns.Add("Zeit", 50, HorizontalAlignment.Right)
+                .Columns.Add("Height", 60, HorizontalAlignment.Center)
+                .Columns.Add("Distance", 60, HorizontalAlignment.Center)
+                .Columns.Add("Speed(km/h)", 70, HorizontalAlignment.Center)
+                .Columns.Add("rem.Cap", 60, HorizontalAlignment.Center)
+                .Columns.Add("Batt Temp", 60, HorizontalAlignment.Center)
+                .Columns.Add("SATs", 60, HorizontalAlignment.Center)
+                .Columns.Add("flightmode", 120, HorizontalAlignment.Left)
+                .Columns.Add("Latitude", 120, HorizontalAlignment.Left)
+                .Columns.Add("Longlatitude", 120, HorizontalAlignment.Left)
+                .Columns.Add("ZNr", 0, HorizontalAlignment.Left)
+            End With
+            Dim AnzDateien As Integer = Val(Label138.Text)
+            Dim i As Integer = 0
+            Dim zeile As String = ""
+
+            Try
+                Dim SatInt() As String
+                ReDim SatInt(AnzDateien - 1)
+                For i = 0 To AnzDateien - 1
+                    zeile = LogZeilen(i)
+
+                    If zeile <> "" And i > 0 Then
+                        SatInt = Split(zeile, ",")
+                        ' Same rule as Label63_TextChanged: only "", "0" and "00" count as no failure.
+                        If Not (SatInt(31) = "0" Or SatInt(31) = "" Or SatInt(31) = "00") Then
+                            With ListView1
+                                .View = View.Details
+                                Dim LvItem As ListViewItem
+                                LvItem = .Items.Add(SecToTime(Val(SatInt(30)) / 1000))
+                                LvItem.SubItems.Add(SatInt(29))
+                                LvItem.SubItems.Add(SatInt(27))
+                                LvItem.SubItems.Add(Format((Val(SatInt(20)) * 60 * 60) / 1000, "00"))
+                                LvItem.SubItems.Add(SatInt(42))
+                                LvItem.SubItems.Add(SatInt(40))
+                                LvItem.SubItems.Add(SatInt(4))
+                                LvItem.SubItems.Add(SatInt(73))
+                                LvItem.SubItems.Add(SatInt(3))
+                                LvItem.SubItems.Add(SatInt(2))
+                                LvItem.SubItems.Add(Format(i, "0000"))
+                            End With
+                        End If
+                    End If
+                Next
+                Label377.Text = Format(ListView1.Items.Count, "####0")
+                ListView1.Update()
+            Catch
+            End Try
+        End If
+        Panel15.Visible = False
+        Panel15.Update()
+    End Sub
+
+    ''' <summary>
+    ''' Steps through the rows of ListView1 and shows each row's record (ZNr, the index into
+    ''' LogZeilen, is record ZNr + 1 of HScrollBar1), as Form1's list play does, and starts again
+    ''' at the first row. A second click runs this handler nested inside the DoEvents below and
+    ''' clears AnimationsFlag, so both runs end.
+    ''' </summary>
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
+        If ListView1.Items.Count < 2 Then Exit Sub
+        Dim i As Integer
+        Dim zaehler As Integer
+        AnimationsFlag = Not AnimationsFlag
+        If AnimationsFlag = True Then Button12.Text = "Stop" Else Button12.Text = "Play"
+        Try
+            Do While AnimationsFlag = True
+                For i = 0 To ListView1.Items.Count - 1
+                    ListView1.Items(i).Selected = True
+                    ListView1.Items(i).EnsureVisible()
+                    HScrollBar1.Value = Val(ListView1.Items(i).SubItems(10).Text) + 1
+                    For zaehler = 0 To 500 Step 1
+                        Application.DoEvents()
+                    Next
+                    If AnimationsFlag = False Then Exit For
+                Next
+            Loop
+        Catch ex As Exception
+            ' E.g. another list was chosen while playing.
+            MsgBox(ex.Message)
+            AnimationsFlag = False
+        End Try
+        Button12.Text = "Play"
+    End Sub
 End Class

@@ -586,5 +586,48 @@ Partial Public Class Form10
         End If
     End Sub
 
+    Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
+        'schließen des Hilfefensters
+        P3Hilfe.Visible = False
+    End Sub
 
+    Private Sub Label84_Click(sender As Object, e As EventArgs) Handles Label84.Click
+
+    End Sub
+
+    Private Sub Label84_TextChanged(sender As Object, e As EventArgs) Handles Label84.TextChanged
+
+    End Sub
+
+    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
+
+    End Sub
+
+    Private Sub Label5_Click(sender As Object, e As EventArgs) Handles Label5.Click
+
+    End Sub
+
+    Private Sub Label11_Click(sender As Object, e As EventArgs) Handles Label11.Click
+
+    End Sub
+
+    Private Sub Label67_Click(sender As Object, e As EventArgs) Handles Label67.Click
+
+    End Sub
+
+    Private Sub Label82_Click(sender As Object, e As EventArgs) Handles Label82.Click
+
+    End Sub
+
+    Private Sub Label120_Click(sender As Object, e As EventArgs) Handles Label120.Click
+
+    End Sub
+
+    Private Sub Label142_Click(sender As Object, e As EventArgs) Handles Label142.Click
+
+    End Sub
+
+    Private Sub Label351_Click(sender As Object, e As EventArgs) Handles Label351.Click
+
+    End Sub
 End Class

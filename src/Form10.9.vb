@@ -234,6 +234,12 @@ Partial Public Class Form10
 
     End Sub
 
+    Private Sub Label351_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label351.TextChanged
+        ' The km/h field of the speed panel Panel13, beside the m/s of Label414.
+        Label410.Text = Format(Val(Label351.Text), "#0.0")
+        Label410.Update()
+    End Sub
+
     Private Sub Label72_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label72.TextChanged
         ' From 1.5 to 2.0 the label is orange-red, above 2.0 red, and everything else is dark
         ' goldenrod, including 0 and negatives.
