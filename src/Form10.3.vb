@@ -52,10 +52,10 @@ Partial Public Class Form10
         PictureBox40.Parent = GMap1
         PictureBox19.Parent = PictureBox18
 
-        ' Centres the marker on the crosshair lines, e.g. a 60 wide box on a line at 400 gives
-        ' Left 370.
-        PictureBox40.Left = Fadenkreuz_v.Left - PictureBox40.Width / 2
-        PictureBox40.Top = Fadenkreuz_h.Top - PictureBox40.Height / 2
+        ' Centres the marker on the crosshair lines, counted from the map's corner, e.g. a 60 wide
+        ' box on a line at 400 on a map at 12 gives Left 358.
+        PictureBox40.Left = Fadenkreuz_v.Left - GMap1.Left - PictureBox40.Width / 2
+        PictureBox40.Top = Fadenkreuz_h.Top - GMap1.Top - PictureBox40.Height / 2
         PictureBox40.BringToFront()
         PictureBox40.Refresh()
 
@@ -182,6 +182,139 @@ Partial Public Class Form10
     End Sub
 
     Private Sub HScrollBar1_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles HScrollBar1.Scroll
+
+    End Sub
+
+    ''' <summary>
+    ''' MAP: the map fills the window, as Form1's VollbildansichtEinschalten does; the tab pages and
+    ''' the diagram buttons are hidden, the buttons, the record browser and the replay stay on top of
+    ''' the map. Button13 brings the default view back.
+    ''' </summary>
+    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
+        If UCase(opt_BildschirmVollbild) = "TRUE" Then
+            FormBorderStyle = Windows.Forms.FormBorderStyle.None
+            [Refresh]()
+            WindowState = FormWindowState.Maximized
+            [Refresh]()
+        End If
+        TabControl1.Visible = False
+        TabControl2.Visible = False
+        Panel46.Visible = False
+        ' Docking changes the map size, which raises GMap1.Resize and centres the crosshair.
+        GMap1.Dock = DockStyle.Fill
+        GMap1.ReloadMap()
+        GMap1.Refresh()
+    End Sub
+
+    ''' <summary>
+    ''' Reset View: the default layout and the standard window size, as after loading the log.
+    ''' </summary>
+    Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
+        If UCase(opt_BildschirmVollbild) = "TRUE" Then
+            WindowState = FormWindowState.Normal
+            [Refresh]()
+            FormBorderStyle = Windows.Forms.FormBorderStyle.Sizable
+            [Refresh]()
+        End If
+        TabControl1.Visible = True
+        TabControl2.Visible = True
+        Panel46.Visible = True
+        GMap1.Dock = DockStyle.None
+        Me.Width = StandartFensterBreite
+        Me.Height = StandartFensterHoehe
+        ' The undocked map goes back to its place in the layout Form10_Load remembered. Mono leaves
+        ' the map's window at the docked size when undocking; from the full size the window follows.
+        GMap1.Size = ClientSize
+        rs.ResizeAllControls(Me)
+        GMap1.ReloadMap()
+        GMap1.Refresh()
+    End Sub
+
+    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
+        ' Index order must match the order of ComboBox1's items, as in Form1.
+        Select Case ComboBox1.SelectedIndex
+            Case 0
+                GMap1.MapProvider = GMap.NET.MapProviders.GMapProviders.OpenStreetMapQuestHybrid
+            Case 1
+                GMap1.MapProvider = GMap.NET.MapProviders.GMapProviders.GoogleTerrainMap
+            Case 2
+                GMap1.MapProvider = GMap.NET.MapProviders.GoogleMapProvider.Instance
+            Case 3
+                GMap1.MapProvider = GMap.NET.MapProviders.GMapProviders.OpenStreetMap
+            Case 4
+                GMap1.MapProvider = GMap.NET.MapProviders.GMapProviders.WikiMapiaMap
+            Case 5
+                GMap1.MapProvider = GMap.NET.MapProviders.GMapProviders.BingHybridMap
+            Case 6
+                GMap1.MapProvider = GMap.NET.MapProviders.GMapProviders.BingMap
+            Case 7
+                GMap1.MapProvider = GMap.NET.MapProviders.GMapProviders.BingSatelliteMap
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the crosshair and the copter marker PictureBox40 in the middle of the map, as Form1's
+    ''' GMap1_Resize does. PictureBox40 lies on the map (Form10_Load makes the map its parent), so
+    ''' its place counts from the map's corner.
+    ''' </summary>
+    Private Sub GMap1_Resize(sender As Object, e As EventArgs) Handles GMap1.Resize
+        Fadenkreuz_h.Top = GMap1.Top + 2 + Int(GMap1.Height / 2)
+        Fadenkreuz_h.Width = GMap1.Width
+        Fadenkreuz_h.Left = GMap1.Left
+
+        Fadenkreuz_v.Top = GMap1.Top
+        Fadenkreuz_v.Height = GMap1.Height
+        Fadenkreuz_v.Left = GMap1.Left + 2 + Int(GMap1.Width / 2)
+
+        PictureBox40.Left = Fadenkreuz_v.Left - GMap1.Left - PictureBox40.Width / 2
+        PictureBox40.Top = Fadenkreuz_h.Top - GMap1.Top - PictureBox40.Height / 2
+    End Sub
+
+    ''' <summary>
+    ''' The keys of the quick help (KeyPreview is on): F1 the quick help, F10 the privacy mask,
+    ''' 0 to 7 the map provider (not while typing in a text box).
+    ''' </summary>
+    Private Sub Form10_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+        Select Case e.KeyCode
+            Case Keys.F1
+                Button16_Click_1(Button16, e)
+            Case Keys.F10
+                Button15_Click(Button15, e)
+            Case Keys.D0 To Keys.D7
+                If Not TypeOf ActiveControl Is TextBox Then ComboBox1.SelectedIndex = e.KeyCode - Keys.D0
+        End Select
+    End Sub
+
+    Private Sub Form10_Resize(sender As Object, e As EventArgs) Handles Me.Resize
+        If UCase(Scalierung) = "TRUE" Then
+            rs.ResizeAllControls(Me)
+        Else
+            ' Without scaling, every resize snaps back to the standard window size.
+            Me.Width = StandartFensterBreite
+            Me.Height = StandartFensterHoehe
+        End If
+    End Sub
+
+    Private Sub Form10_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
+
+    End Sub
+
+    Private Sub Form10_ResizeEnd(sender As Object, e As EventArgs) Handles Me.ResizeEnd
+        If UCase(Scalierung) = "TRUE" Then
+            ' With scaling, the window is kept at 1024 x 768 or larger.
+            If Me.Width < 1024 Then
+                Me.Width = 1024
+            End If
+            If Me.Height < 768 Then
+                Me.Height = 768
+            End If
+        Else
+            Me.Width = StandartFensterBreite
+            Me.Height = StandartFensterHoehe
+        End If
+    End Sub
+
+    Private Sub Form10_Shown(sender As Object, e As EventArgs) Handles Me.Shown
 
     End Sub
 End Class
