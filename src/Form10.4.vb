@@ -69,10 +69,9 @@ Partial Public Class Form10
                     Label84.Update()
                     Label83.Text = Microsoft.VisualBasic.Left(LogFeld(3), 15)
                     Label83.Update()
-                    ' Label154 also mirrors Label25 through Label25_TextChanged. It keeps this
-                    ' latitude only when field 45's text is the same as on the previous row,
-                    ' because that handler fires only on a change.
-                    Label154.Text = Microsoft.VisualBasic.Left(LogFeld(3), 15)
+                    ' Label154 is the battery serial number (field 45) on the Energie tab; it also
+                    ' mirrors Label25 through Label25_TextChanged.
+                    Label154.Text = Microsoft.VisualBasic.Left(LogFeld(45), 15)
                     Label154.Update()
                 Else
                     Label84.Text = "###############"
