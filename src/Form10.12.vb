@@ -717,15 +717,16 @@ Partial Public Class Form10
         Panel16.Visible = True
         Panel16.Update()
 
-        ' This only updates the count. Unlike Criticals_Click, it does not make either list
-        ' visible.
+        ' As in Criticals_Click, the chosen list is counted and shown.
         If RadioButton16.Checked Then
 
             Label347.Text = Format(ListView3.Items.Count, "###0")
             Label347.Update()
+            ListView3.Visible = True
         Else
             Label347.Text = Format(ListView2.Items.Count, "###0")
             Label347.Update()
+            ListView2.Visible = True
         End If
     End Sub
 
@@ -735,14 +736,15 @@ Partial Public Class Form10
         Panel16.Visible = True
         Panel16.Update()
 
-        ' This only updates the count. Unlike Criticals_Click, it does not make either list
-        ' visible.
+        ' As in Criticals_Click, the chosen list is counted and shown.
         If RadioButton16.Checked Then
             Label347.Text = Format(ListView3.Items.Count, "###0")
             Label347.Update()
+            ListView3.Visible = True
         Else
             Label347.Text = Format(ListView2.Items.Count, "###0")
             Label347.Update()
+            ListView2.Visible = True
         End If
     End Sub
 

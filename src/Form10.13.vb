@@ -66,9 +66,9 @@ Partial Public Class Form10
     Private Sub ListView2_MouseClick(sender As Object, e As MouseEventArgs) Handles ListView2.MouseClick
         If ListView2.Items.Count > 0 Then
             Dim publisher As ListViewItem = ListView2.FocusedItem
-            ' Column 7 of a ListView2 row holds the scroll position itself. Val turns non-numeric
-            ' text into 0, and a value outside the scroll bar range throws.
-            HScrollBar1.Value = Val(publisher.SubItems(7).Text)
+            ' Column 7 of a ListView2 row holds the finding's index into LogZeilen; HScrollBar1
+            ' shows LogZeilen(Value - 1), so the finding's record is that index plus one.
+            HScrollBar1.Value = Val(publisher.SubItems(7).Text) + 1
         End If
     End Sub
 
