@@ -187,8 +187,8 @@ Partial Public Class Form10
 
     ''' <summary>
     ''' MAP: the map fills the window, as Form1's VollbildansichtEinschalten does; the tab pages and
-    ''' the diagram buttons are hidden, the buttons, the record browser and the replay stay on top of
-    ''' the map. Button13 brings the default view back.
+    ''' the diagram buttons are hidden, the value strip is shown, the buttons, the record browser and
+    ''' the replay stay on top of the map. Button13 brings the default view back.
     ''' </summary>
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
         If UCase(opt_BildschirmVollbild) = "TRUE" Then
@@ -200,6 +200,12 @@ Partial Public Class Form10
         TabControl1.Visible = False
         TabControl2.Visible = False
         Panel46.Visible = False
+        ' The value strip SA01 to SA05 shows on the map what the hidden tab pages showed.
+        SA01.Visible = True
+        SA02.Visible = True
+        SA03.Visible = True
+        SA04.Visible = True
+        SA05.Visible = True
         ' Docking changes the map size, which raises GMap1.Resize and centres the crosshair.
         GMap1.Dock = DockStyle.Fill
         GMap1.ReloadMap()
@@ -219,6 +225,11 @@ Partial Public Class Form10
         TabControl1.Visible = True
         TabControl2.Visible = True
         Panel46.Visible = True
+        SA01.Visible = False
+        SA02.Visible = False
+        SA03.Visible = False
+        SA04.Visible = False
+        SA05.Visible = False
         GMap1.Dock = DockStyle.None
         Me.Width = StandartFensterBreite
         Me.Height = StandartFensterHoehe
