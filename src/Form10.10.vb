@@ -114,7 +114,7 @@ Partial Public Class Form10
                         Case -1, -2, -3, -4, -5
                           .BackgroundImage = GP.obenM5.BackgroundImage
                         Case -6, -7, -8, -9, -10
-                          .BackgroundImage = GP.oben10.BackgroundImage
+                          .BackgroundImage = GP.obenM10.BackgroundImage
                         Case -11, -12, -13, -14, -15
                           .BackgroundImage = GP.obenM15.BackgroundImage
                         Case -16, -17, -18, -19, -20
