@@ -66,9 +66,9 @@ Partial Public Class Form10
     Private Sub ListView2_MouseClick(sender As Object, e As MouseEventArgs) Handles ListView2.MouseClick
         If ListView2.Items.Count > 0 Then
             Dim publisher As ListViewItem = ListView2.FocusedItem
-            ' Column 7 of a ListView2 row holds the scroll position itself. Val turns non-numeric
-            ' text into 0, and a value outside the scroll bar range throws.
-            HScrollBar1.Value = Val(publisher.SubItems(7).Text)
+            ' Column 7 of a ListView2 row holds the finding's index into LogZeilen; HScrollBar1
+            ' shows LogZeilen(Value - 1), so the finding's record is that index plus one.
+            HScrollBar1.Value = Val(publisher.SubItems(7).Text) + 1
         End If
     End Sub
 
@@ -586,5 +586,48 @@ Partial Public Class Form10
         End If
     End Sub
 
+    Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
+        'schließen des Hilfefensters
+        P3Hilfe.Visible = False
+    End Sub
 
+    Private Sub Label84_Click(sender As Object, e As EventArgs) Handles Label84.Click
+
+    End Sub
+
+    Private Sub Label84_TextChanged(sender As Object, e As EventArgs) Handles Label84.TextChanged
+
+    End Sub
+
+    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
+
+    End Sub
+
+    Private Sub Label5_Click(sender As Object, e As EventArgs) Handles Label5.Click
+
+    End Sub
+
+    Private Sub Label11_Click(sender As Object, e As EventArgs) Handles Label11.Click
+
+    End Sub
+
+    Private Sub Label67_Click(sender As Object, e As EventArgs) Handles Label67.Click
+
+    End Sub
+
+    Private Sub Label82_Click(sender As Object, e As EventArgs) Handles Label82.Click
+
+    End Sub
+
+    Private Sub Label120_Click(sender As Object, e As EventArgs) Handles Label120.Click
+
+    End Sub
+
+    Private Sub Label142_Click(sender As Object, e As EventArgs) Handles Label142.Click
+
+    End Sub
+
+    Private Sub Label351_Click(sender As Object, e As EventArgs) Handles Label351.Click
+
+    End Sub
 End Class
