@@ -14,18 +14,18 @@ Imports WindowsApplication1
 ''' </summary>
 Public Class Form10Tests
 
-    Private Shared Function Testlog(<CallerFilePath> Optional ByVal Quelle As String = "") As String
-        Return Path.Combine(Path.GetDirectoryName(Quelle), "Daten", "flyxxx_test.csv")
+    Private Shared Function Testlog(Optional ByVal Datei As String = "flyxxx_test.csv", <CallerFilePath> Optional ByVal Quelle As String = "") As String
+        Return Path.Combine(Path.GetDirectoryName(Quelle), "Daten", Datei)
     End Function
 
     ''' <summary>Starts the program, loads the test log through Datei > Flugdatei laden >
     ''' "P3 FLYxxx 30Hz DatCon 2.0" and the file dialog, and runs Nach in the opened Form10.</summary>
-    Private Shared Sub MitTestlog(ByVal Nach As Action(Of Form10), Optional ByVal Ordner As Action(Of String) = Nothing)
+    Private Shared Sub MitTestlog(ByVal Nach As Action(Of Form10), Optional ByVal Ordner As Action(Of String) = Nothing, Optional ByVal Log As String = "flyxxx_test.csv")
         Ui.Run(Sub()
                    Dim Programmordner = NeuerProgrammOrdner("Feetfaktor=0.3048", "Speedfaktor=1.609344")
                    StartTests.Starte(Sub()
                                          If Ordner IsNot Nothing Then Ordner(Programmordner)
-                                         Ui.Dialog = Sub(f) Ui.DateiAngeben(f, Testlog())
+                                         Ui.Dialog = Sub(f) Ui.DateiAngeben(f, Testlog(Log))
                                          Formen.Form1.FLYxxxLOGLadenToolStripMenuItem.PerformClick()
                                          Ui.Dialog = Nothing
                                          Nach(Formen.Form10)
@@ -335,5 +335,15 @@ Public Class Form10Tests
                        Next
                        Assert.Equal({"F", "A", "P"}, Modi)
                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Flugzeit_in_den_Listen_als_Minuten_und_Sekunden_auch_ueber_eine_Stunde()
+        ' flightTime 754900 ms and 3665000 ms in the two flightMode-2 records
+        MitTestlog(Sub(f)
+                       f.TabControl2.SelectedTab = f.Listen
+                       f.RadioButton10.PerformClick()
+                       Assert.Equal({"12:34", "61:05"}, Spalte(f.ListView1, 0))
+                   End Sub, Log:="flyxxx_lange_flugzeit.csv")
     End Sub
 End Class

@@ -322,4 +322,16 @@ Public Class LitchiJobTests
                    End With
                End Sub, "Limits_maxHöhe=50", "Limits_CriticalBatteryLevel=30", "Limits_CriticalBatteryTemperatur=44.5")
     End Sub
+
+    <Fact>
+    Public Sub Flugbericht_nennt_die_Dauer_eines_GPS_Ausfalls_ueber_die_Minutengrenze()
+        MitLog(Daten("gpsausfall.csv"),
+               Sub()
+                   With Formen.Form1
+                       .TabControl1.SelectedTab = .TabPage4
+                       .Button27.PerformClick()
+                       Assert.Contains("08:00:55 - 08:01:05  * GPS-AUSFALL *" & vbCrLf & "Kein GPS-Signal für 10 Sek.", .Flugbericht.Text)
+                   End With
+               End Sub)
+    End Sub
 End Class
