@@ -172,7 +172,11 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Dim longest = labels.Select(Function(p) If(p.AxisLabel, "")).OrderByDescending(Function(t) t.Length).First()
             Dim labelW = CInt(g.MeasureString(longest & "0", TextFont).Width)
             Dim plot As New Rectangle(r.Left + left, r.Top + fh \ 2 + 2, r.Width - left - labelW \ 2 - 4, r.Height - fh - fh \ 2 - 12)
-            If plot.Width < 10 OrElse plot.Height < 10 Then Return
+            ' A flat area (e.g. Form10's 48-pixel height chart) has no room for the X texts: the
+            ' curve then takes the whole height.
+            Dim ohneXText = plot.Height < 10
+            If ohneXText Then plot = New Rectangle(plot.Left, r.Top + 1, plot.Width, r.Height - 2)
+            If plot.Width < 10 OrElse plot.Height < 2 Then Return
             Dim xStep = CInt(Math.Max(1, NiceStep(xMax - xMin, plot.Width \ (labelW + 10))))
             Dim xs As New List(Of Integer)
             For x = xMin To xMax Step xStep
@@ -209,7 +213,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Using sf As New StringFormat With {.Alignment = StringAlignment.Center}
                 For Each v In xs
                     g.DrawLine(Pens.Black, px(v), plot.Top, px(v), plot.Bottom + 4)
-                    If v >= 1 AndAlso v <= labels.Count Then g.DrawString(labels(v - 1).AxisLabel, TextFont, Brushes.Black, px(v), plot.Bottom + 5, sf)
+                    If Not ohneXText AndAlso v >= 1 AndAlso v <= labels.Count Then g.DrawString(labels(v - 1).AxisLabel, TextFont, Brushes.Black, px(v), plot.Bottom + 5, sf)
                 Next
             End Using
 
