@@ -539,146 +539,37 @@ Partial Public Class Form10
 
     End Sub
     ''' <summary>
-    ''' Lists the records flown in GPS-Atti: flightMode (field 73) is "2". Index 0, the header, is left out as in RadioButton9.
+    ''' Lists the records flown in GPS-Atti: flightMode (field 73) is "2".
     ''' </summary>
     Private Sub RadioButton10_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton10.CheckedChanged
-        Panel15.Visible = True
-        Panel15.Update()
-
-        If RadioButton10.Checked = True Then
-            UnvisibleMode()
-            PictureBox25.Visible = True
-            PictureBox25.Update()
-            Label377.Text = "0"
-            With ListView1
-                .Clear()
-                .Columns.Add("Zeit", 50, HorizontalAlignment.Right)
-                .Columns.Add("Height", 60, HorizontalAlignment.Center)
-                .Columns.Add("Distance", 60, HorizontalAlignment.Center)
-                .Columns.Add("Speed(km/h)", 70, HorizontalAlignment.Center)
-                .Columns.Add("rem.Cap", 60, HorizontalAlignment.Center)
-                .Columns.Add("Batt Temp", 60, HorizontalAlignment.Center)
-                .Columns.Add("SATs", 60, HorizontalAlignment.Center)
-                .Columns.Add("flightmode", 120, HorizontalAlignment.Left)
-                .Columns.Add("Latitude", 120, HorizontalAlignment.Left)
-                .Columns.Add("Longlatitude", 120, HorizontalAlignment.Left)
-                .Columns.Add("ZNr", 0, HorizontalAlignment.Left)
-            End With
-            Dim AnzDateien As Integer = Val(Label138.Text)
-            Dim i As Integer = 0
-            Dim zeile As String = ""
-
-            Try
-                Dim SatInt() As String
-                ReDim SatInt(AnzDateien - 1)
-                For i = 0 To AnzDateien - 1
-                    zeile = LogZeilen(i)
-
-                    If zeile <> "" And i > 0 Then
-                        SatInt = Split(zeile, ",")
-                        If SatInt(73) = "2" Then
-                            With ListView1
-                                .View = View.Details
-                                Dim LvItem As ListViewItem
-                                LvItem = .Items.Add(SecToTime(Val(SatInt(30)) / 1000))
-                                LvItem.SubItems.Add(SatInt(29))
-                                LvItem.SubItems.Add(SatInt(27))
-                                LvItem.SubItems.Add(Format((Val(SatInt(20)) * 60 * 60) / 1000, "00"))
-                                LvItem.SubItems.Add(SatInt(42))
-                                LvItem.SubItems.Add(SatInt(40))
-                                LvItem.SubItems.Add(SatInt(4))
-                                LvItem.SubItems.Add(SatInt(73))
-                                LvItem.SubItems.Add(SatInt(3))
-                                LvItem.SubItems.Add(SatInt(2))
-                                LvItem.SubItems.Add(Format(i, "0000"))
-                            End With
-                        End If
-                    End If
-                Next
-                Label377.Text = Format(ListView1.Items.Count, "####0")
-                ListView1.Update()
-            Catch
-            End Try
-        End If
-        Panel15.Visible = False
-        Panel15.Update()
+        ListeDatensaetze(RadioButton10, PictureBox25, Function(SatInt) SatInt(73) = "2")
     End Sub
     ''' <summary>
     ''' Lists the records flown in Atti: flightMode (field 73) is "1".
     ''' </summary>
     Private Sub RadioButton11_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton11.CheckedChanged
-        Panel15.Visible = True
-        Panel15.Update()
-
-        If RadioButton11.Checked = True Then
-            UnvisibleMode()
-            PictureBox26.Visible = True
-            PictureBox26.Update()
-            Label377.Text = "0"
-            With ListView1
-                .Clear()
-                .Columns.Add("Zeit", 50, HorizontalAlignment.Right)
-                .Columns.Add("Height", 60, HorizontalAlignment.Center)
-                .Columns.Add("Distance", 60, HorizontalAlignment.Center)
-                .Columns.Add("Speed(km/h)", 70, HorizontalAlignment.Center)
-                .Columns.Add("rem.Cap", 60, HorizontalAlignment.Center)
-                .Columns.Add("Batt Temp", 60, HorizontalAlignment.Center)
-                .Columns.Add("SATs", 60, HorizontalAlignment.Center)
-                .Columns.Add("flightmode", 120, HorizontalAlignment.Left)
-                .Columns.Add("Latitude", 120, HorizontalAlignment.Left)
-                .Columns.Add("Longlatitude", 120, HorizontalAlignment.Left)
-                .Columns.Add("ZNr", 0, HorizontalAlignment.Left)
-            End With
-            Dim AnzDateien As Integer = Val(Label138.Text)
-            Dim i As Integer = 0
-            Dim zeile As String = ""
-
-            Try
-                Dim SatInt() As String
-                ReDim SatInt(AnzDateien - 1)
-                For i = 0 To AnzDateien - 1
-                    zeile = LogZeilen(i)
-
-                    If zeile <> "" And i > 0 Then
-                        SatInt = Split(zeile, ",")
-                        If SatInt(73) = "1" Then
-                            With ListView1
-                                .View = View.Details
-                                Dim LvItem As ListViewItem
-                                LvItem = .Items.Add(SecToTime(Val(SatInt(30)) / 1000))
-                                LvItem.SubItems.Add(SatInt(29))
-                                LvItem.SubItems.Add(SatInt(27))
-                                LvItem.SubItems.Add(Format((Val(SatInt(20)) * 60 * 60) / 1000, "00"))
-                                LvItem.SubItems.Add(SatInt(42))
-                                LvItem.SubItems.Add(SatInt(40))
-                                LvItem.SubItems.Add(SatInt(4))
-                                LvItem.SubItems.Add(SatInt(73))
-                                LvItem.SubItems.Add(SatInt(3))
-                                LvItem.SubItems.Add(SatInt(2))
-                                LvItem.SubItems.Add(Format(i, "0000"))
-                            End With
-                        End If
-                    End If
-                Next
-                Label377.Text = Format(ListView1.Items.Count, "####0")
-                ListView1.Update()
-            Catch
-            End Try
-        End If
-        Panel15.Visible = False
-        Panel15.Update()
+        ListeDatensaetze(RadioButton11, PictureBox26, Function(SatInt) SatInt(73) = "1")
     End Sub
     ''' <summary>
-    ''' Lists the records with a failure (field 31). The header line, whose field 31 reads "failure", is left out.
+    ''' Lists the records with a failure (field 31), by the rule of Label63_TextChanged: only "",
+    ''' "0" and "00" count as no failure.
     ''' </summary>
     Private Sub RadioButton13_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton13.CheckedChanged
+        ListeDatensaetze(RadioButton13, PictureBox27, Function(SatInt) Not (SatInt(31) = "0" Or SatInt(31) = "" Or SatInt(31) = "00"))
+    End Sub
+    ''' <summary>
+    ''' The listing of RadioButton9 for the records that pass the filter: when Auswahl is checked,
+    ''' Bild is shown and ListView1 lists those records. Index 0, the header, is left out as in
+    ''' RadioButton9.
+    ''' </summary>
+    Private Sub ListeDatensaetze(Auswahl As RadioButton, Bild As PictureBox, Filter As Func(Of String(), Boolean))
         Panel15.Visible = True
         Panel15.Update()
 
-        If RadioButton13.Checked = True Then
+        If Auswahl.Checked = True Then
             UnvisibleMode()
-            PictureBox27.Visible = True
-            PictureBox27.Update()
+            Bild.Visible = True
+            Bild.Update()
             Label377.Text = "0"
             With ListView1
                 .Clear()
@@ -706,8 +597,7 @@ Partial Public Class Form10
 
                     If zeile <> "" And i > 0 Then
                         SatInt = Split(zeile, ",")
-                        ' Same rule as Label63_TextChanged: only "", "0" and "00" count as no failure.
-                        If Not (SatInt(31) = "0" Or SatInt(31) = "" Or SatInt(31) = "00") Then
+                        If Filter(SatInt) Then
                             With ListView1
                                 .View = View.Details
                                 Dim LvItem As ListViewItem
