@@ -30,6 +30,8 @@ Public Class EinstellungenTests
                    Bildpfad = "" : Limits_maxHöhe = "" : feet_faktor = "" : Ballons = "True"
                    Dim Vorher = Meldungen.Count
                    StartTests.Starte(Sub()
+                                         ' Form1_Paint shows or hides the balloons; the window is painted first.
+                                         Formen.Form1.Refresh()
                                          Assert.False(Formen.Form1.Ballon1.Visible)
                                      End Sub)
                    Assert.Equal("/TMP/BILDER", Bildpfad)

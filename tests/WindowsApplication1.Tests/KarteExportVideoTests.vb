@@ -277,8 +277,12 @@ Public Class KarteExportVideoTests
                    Assert.Equal(Video, F.AxWindowsMediaPlayer1.URL)
 
                    F.AxWindowsMediaPlayer1.Ctlcontrols.play()
-                   Ui.Warte(700)
-                   Assert.InRange(F.HScrollBar1.Value, 4, 12)     ' a record every 100 ms
+                   Dim Beginn = Now
+                   Do While F.HScrollBar1.Value < 4 And Now < Beginn.AddSeconds(5)
+                       Ui.Warte(50)
+                   Loop
+                   ' A record every 100 ms at most.
+                   Assert.InRange(F.HScrollBar1.Value, 4, CInt((Now - Beginn).TotalMilliseconds / 100) + 2)
                    F.AxWindowsMediaPlayer1.Ctlcontrols.pause()
                    Assert.Equal(1, F.HScrollBar1.Value)
                    Assert.False(F.Timer1.Enabled)

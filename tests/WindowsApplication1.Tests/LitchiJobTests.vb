@@ -129,8 +129,12 @@ Public Class LitchiJobTests
                        Dim Gezeigt As New List(Of Integer)
                        AddHandler .HScrollBar1.ValueChanged, Sub() Gezeigt.Add(.HScrollBar1.Value)
                        Dim Beschriftung As String = ""
-                       Using Stopp As New Timer With {.Interval = 500}
+                       ' The second click comes once four records were shown (or after 10 s), however
+                       ' slowly the machine steps.
+                       Dim Ende = Now.AddSeconds(10)
+                       Using Stopp As New Timer With {.Interval = 50}
                            AddHandler Stopp.Tick, Sub()
+                                                      If Gezeigt.Count < 4 And Now < Ende Then Exit Sub
                                                       Stopp.Stop()
                                                       Beschriftung = .Button13.Text
                                                       .Button13.PerformClick()

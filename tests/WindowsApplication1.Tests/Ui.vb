@@ -61,7 +61,7 @@ Friend Module Ui
                                   Fertig.Set()
                               End Try
                           End Sub)
-            If Not Fertig.Wait(TimeSpan.FromMinutes(5)) Then Throw New TimeoutException("The test did not end within 5 minutes")
+            If Not Fertig.Wait(TimeSpan.FromMinutes(5)) Then Throw New TimeoutException("The test did not end within 5 minutes; its messages and dialogs: " & String.Join(" | ", Meldungen.ToArray()))
         End Using
         If Fehler IsNot Nothing Then Throw New Exception(Fehler.ToString(), Fehler)
     End Sub
@@ -96,6 +96,11 @@ Friend Module Ui
         Directory.CreateDirectory(Ordner)
         If IniZeilen.Length > 0 Then File.WriteAllLines(Path.Combine(Ordner, "LogAnalyzer.Ini"), IniZeilen)
         Module1.sAppPath = Ordner
+        ' As in a freshly started program, no folder is set yet. A folder left by an earlier test
+        ' (read back upper-cased, or relative to its working folder) may not exist here, and Mono's
+        ' file dialog then opens in a missing folder and stops at a message box of its own.
+        Videopfad = Nothing : Bildpfad = Nothing : Animationspfad = Nothing
+        LitchiLogpfad = Nothing : FLYxxLogpfad = Nothing : KMLGPXpfad = Nothing
         Return Ordner
     End Function
 
