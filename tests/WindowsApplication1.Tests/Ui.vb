@@ -58,6 +58,14 @@ Friend Module Ui
                                   For Each Fenster As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                       Fenster.Dispose()
                                   Next
+                                  ' Mono's libgdiplus can crash (a double free) when the finalizer thread frees
+                                  ' a font while this thread draws text: the fonts of this test's windows are
+                                  ' freed now, while nothing draws, and not during a later test.
+                                  For Each Feld In Formen.GetType().GetFields()
+                                      If GetType(Form).IsAssignableFrom(Feld.FieldType) Then Feld.SetValue(Formen, Nothing)
+                                  Next
+                                  GC.Collect()
+                                  GC.WaitForPendingFinalizers()
                                   Fertig.Set()
                               End Try
                           End Sub)
