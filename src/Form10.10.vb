@@ -273,7 +273,7 @@ Partial Public Class Form10
         Label247.Update()
     End Sub
 
-    Private Sub Label128_QueryContinueDrag(sender As Object, e As QueryContinueDragEventArgs) Handles Label128.QueryContinueDrag
+    Private Sub Label128_TextChanged(sender As Object, e As EventArgs) Handles Label128.TextChanged
         Label243.Text = Label128.Text
         Label243.Update()
     End Sub

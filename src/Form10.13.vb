@@ -76,9 +76,9 @@ Partial Public Class Form10
         'selektierter Text 
         If ListView3.Items.Count > 0 Then
             Dim publisher As ListViewItem = ListView3.FocusedItem
-            ' Column 8 of a ListView3 row holds a number one above the scroll position it points
-            ' to, unlike column 7 in ListView2.
-            HScrollBar1.Value = Val(publisher.SubItems(8).Text) - 1
+            ' Column 8 of a ListView3 row holds the finding's index into LogZeilen, as column 7
+            ' does in ListView2.
+            HScrollBar1.Value = Val(publisher.SubItems(8).Text) + 1
         End If
     End Sub
 

@@ -348,12 +348,12 @@ Partial Public Class Form10
                     End If
                 End If
                 '==========================================================================================================================
-                If Val(Label1.Text) > 0 Then
+                If Val(AkkuKapazität) > 0 Then
                     ' The two capacity bands share their edge. A value equal to K_AkkuCapacity
                     ' falls inside this inclusive range and is reported as a Warning, so the
                     ' Critical branch only sees values below it. With W 30 and K 15, values of 20
                     ' and 15 give a Warning and 10 gives Critical.
-                    If (Val(Label1.Text) <= Val(W_AkkuCapacity)) And (Val(Label1.Text) >= Val(K_AkkuCapacity)) Then
+                    If (Val(AkkuKapazität) <= Val(W_AkkuCapacity)) And (Val(AkkuKapazität) >= Val(K_AkkuCapacity)) Then
                         NS_Capacity += 1
                         Counter_Warnungen.Text = Format(Val(Counter_Warnungen.Text) + 1, "##0")
                         Counter_Warnungen.Update()
@@ -363,12 +363,12 @@ Partial Public Class Form10
                             MyItem.SubItems.Add("Warning")         ' colunn[1]
                             MyItem.SubItems.Add("Akku Kapazität <= " + Format(Val(W_AkkuCapacity), "###0.0#"))  ' colunn[2]
                             MyItem.SubItems.Add(W_AkkuCapacity)        ' colunn[3]
-                            MyItem.SubItems.Add(Label1.Text)   ' colunn[4]
+                            MyItem.SubItems.Add(AkkuKapazität)   ' colunn[4]
                             MyItem.SubItems.Add(Latitude)           ' colunn[5]
                             MyItem.SubItems.Add(Longitude)          ' colunn[6]
                             MyItem.SubItems.Add(Format(LoopVar, "0000"))  ' colunn[7]
                         End With
-                    ElseIf Val(Label1.Text) <= Val(K_AkkuCapacity) Then
+                    ElseIf Val(AkkuKapazität) <= Val(K_AkkuCapacity) Then
                         NS_Capacity += 1
                         Counter_Criticals.Text = Format(Val(Counter_Criticals.Text) + 1, "##0")
                         Counter_Criticals.Update()

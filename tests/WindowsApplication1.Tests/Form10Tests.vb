@@ -130,6 +130,14 @@ Public Class Form10Tests
                        Assert.Contains("LogAnalyzer FLUGBERICHT", Formen.Form5.TextBox1.Text)
                        Assert.Contains("Anzahl Datensätze          : 6", Formen.Form5.TextBox1.Text)
                        Assert.Contains("WENIG SATELLITEN", Formen.Form5.TextBox1.Text)
+                       f.TabControl2.SelectedTab = f.weitereDaten
+                       Ereignis(f.Counter_Warnungen, "OnClick", EventArgs.Empty)
+                       f.RadioButton16.PerformClick()               ' Summary: the deep analysis' findings
+                       Dim Befund = f.ListView3.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(3).Text.StartsWith("Satellitenanzahl"))
+                       f.ListView3.FocusedItem = Befund
+                       Ereignis(f.ListView3, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+                       Assert.Equal(5, f.HScrollBar1.Value)         ' record 5 ends the episode of records 3 and 4
+                       Assert.Equal(Befund.SubItems(1).Text, f.ZeigeMAPZeit.Text)
                    End Sub)
     End Sub
 
@@ -335,6 +343,26 @@ Public Class Form10Tests
                        Next
                        Assert.Equal({"F", "A", "P"}, Modi)
                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Steuerung_zeigt_das_flightRegime_des_Datensatzes()
+        ' flyxxx_lange_flugzeit.csv: flightRegime 2 in record 4
+        MitTestlog(Sub(f)
+                       f.TabControl1.SelectedTab = f.Steuerung
+                       f.HScrollBar1.Value = 4
+                       Assert.Equal("2", f.Label243.Text)
+                   End Sub, Log:="flyxxx_lange_flugzeit.csv")
+    End Sub
+
+    <Fact>
+    Public Sub Schnellanalyse_meldet_die_Akku_Kapazitaet_unter_den_Grenzwerten()
+        ' flyxxx_lange_flugzeit.csv: remaingCapacity 800 in record 5 and 400 in record 6; limits 850 and 500
+        MitTestlog(Sub(f)
+                       Assert.Equal({"0004 Warning 800", "0005 Critical 400"},
+                                    f.ListView2.Items.Cast(Of ListViewItem)().Where(Function(i) i.SubItems(2).Text.StartsWith("Akku Kapazität")).Select(Function(i) i.SubItems(7).Text & " " & i.SubItems(1).Text & " " & i.SubItems(4).Text))
+                       Assert.Matches("Akku-Kapazität <= Limit +: JA", f.Text_Schnellanalyse.Text)
+                   End Sub, Log:="flyxxx_lange_flugzeit.csv")
     End Sub
 
     <Fact>
