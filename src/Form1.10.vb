@@ -131,7 +131,7 @@ Partial Public Class Form1
           Select Case Modell
             Case UCase("DJI Phantom 2 Vision")
               Opt_P2V.Checked = True
-            Case UCase("DJI Phantom 2 Vision Plus")
+            Case UCase("DJI Phantom 2 Vision (Plus)")
               Opt_P2VP.Checked = True
             Case UCase("DJI Phantom 3 Advanced")
               Opt_P3A.Checked = True

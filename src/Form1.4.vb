@@ -395,7 +395,7 @@ Partial Public Class Form1
                 If MaxSplits < 28 Then
                     nMaxAna = Val(Werte(16))
                 Else
-                    nMaxAna = Val(Werte(32))
+                    nMaxAna = Val(Werte(32)) / 1000
                 End If
                 ' Prüfen auf 3.7 Volt pro Zelle * Anzahl Zellen
 

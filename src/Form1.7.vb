@@ -532,6 +532,7 @@ Partial Public Class Form1
                     If Val(z1(27)) > 0 Then
                         If var_AnalyseArt = 2 Or var_AnalyseArt = 0 Then
                             Label464.Text = "Ausgelöste Foto-Koordinaten"
+                            Button4.Enabled = True
                             If Datum <> call_last Or Zeit <> name_last Then
                                 call_last = Datum
                                 name_last = Zeit

@@ -626,7 +626,7 @@ Partial Public Class Form1
 
         Analysiere()
 
-        Label462.Text = Format(ListView1.Items.Count - 1, "####0")
+        Label462.Text = Format(ListView1.Items.Count, "####0")
         TabControl1.SelectedTab = TabPage8
 
     End Sub
@@ -638,7 +638,7 @@ Partial Public Class Form1
 
         Analysiere()
 
-        Label462.Text = Format(ListView1.Items.Count - 1, "####0")
+        Label462.Text = Format(ListView1.Items.Count, "####0")
         TabControl1.SelectedTab = TabPage8
 
     End Sub
@@ -651,7 +651,7 @@ Partial Public Class Form1
 
         Analysiere()
 
-        Label462.Text = Format(ListView1.Items.Count - 1, "####0")
+        Label462.Text = Format(ListView1.Items.Count, "####0")
         TabControl1.SelectedTab = TabPage8
 
     End Sub
@@ -663,7 +663,7 @@ Partial Public Class Form1
 
         Analysiere()
 
-        Label462.Text = Format(ListView1.Items.Count - 1, "####0")
+        Label462.Text = Format(ListView1.Items.Count, "####0")
         TabControl1.SelectedTab = TabPage8
 
     End Sub

@@ -338,6 +338,13 @@ Schleifenabbruch:
 
     Private Sub RadioButton8_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Opt_P3A.CheckedChanged
 
+        CheckBox2.Checked = False
+        CheckBox8.Checked = True
+        CheckBox9.Checked = False
+
+        Modell_Bezeichnung = Opt_P3A.Text
+        Modell = Opt_P3A.Text
+
     End Sub
 
     Private Sub RadioButton9_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Opt_P3P.CheckedChanged
@@ -584,7 +591,7 @@ Schleifenabbruch:
         var_AnalyseArt = 5
         PictureBox7.Image = Button18.Image
         Analysiere()
-        Label462.Text = Format(ListView1.Items.Count - 1, "####0")
+        Label462.Text = Format(ListView1.Items.Count, "####0")
         TabControl1.SelectedTab = TabPage8
     End Sub
 
@@ -618,7 +625,7 @@ Schleifenabbruch:
         var_AnalyseArt = 1
         PictureBox7.Image = Button10.Image
         Analysiere()
-        Label462.Text = Format(ListView1.Items.Count - 1, "####0")
+        Label462.Text = Format(ListView1.Items.Count, "####0")
         TabControl1.SelectedTab = TabPage8
     End Sub
 #End Region
@@ -659,8 +666,8 @@ Schleifenabbruch:
         CheckBox8.Checked = False
         CheckBox9.Checked = False
 
-        Modell_Bezeichnung = Opt_P2VP.Text
-        Modell = Opt_P2VP.Text
+        Modell_Bezeichnung = Opt_P2V.Text
+        Modell = Opt_P2V.Text
 
 
     End Sub

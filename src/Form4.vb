@@ -158,7 +158,7 @@ Public Class Form4
                     '****************** Geschwindigkeit anzeigen ******************
                     If Me.CheckBox3.Checked Then
 
-                        Werte1(z) = Val(Split_Chart(4))
+                        Werte1(z) = Val(Split_Chart(4)) * Val(mph_faktor)
                         Werte2(z) = Format(Val(Split_Chart(10)) / 1000 / 60, "#0.00")
 
                         Me.Chart1.Series.Item(2).Points.AddXY(Werte2(z), Werte1(z))

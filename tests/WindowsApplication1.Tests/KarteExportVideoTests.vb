@@ -158,6 +158,7 @@ Public Class KarteExportVideoTests
                    Assert.Equal("00.00", Hoehe(0).AxisLabel)
                    Assert.Equal("00.18", Hoehe(11).AxisLabel)
                    Assert.Equal(34.0, Hoehe(11).YValues(0))      ' 110 feet
+                   Assert.Equal(8.0, Formen.Form4.Chart1.Series.Item(2).Points(1).YValues(0))   ' 5 mph in km/h
                    Formen.Form4.CheckBox2.Checked = True          ' Akku-Spannung
                    Dim Spannung = Formen.Form4.Chart1.Series.Item(1).Points
                    Assert.Equal(12, Spannung.Count)

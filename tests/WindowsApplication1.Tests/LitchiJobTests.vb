@@ -73,6 +73,9 @@ Public Class LitchiJobTests
                        Assert.Equal("4000", .Label270.Text)                            ' 12.00 V / 3 cells
                        Assert.Equal("00:15", .Flugzeit.Text)
                        Assert.Equal(50.0004, .GMap1.Position.Lat)
+                       .Opt_P3P.Checked = True                                         ' 4 cells
+                       .HScrollBar1.Value = 9
+                       Assert.Equal("Kritischer Akkustand!", .Label162.Text)           ' 11500 mV: 2.88 V a cell
                    End With
                End Sub)
     End Sub
@@ -104,13 +107,14 @@ Public Class LitchiJobTests
         MitLog(Daten("flug.csv"),
                Sub()
                    With Formen.Form1
-                       For Each Fall In {(.Button9, "1|2|5"), (.Button23, "3|4"), (.Button18, "6"), (.Button10, "7|8|9"), (.Button20, "5|7"), (.Button24, "9")}
+                       For Each Fall In {(.Button4, "2"), (.Button9, "1|2|5"), (.Button23, "3|4"), (.Button18, "6"), (.Button10, "7|8|9"), (.Button20, "5|7"), (.Button24, "9")}
                            Fall.Item1.PerformClick()
                            Assert.Equal(Fall.Item2, Liste())
                            Assert.Same(.TabPage8, .TabControl1.SelectedTab)
                        Next
                        .ListeDerFlugkoordinatenImATTIModusToolStripMenuItem1.PerformClick()
                        Assert.Equal("3|4", Liste())
+                       Assert.Equal("2", .Label462.Text)
                        .Button24.PerformClick()
                        .ListView1.Items(0).Selected = True                             ' the battery list's first row
                        Klicke(.ListView1)

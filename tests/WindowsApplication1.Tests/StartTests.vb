@@ -57,6 +57,25 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub Gewaehltes_Modell_gilt_nach_Beenden_und_neuem_Start()
+        Ui.Run(Sub()
+                   NeuerProgrammOrdner("Feetfaktor=0.3048", "Speedfaktor=1.609344")
+                   For Each Wahl In {("Opt_P2V", "3"), ("Opt_P2VP", "3"), ("Opt_P3A", "4"), ("Opt_P3P", "4"), ("Opt_I1", "6")}
+                       Dim Option_ = Function() CType(Formen.Form1.Controls.Find(Wahl.Item1, True)(0), RadioButton)
+                       Starte(Sub()
+                                  Option_().Checked = True
+                                  Ini_Speichern()
+                              End Sub)
+                       Var_Zellen = Nothing
+                       Starte(Sub()
+                                  Assert.True(Option_().Checked, Wahl.Item1)
+                                  Assert.Equal(Wahl.Item2, Var_Zellen)           ' cells of the model's battery
+                              End Sub)
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Erster_Start_zeigt_Lizenz_Willkommen_und_Einstellungen()
         Ui.Run(Sub()
                    NeuerProgrammOrdner()
