@@ -478,6 +478,9 @@ Partial Class Form1
         Me.Label139.Size = New System.Drawing.Size(0, 13)
         Me.Label139.TabIndex = 39
         Me.Label139.UseMnemonic = False
+        ' Without text the label has no width: shown, Mono leaves its window unmapped and stacks the
+        ' controls after it, the map among them, above the crosshair and the copter picture.
+        Me.Label139.Visible = False
         Me.Panel4.Controls.Add(Me.Button16)
         Me.Panel4.Controls.Add(Me.Button25)
         Me.Panel4.Controls.Add(Me.AxWindowsMediaPlayer1)

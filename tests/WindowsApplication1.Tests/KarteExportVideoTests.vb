@@ -16,12 +16,12 @@ Public Class KarteExportVideoTests
     ''' made the current directory; the leading "./" lets Mono map the "\" the program joins them with.
     ''' With Syncron, the folder VIDEO holds testflug.mp4 and the synchronised video is switched on.
     ''' </summary>
-    Private Shared Sub MitLog(ByVal Test As Action(Of String), Optional ByVal Syncron As Boolean = False)
+    Private Shared Sub MitLog(ByVal Test As Action(Of String), Optional ByVal Syncron As Boolean = False, Optional ByVal StartOrt As String = "")
         Ui.Run(Sub()
                    Dim Ordner = NeuerProgrammOrdner("Feetfaktor=0.3048", "Speedfaktor=1.609344", "WebVerz=0100",
                                                     "Videoverzeichnis=./VIDEO", "Bildverzeichnis=./BILDER",
                                                     "Animationsverzeichnis=./ANIM", "KMLGPXVerzeichnis=./KML/",
-                                                    "Syncron=" & Syncron.ToString())
+                                                    "Syncron=" & Syncron.ToString(), "StartOrt=" & StartOrt)
                    For Each Unterordner In {"VIDEO", "BILDER", "ANIM", "KML"}
                        Directory.CreateDirectory(Path.Combine(Ordner, Unterordner))
                    Next
@@ -87,6 +87,21 @@ Public Class KarteExportVideoTests
                    F.AnToolStripMenuItem.PerformClick()
                    Assert.True(F.Hoehenanzeige.Visible And F.Label459.Visible)
                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Fadenkreuz_und_Kopterbild_liegen_sichtbar_ueber_der_Karte()
+        ' With a start place set, the hint panel is not shown at the start.
+        MitLog(Sub(Ordner)
+                   Dim F = Formen.Form1
+                   F.AusToolStripMenuItem1.PerformClick()         ' Kreuz gross
+                   Ui.Warte(500)
+                   F.Button14.PerformClick()                      ' Speichern Bild: the window as it is on the screen
+                   Using Bild As New Bitmap(Path.Combine(Ordner, "BILDER", "testflug0000.Png"))
+                       Assert.Equal(F.Fadenkreuz_v.BackColor.ToArgb(), Bild.GetPixel(F.Fadenkreuz_v.Left, F.Fadenkreuz_v.Top + 10).ToArgb())
+                       Assert.Equal(F.BackColor.ToArgb(), Bild.GetPixel(F.Kopterbild1.Left + 16, F.Kopterbild1.Top + 16).ToArgb())  ' the blank picture shows the window's background
+                   End Using
+               End Sub, StartOrt:="Berlin")
     End Sub
 
     <Fact>
