@@ -28,11 +28,12 @@ Partial Public Class Form1
       Einstellungen.ShowDialog()
     End If
     'если ini есть то его грузим
+    Dim reader As StreamReader = Nothing
     Try
       ' If the file still does not exist after the first-start dialogs, FileMode.Open throws here.
       ' The Catch swallows it, so every setting keeps whatever value it had before this call.
       Dim IniFile As New FileStream(sAppPath & "\LogAnalyzer.Ini", FileMode.Open) 'Datei öffnen
-      Dim reader As New StreamReader(IniFile)
+      reader = New StreamReader(IniFile)
       Dim eintrag As String = ""
 
       ' Peek returns -1 at end of stream, so an empty file runs no iterations and changes nothing.
@@ -201,7 +202,7 @@ Partial Public Class Form1
           TextBox25.Text = Microsoft.VisualBasic.Right(eintrag, Len(eintrag) - Len("Akkudaten_i1__mAh="))
           Akkudaten_I1__mAh = TextBox25.Text
         ElseIf InStr(eintrag, UCase("Temperaturfaktor="), CompareMethod.Binary) <> 0 Then
-          Temperaturfaktor = Einstellungen.TextBox15.Text
+          Temperaturfaktor = Microsoft.VisualBasic.Right(eintrag, Len(eintrag) - Len("Temperaturfaktor="))
         ElseIf InStr(eintrag, UCase("AnzeigeBallons="), CompareMethod.Binary) <> 0 Then
           Dim hh = Microsoft.VisualBasic.Right(eintrag, Len(eintrag) - Len("AnzeigeBallons="))
           Ballons = hh
@@ -263,7 +264,7 @@ Partial Public Class Form1
           var_syncron = hh
         ElseIf InStr(eintrag, UCase("Scalierung="), CompareMethod.Binary) <> 0 Then
           Dim hh = Microsoft.VisualBasic.Right(eintrag, Len(eintrag) - Len("Scalierung="))
-          Scalierung = "TRUE"
+          Scalierung = hh
         ElseIf InStr(eintrag, UCase("FlugPfadAktive="), CompareMethod.Binary) <> 0 Then
           Dim hh = Microsoft.VisualBasic.Right(eintrag, Len(eintrag) - Len("FlugPfadAktive="))
           PolygoneAktiv = hh
@@ -415,6 +416,7 @@ Partial Public Class Form1
       reader.Close()
     Catch ex As Exception
     Finally
+      If reader IsNot Nothing Then reader.Close()
       '=======Maximale Ladezeit setzen (bei verzögerungen im Ladevorgang mit älteren Ladegeräten z.B.=========================
       If WebVerz < 100 Then WebVerz = 100
       '=======================================================================================================================
