@@ -8,7 +8,7 @@ Partial Public Class Form1
         ' that doesn't start with a number. "##0.0##" always shows at least one decimal and at
         ' most three. For example, 12.3456 shows as "12.346".
         Label84.Text = Format((Val(Label37.Text) * Val(feet_faktor)), "##0.0##")
-        If Val(Label84.Text) * Val(feet_faktor) > 300 Then Label84.BackColor = Color.Red : Else Label84.BackColor = Color.Transparent
+        If Val(Label84.Text) > 300 Then Label84.BackColor = Color.Red : Else Label84.BackColor = Color.Transparent
         ' Update repaints at once, so the value is visible even while a long loop keeps the
         ' message queue from being processed.
         Label84.Update()
@@ -32,7 +32,7 @@ Partial Public Class Form1
     Private Sub Label408_TextChanged(sender As Object, e As EventArgs) Handles Label408.TextChanged
         Label349.Text = Label408.Text
     End Sub
-    Private Sub Label407_Click(sender As Object, e As EventArgs) Handles Label407.Click
+    Private Sub Label407_TextChanged(sender As Object, e As EventArgs) Handles Label407.TextChanged
         Label348.Text = Label407.Text
     End Sub
     Private Sub Label406_TextChanged(sender As Object, e As EventArgs) Handles Label406.TextChanged
@@ -177,7 +177,7 @@ Partial Public Class Form1
 
         TextBox24.Text = Format(Val(TextBox26.Text) * 3.7, "##0.00#")
         TextBox22.Text = Format(Val(TextBox26.Text) * 4.2, "##0.00#")
-        Anzahl_Akkuzellen = Val(TextBox21.Text)
+        Anzahl_Akkuzellen = Val(TextBox26.Text)
         Var_AkkuMaxV = TextBox22.Text
 
     End Sub
