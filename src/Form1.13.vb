@@ -439,6 +439,7 @@ Partial Public Class Form1
             SpeichernToolStripMenuItem.Enabled = False
             ToolStripMenuItem24.Enabled = False
             PictureBox2.Visible = True
+            System.Windows.Forms.MessageBox.Show("Die Logdatei konnte nicht geladen werden." & vbCrLf & ex.Message, "Ladefehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' This runs on every exit path, including cancel and a rejected file, so the loading
             ' panel is always hidden again.
