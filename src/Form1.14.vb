@@ -6,6 +6,7 @@ Partial Public Class Form1
     Private Sub FLYxxxLOGLadenToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FLYxxxLOGLadenToolStripMenuItem.Click
 
         Dim Test As Integer
+        Dim Geladen As Boolean = False
         Dim tTimes() As String
         Dim Teile() As String
         T_Flag = 0 'Neue Logdatei geladen
@@ -70,8 +71,7 @@ Partial Public Class Form1
 
                 ' The title is limited to 130 characters. Longer paths keep only their start plus
                 ' ".......\" and the file name. If the drive prefix, prefix text and file name
-                ' already exceed 130, then 130 - mylen is negative, Left throws, and the Catch
-                ' block runs.
+                ' already exceed 130, no characters of the path start are kept.
                 If Len(Form10.Label114.Text) + Len(Label265.Text) + 2 > 130 Then
 
                     Dim textfeld As String
@@ -84,7 +84,7 @@ Partial Public Class Form1
                     ' keeps 30 characters of the path start.
                     mylen = Len(textfeld)
 
-                    Form10.Label114.Text = Form10.Label114.Text + Microsoft.VisualBasic.Left(VollstaendigerDateinameLogfile, 130 - mylen) + _
+                    Form10.Label114.Text = Form10.Label114.Text + Microsoft.VisualBasic.Left(VollstaendigerDateinameLogfile, Math.Max(0, 130 - mylen)) + _
                                         ".......\" + _
                                         FileOnly(VollstaendigerDateinameLogfile, False) + " ]"
 
@@ -197,7 +197,7 @@ Partial Public Class Form1
                     Form10.GroupBox4.Text = "AKKU Phantom 3 PRO/ADV (4480mAh)"
                 ElseIf Val(Teile(41)) > 5000 Then
                     Form10.ProgressBar8.Maximum = 5320
-                    Form10.GroupBox4.Text = "AKKU Phantom 4 (5320mAh) Then"
+                    Form10.GroupBox4.Text = "AKKU Phantom 4 (5320mAh)"
                 Else
                     Form10.GroupBox4.Text = "AKKU ???? mAh"
                     Debug.WriteLine("Max. mAh laut LOG (4480/5320) : " & Teile(41))
@@ -230,6 +230,8 @@ Partial Public Class Form1
                 Form10.Height = StandartFensterHoehe
 
                 Form10.Update()
+
+                Geladen = True
 
             Else
 
@@ -298,8 +300,8 @@ Partial Public Class Form1
 
         Catch ex As Exception
 
-            ' Unlike the Else branch, this block does not reset WegPoints. If the exception came
-            ' after it was set, the Finally block still switches to Form10.
+            ' Unlike the Else branch, this block does not reset WegPoints. The Finally block
+            ' switches to Form10 only after a complete load.
             var_AnalyseArt = 0
             AlleDatenNullen()
             T_OpenFileName.Enabled = False
@@ -355,14 +357,16 @@ Partial Public Class Form1
 
             datenbereichmodus = False
 
+            MsgBox("Die Logdatei konnte nicht geladen werden." & vbNewLine & ex.Message)
+
         Finally
 
             Panel9.Visible = False
 
             ' Finally also runs on the Exit Sub paths above, and those paths do not reset
-            ' WegPoints. A value left from an earlier load therefore still decides whether Form1
-            ' is hidden and Form10 shown.
-            If WegPoints > 1 Then
+            ' WegPoints. Form1 is therefore hidden and Form10 shown only after this call
+            ' completed a load.
+            If Geladen AndAlso WegPoints > 1 Then
 
                 Me.Hide()
                 Form10.Show()
