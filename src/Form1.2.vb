@@ -320,7 +320,10 @@ Partial Public Class Form1
             outline.Dispose()
             g.ResetTransform()
 
+            g.Dispose()
+            Dim altesBild As Image = Gauge_Flughoehe.Image
             Gauge_Flughoehe.Image = b
+            If altesBild IsNot Nothing Then altesBild.Dispose()
 
             Label196.Text = Str(GH)
 
@@ -354,7 +357,10 @@ Partial Public Class Form1
             outline.Dispose()
             g.ResetTransform()
 
+            g.Dispose()
+            Dim altesBild As Image = Gauge_Speed.Image
             Gauge_Speed.Image = b
+            If altesBild IsNot Nothing Then altesBild.Dispose()
             Label197.Text = Str(GH)
             Label197.Update()
             Label197.BringToFront()
@@ -386,7 +392,10 @@ Partial Public Class Form1
             outline.Dispose()
             g.ResetTransform()
 
+            g.Dispose()
+            Dim altesBild As Image = GaugeDistance.Image
             GaugeDistance.Image = b
+            If altesBild IsNot Nothing Then altesBild.Dispose()
             Label199.Text = Str(GH)
             Label199.Update()
             Label199.BringToFront()
@@ -417,7 +426,10 @@ Partial Public Class Form1
             outline.Dispose()
             g.ResetTransform()
 
+            g.Dispose()
+            Dim altesBild As Image = GaugeSat.Image
             GaugeSat.Image = b
+            If altesBild IsNot Nothing Then altesBild.Dispose()
             Label200.Text = Str(GH)
             Label200.Update()
             Label200.BringToFront()
@@ -478,7 +490,10 @@ Partial Public Class Form1
             outline.Dispose()
             g.ResetTransform()
 
+            g.Dispose()
+            Dim altesBild As Image = modus.Image
             modus.Image = b
+            If altesBild IsNot Nothing Then altesBild.Dispose()
 
             ' The mode text is copied from Label189, not derived from GH. Label189 must already
             ' hold the current mode.
@@ -547,7 +562,7 @@ Partial Public Class Form1
             Dim Zielposition As String = ""
 
             Dim Bisposition As Integer = 0
-            Dim maxwert As Integer = 0
+            Dim maxwert As Double = 0
             Dim Feldinhalt() As String
             Dim X As Integer = 0
             Dim merkzeile As Integer = 0
@@ -601,7 +616,7 @@ Partial Public Class Form1
             Dim Zeile As String = ""
             Dim Zielposition As String = ""
 
-            Dim maxwert As Integer = 0
+            Dim maxwert As Double = 0
             Dim Bisposition As Integer = 0
             Dim Feldinhalt() As String
             Dim X As Integer
@@ -647,7 +662,7 @@ Partial Public Class Form1
             Dim Zeile As String = ""
             Dim Zielposition As String = ""
 
-            Dim maxwert As Integer = 0
+            Dim maxwert As Double = 0
             Dim Bisposition As Integer = 0
             Dim Feldinhalt() As String
             Dim X As Integer
