@@ -10,25 +10,34 @@ Partial Public Class Form1
 
 
     Private Sub Label67_TextChanged(sender As System.Object, e As System.EventArgs) Handles Label67.TextChanged
-        ' Val reads only "." as a decimal separator and stops at the first other character, so
-        ' "2,5" reads as 2 and "-0,5" as 0. Empty or non-numeric text reads as 0 and hides both
-        ' labels, just as zero does.
-        If Val(Label67.Text) > 0 Then
+        ' The text is read with the current culture's decimal separator, falling back to Val.
+        ' Empty or non-numeric text reads as 0 and hides both labels, just as zero does.
+        If ZahlWert(Label67.Text) > 0 Then
             ' Setting Label126 or Label123 raises that label's TextChanged, which passes the value
             ' on to the second direction panel.
             Label126.Text = Label67.Text
             Label126.Visible = True
             Label123.Visible = False
-        ElseIf Val(Label67.Text) < 0 Then
+        ElseIf ZahlWert(Label67.Text) < 0 Then
             Label123.Text = Label67.Text
             Label123.Visible = True
             Label126.Visible = False
-        ElseIf Val(Label67.Text) = 0 Then
+        ElseIf ZahlWert(Label67.Text) = 0 Then
             Label126.Visible = False
             Label123.Visible = False
+            Label129.Visible = False
+            Label131.Visible = False
         End If
 
     End Sub
+
+    Private Function ZahlWert(text As String) As Double
+        Dim wert As Double
+        If Double.TryParse(text, Globalization.NumberStyles.Float, Globalization.CultureInfo.CurrentCulture, wert) Then
+            Return wert
+        End If
+        Return Val(text)
+    End Function
 
     ''' <summary>
     ''' Shows or hides the second direction panel, placing it lower when the first panel is already
@@ -59,11 +68,11 @@ Partial Public Class Form1
     Private Sub Label126_TextChanged(sender As System.Object, e As System.EventArgs) Handles Label126.TextChanged
         ' Only the positive and zero cases are handled, so a negative text leaves Label129 and
         ' Label131 as they were. Showing Label129 hides Label131 so only one direction is visible.
-        If Val(Label126.Text) > 0 Then
+        If ZahlWert(Label126.Text) > 0 Then
             Label129.Text = Label126.Text
             Label129.Visible = True
             Label131.Visible = False
-        ElseIf Val(Label126.Text) = 0 Then
+        ElseIf ZahlWert(Label126.Text) = 0 Then
             Label129.Visible = False
         End If
     End Sub
@@ -75,7 +84,7 @@ Partial Public Class Form1
     Private Sub Label123_TextChanged(sender As System.Object, e As System.EventArgs) Handles Label123.TextChanged
         ' The ElseIf tests visibility, not the value. Label131 is hidden only when Label123 holds
         ' a non-negative value and is itself hidden.
-        If Val(Label123.Text) < 0 Then
+        If ZahlWert(Label123.Text) < 0 Then
             Label131.Text = Label123.Text
             Label131.Visible = True
             Label129.Visible = False
@@ -91,15 +100,15 @@ Partial Public Class Form1
     Private Sub Label66_TextChanged(sender As System.Object, e As System.EventArgs) Handles Label66.TextChanged
         ' This is the same split as for Label67: positive goes to Label130, negative to Label132,
         ' and zero or non-numeric text hides both.
-        If Val(Label66.Text) > 0 Then
+        If ZahlWert(Label66.Text) > 0 Then
             Label130.Text = Label66.Text
             Label130.Visible = True
             Label132.Visible = False
-        ElseIf Val(Label66.Text) < 0 Then
+        ElseIf ZahlWert(Label66.Text) < 0 Then
             Label132.Text = Label66.Text
             Label132.Visible = True
             Label130.Visible = False
-        ElseIf Val(Label66.Text) = 0 Then
+        ElseIf ZahlWert(Label66.Text) = 0 Then
             Label130.Visible = False
             Label132.Visible = False
         End If
