@@ -149,9 +149,8 @@ Partial Public Class Form1
                 For LogZeilenNummer = 1 To MaxStromZeile
                     LogZeile = LogZeilen(LogZeilenNummer)
                     ' For an empty line, Split is skipped and the array stays at MaxSplits + 1
-                    ' elements of Nothing, so the marker checks below can still index it. For a
-                    ' filled line, Split's field count decides which indexes exist, and a missing
-                    ' index ends the whole run in the Catch.
+                    ' elements of Nothing. For a filled line, Split's field count decides which
+                    ' indexes exist; the marker checks past field 27 test that count first.
                     ReDim LogSplits(MaxSplits)
                     LogZeilenCounter = LogZeilenCounter + 1
                     If LogZeilenCounter > 35 Then LogZeilenCounter = 1
@@ -189,10 +188,9 @@ Partial Public Class Form1
                             End If
                         End If
 
-                        ' Or binds looser than And. A "LOST" entry therefore places a marker even
-                        ' when Marker_SignalVerlust is not "TRUE"; only "SIGNAL" depends on that
-                        ' setting.
-                        If InStr(LogSplits(35), "LOST") Or ((InStr(LogSplits(35), "SIGNAL")) And (UCase(Marker_SignalVerlust) = "TRUE")) Then
+                        ' Both "LOST" and "SIGNAL" entries place a marker only when
+                        ' Marker_SignalVerlust is "TRUE".
+                        If UBound(LogSplits) >= 35 AndAlso ((InStr(LogSplits(35), "LOST") > 0 Or InStr(LogSplits(35), "SIGNAL") > 0) And (UCase(Marker_SignalVerlust) = "TRUE")) Then
                             If LogZeilenCounter = 1 Then
                                 LogZeile = LogZeilen(MaxAltZeile)
                                 ' This uses the built-in red dot instead of a picture box image.
@@ -203,7 +201,7 @@ Partial Public Class Form1
 
                         ' Only readings strictly below the limit count. Both sides go through Val,
                         ' so a non-numeric limit compares as 0.
-                        If Val(LogSplits(28)) < Val(Limits_CriticalBatteryLevel) And (UCase(Marker_AkkuSpannung) = "TRUE") Then
+                        If UBound(LogSplits) >= 28 AndAlso (Val(LogSplits(28)) < Val(Limits_CriticalBatteryLevel) And (UCase(Marker_AkkuSpannung) = "TRUE")) Then
                             If LogZeilenCounter = 1 Then
                                 LogZeile = LogZeilen(LogZeilenNummer)
                                 Dim MyMarker3 As New GMap.NET.WindowsForms.Markers.GMarkerGoogle(New GMap.NET.PointLatLng(Val(LogSplits(0)), (Val(LogSplits(1)))), New Bitmap(PictureBox15.BackgroundImage))
@@ -213,7 +211,7 @@ Partial Public Class Form1
 
                         ' Field 33 is divided by 100 before the comparison, e.g. 4550 becomes
                         ' 45.5.
-                        If (Val(LogSplits(33)) / 100) > Val(Limits_CriticalBatteryTemperatur) And (UCase(Marker_AkkuTemp) = "TRUE") Then
+                        If UBound(LogSplits) >= 33 AndAlso ((Val(LogSplits(33)) / 100) > Val(Limits_CriticalBatteryTemperatur) And (UCase(Marker_AkkuTemp) = "TRUE")) Then
                             If LogZeilenCounter = 1 Then
                                 LogZeile = LogZeilen(LogZeilenNummer)
                                 Dim MyMarker9 As New GMap.NET.WindowsForms.Markers.GMarkerGoogle(New GMap.NET.PointLatLng(Val(LogSplits(0)), (Val(LogSplits(1)))), New Bitmap(PictureBox13.BackgroundImage))
