@@ -125,11 +125,11 @@ Partial Public Class Form1
 
             If MaxSplits > 31 Then
                 Dim BatMinWerte As Single = CSng(Val(Lesezeile(32)) / 1000)
-                If (MaxSplits > 35) Then
+                If (MaxSplits > 36) Then
                     Dim SetGSart As Integer = CInt(Val(Lesezeile(36)))
                     Dim ANZAHL_DER_ZELLEN As Integer = CInt(Val(Lesezeile(37)))
                 End If
-                If (MaxSplits > 37) Then
+                If (MaxSplits > 78) Then
                     Dim Zelle_01 As Long = CLng(Val(Lesezeile(38)))
                     Dim Zelle_02 As Long = CLng(Val(Lesezeile(39)))
                     Dim Zelle_03 As Long = CLng(Val(Lesezeile(40)))
@@ -186,7 +186,7 @@ Partial Public Class Form1
                     If HScrollBar1.Maximum > zaehler Then HScrollBar1.Value = zaehler
                     ' Slots 1 to 6 hold cell values in mV, and slot 0 is never used.
                     Dim MinWerte(6) As Integer ' bei der Phantom-4-Pro sind 4 Zellen üblich, kann aber auch 6 sein!
-                    If (MaxSplits > 40) Then
+                    If (MaxSplits > 48) Then
                         MinWerte(1) = CInt(Val(Lesezeile(44)))
                         MinWerte(2) = CInt(Val(Lesezeile(45)))
                         MinWerte(3) = CInt(Val(Lesezeile(46)))
@@ -217,7 +217,7 @@ Partial Public Class Form1
                     ' method again adds a second report. Flugbericht.Text is cleared at the start.
                     KomplettFlugBericht = KomplettFlugBericht & AktuellerZeitpunkt & "  " & AktFlugzeit_Min_Sek & "  *** Werte Flug-Start ***" & vbCrLf
                     KomplettFlugBericht = KomplettFlugBericht & Space(26) & "gefundene Satelliten     :  " & Format(AktuelleAnzahlSatelliten, "#0") & " SAT's" & vbCrLf
-                    If MaxSplits > 30 Then
+                    If MaxSplits > 32 Then
                         If Val(Lesezeile(33)) < 100 Then
                             KomplettFlugBericht = KomplettFlugBericht & Space(26) & "Akkutemperatur           :  " & Format(Val(Lesezeile(33)), "#0.0#") & " °C" & vbCrLf
                         ElseIf Val(Lesezeile(33)) > 1000 Then
@@ -237,7 +237,7 @@ Partial Public Class Form1
 
                     KomplettFlugBericht = KomplettFlugBericht & AktuellerZeitpunkt & "  " & AktFlugzeit_Min_Sek & "  Starten der Motoren und Beginn der Flugaufzeichnung " & vbCrLf
                 End If
-                If MaxSplits > 30 Then
+                If MaxSplits > 34 Then
                     ' InStr returns a position, and And with a comparison result acts as a logical
                     ' test here. A positive position And True stays non-zero, and anything And
                     ' False is 0. "Mode_GPS" loses 5 characters and becomes "GPS". "GS_Mode_Atti"
@@ -252,7 +252,7 @@ Partial Public Class Form1
                 End If
 
                 ' Flugmodus_Alt starts empty, so the first valid row always reports a change from
-                ' "" to the current mode. When MaxSplits is 30 or less, Flugmodus stays "" and no
+                ' "" to the current mode. When MaxSplits is 34 or less, Flugmodus stays "" and no
                 ' change is ever reported.
                 If UCase(Flugmodus) <> UCase(Flugmodus_Alt) Then
                     KomplettFlugBericht = KomplettFlugBericht & AktuellerZeitpunkt & "  " & AktFlugzeit_Min_Sek & "  " & "Flugmodus geändert von " & Flugmodus_Alt & " ---> " & Flugmodus & " " & "In einer Höhe von " & Format(AktuelleHoehe, "##0.0#") & "m und Distanz von " & Format(AktuellerDistanzUP, "###0.0#") & "m" & vbCrLf
@@ -268,7 +268,7 @@ Partial Public Class Form1
                     KomplettFlugBericht = KomplettFlugBericht & vbCrLf
                     KomplettFlugBericht = KomplettFlugBericht & AktuellerZeitpunkt & "  " & AktFlugzeit_Min_Sek & "  *** Werte Flug-Ende ***" & vbCrLf
                     KomplettFlugBericht = KomplettFlugBericht & Space(26) & "gefundene Satelliten     :  " & Format(AktuelleAnzahlSatelliten, "#0") & " SAT's" & vbCrLf
-                    If MaxSplits > 27 Then
+                    If MaxSplits > 32 Then
                         If Val(Lesezeile(33)) < 100 Then
                             KomplettFlugBericht = KomplettFlugBericht & Space(26) & "Akkutemperatur           :  " & Format(Val(Lesezeile(33)), "#0.0#") & " °C" & vbCrLf
                         ElseIf Val(Lesezeile(33)) > 1000 Then
@@ -300,7 +300,7 @@ Partial Public Class Form1
                     KomplettFlugBericht = KomplettFlugBericht & Space(26) & "Flugstrecke gesamt       :  " & Label237.Text & " m" & vbCrLf
                     KomplettFlugBericht = KomplettFlugBericht & Space(26) & "Flugstrecke X/Y-Richtung :  " & Label238.Text & " m" & vbCrLf
                     KomplettFlugBericht = KomplettFlugBericht & Space(26) & "Flugstrecke Z-Richtung   :  " & Label239.Text & " m" & vbCrLf
-                    If MaxSplits > 26 Then
+                    If MaxSplits > 33 Then
                         KomplettFlugBericht = KomplettFlugBericht & Space(26) & "Anzahl Ladezyklus        :  " & Format(Val(Lesezeile(34)), "##0") & vbCrLf
                     End If
                     KomplettFlugBericht = KomplettFlugBericht & vbCrLf & vbCrLf
@@ -319,10 +319,11 @@ Partial Public Class Form1
                         If (Gefahr_Zaehler = 1) Then
                             GefahrZeitMin_Start = AktuellerZeitpunkt
                         End If
-                        If GefahrZeitMin_Start > "" And Gefahr_Zaehler = 1 Then
+                    Else
+                        If GefahrZeitMin_Start > "" Then
                             GefahrZeitMin_Ende = AktuellerZeitpunkt
-                            ' Start and end both come from the current row, so the duration is
-                            ' computed on the row that opens the interval.
+                            ' The end comes from the first row at or above 15, so the duration
+                            ' covers the whole weak phase.
                             Dim Dauer As Integer = TimeDiff(Trim(Strings.Left(GefahrZeitMin_Start, 9)), Trim(Strings.Left(GefahrZeitMin_Ende, 9)))
                             Flugbericht.Text = Flugbericht.Text & Trim(Strings.Left(GefahrZeitMin_Start, 9)) & " - " & Trim(Strings.Left(GefahrZeitMin_Ende, 9)) & UCase("  * Uplink - Signal * ") & vbCrLf & "Schwaches Signal <=15% " & Format(Dauer, "####0") & " Sek" & vbCrLf
                             Flugbericht.Text = Flugbericht.Text & "akt. Flugzeit (min:sek)     : " & AktFlugzeit_Min_Sek & vbCrLf
@@ -337,7 +338,6 @@ Partial Public Class Form1
                             Flugbericht.Text = Flugbericht.Text & "akt. Akku-Rest-Enegie (%)   : " & Lesezeile(28) & vbCrLf
                             Flugbericht.Text = Flugbericht.Text & "akt. Akku-Temperatur (°C)   : " & AuswertungStartDistanz & vbCrLf & vbCrLf
                         End If
-                    Else
                         ' Any reading of 15 or more ends the weak-uplink phase and clears its
                         ' state.
                         Gefahr_Zaehler = 0
@@ -440,7 +440,7 @@ Partial Public Class Form1
                 End If
 
                 ' Uplink Signal
-                If MaxSplits > 60 Then
+                If MaxSplits > 76 Then
                     ' This interval needs three things at once: fewer than 6 satellites, field 76
                     ' below 5 and LimitWeite above 0. Any one of them going false closes it.
                     If AktuelleAnzahlSatelliten < 6 And (Val(Lesezeile(76)) < 5) And (LimitWeite > 0) Then
@@ -548,9 +548,9 @@ Partial Public Class Form1
                     End If
                 End If
 
-                If MaxSplits < 30 Then
-                    ' With fewer than 30 fields the per-cell value comes from field 16, otherwise
-                    ' from field 32. Either value is divided by Anzahl_Akkuzellen.
+                If MaxSplits < 32 Then
+                    ' Without field 32 the per-cell value comes from field 16, otherwise from
+                    ' field 32. Either value is divided by Anzahl_Akkuzellen.
                     WertProZelle = CSng(Val(Lesezeile(16)) / Anzahl_Akkuzellen)
                 Else
                     WertProZelle = CSng(Val(Lesezeile(32)) / Anzahl_Akkuzellen)
@@ -563,7 +563,7 @@ Partial Public Class Form1
                 Else
                     If (AkkuSpannkritisch_Start > "") Then
                         AkkuSpannkritisch_Ende = AktuellerZeitpunkt
-                        Dim Dauer_ As Integer = TimeDiff(Trim(Strings.Left(MotorStart, 9)), Trim(Strings.Left(AkkuSpannkritisch_Ende, 9)))
+                        Dim Dauer_ As Integer = TimeDiff(Trim(Strings.Left(AkkuSpannkritisch_Start, 9)), Trim(Strings.Left(AkkuSpannkritisch_Ende, 9)))
                         Flugbericht.Text = Flugbericht.Text & Trim(Strings.Left(AkkuSpannkritisch_Start, 9)) & " - " & Trim(Strings.Left(AkkuSpannkritisch_Ende, 9)) & vbCrLf & UCase(" * Akkuspannung kritisch *") & vbCrLf & " Zellenspannung <=3.3V " & vbCrLf & vbCrLf
                     End If
                     AkkuSpannkritisch_Start = ""
@@ -572,10 +572,10 @@ Partial Public Class Form1
 
                 If (MaxSplits > 32) Then
                     If Val(Lesezeile(33)) > 99 Then
-                        ' This conversion differs from the one at the top of the loop. Readings
-                        ' above 99 are only divided by 100 and rounded, so 3031 gives 30, not the
-                        ' 29.95 from the kelvin formula.
-                        AkkuTemperatur = CLng(Val(Lesezeile(33)) / 100)
+                        ' Readings above 99 are taken as tenths of a kelvin, as at the top of the
+                        ' loop, and rounded to whole degrees, so 3031 gives 29.95 and then
+                        ' 30.
+                        AkkuTemperatur = CLng((Val(Lesezeile(33)) / 10) - 273.15)
                     Else
                         AkkuTemperatur = CLng(Val(Lesezeile(33)))
                     End If
@@ -591,7 +591,7 @@ Partial Public Class Form1
                         If (AkkuTemperatur_Zeit_Min_Start > "") Then
                             AkkuTemperatur_Zeit_Min_Ende = AktuellerZeitpunkt
                             Dim Dauer_ As Integer = TimeDiff(Trim(Strings.Left(AkkuTemperatur_Zeit_Min_Start, 9)), Trim(Strings.Left(AkkuTemperatur_Zeit_Min_Ende, 9)))
-                            Flugbericht.Text = Flugbericht.Text & Trim(Strings.Left(AkkuTemperatur_Zeit_Min_Start, 9)) & " - " & Trim(Strings.Left(AkkuTemperatur_Zeit_Min_Ende, 9)) & vbCrLf & UCase(" * Akku-Temperatur über Limit *") & vbCrLf & " Es wurde(n) " & Format(Val(Limits_CriticalBatteryTemperatur) - AkkuTemperatur, "#0.0") & "°C über Limit gemessen" & vbCrLf & vbCrLf
+                            Flugbericht.Text = Flugbericht.Text & Trim(Strings.Left(AkkuTemperatur_Zeit_Min_Start, 9)) & " - " & Trim(Strings.Left(AkkuTemperatur_Zeit_Min_Ende, 9)) & vbCrLf & UCase(" * Akku-Temperatur über Limit *") & vbCrLf & " Es wurde(n) " & Format(AkkuTemperaturMax - Val(Limits_CriticalBatteryTemperatur), "#0.0") & "°C über Limit gemessen" & vbCrLf & vbCrLf
                             Flugbericht.Text = Flugbericht.Text & "akt. Flugzeit (min:sek)     : " & AktFlugzeit_Min_Sek & vbCrLf
                             Flugbericht.Text = Flugbericht.Text & "akt. Längengrad             : " & AktuellerLängengrad & vbCrLf
                             Flugbericht.Text = Flugbericht.Text & "akt. Breitengrad            : " & AktuellerBreitengrad & vbCrLf
@@ -621,7 +621,7 @@ Partial Public Class Form1
                     If zaehler = WegPoints - 1 And AkkuTemperatur_Zeit_Min_Start <> "" Then
                         AkkuTemperatur_Zeit_Min_Ende = AktuellerZeitpunkt
                         Dim Dauer_ As Integer = TimeDiff(Trim(Strings.Left(AkkuTemperatur_Zeit_Min_Start, 9)), Trim(Strings.Left(AkkuTemperatur_Zeit_Min_Ende, 9)))
-                        Flugbericht.Text = Flugbericht.Text & Trim(Strings.Left(AkkuTemperatur_Zeit_Min_Start, 9)) & " - " & Trim(Strings.Left(AkkuTemperatur_Zeit_Min_Ende, 9)) & vbCrLf & UCase(" * Akku-Temperatur über Limit *") & vbCrLf & " Es wurde(n) " & Format(Val(Limits_CriticalBatteryTemperatur) - AkkuTemperatur, "#0.0") & "°C über Limit gemessen" & vbCrLf & vbCrLf
+                        Flugbericht.Text = Flugbericht.Text & Trim(Strings.Left(AkkuTemperatur_Zeit_Min_Start, 9)) & " - " & Trim(Strings.Left(AkkuTemperatur_Zeit_Min_Ende, 9)) & vbCrLf & UCase(" * Akku-Temperatur über Limit *") & vbCrLf & " Es wurde(n) " & Format(AkkuTemperaturMax - Val(Limits_CriticalBatteryTemperatur), "#0.0") & "°C über Limit gemessen" & vbCrLf & vbCrLf
                         Flugbericht.Text = Flugbericht.Text & "akt. Flugzeit (min:sek)     : " & AktFlugzeit_Min_Sek & vbCrLf
                         Flugbericht.Text = Flugbericht.Text & "akt. Längengrad             : " & AktuellerLängengrad & vbCrLf
                         Flugbericht.Text = Flugbericht.Text & "akt. Breitengrad            : " & AktuellerBreitengrad & vbCrLf
