@@ -613,7 +613,7 @@ Partial Class Form1
         Me.AkkudatenToolStripMenuItem1.Size = New System.Drawing.Size(158, 22)
         Me.AkkudatenToolStripMenuItem1.Text = "Akku"
         Me.LimitsToolStripMenuItem.Name = "LimitsToolStripMenuItem"
-        Me.LimitsToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.L), System.Windows.Forms.Keys)
+        Me.LimitsToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.I), System.Windows.Forms.Keys)
         Me.LimitsToolStripMenuItem.Size = New System.Drawing.Size(158, 22)
         Me.LimitsToolStripMenuItem.Text = "Limits"
         Me.ModellToolStripMenuItem.Image = CType(resources.GetObject("ModellToolStripMenuItem.Image"), System.Drawing.Image)
@@ -678,7 +678,7 @@ Partial Class Form1
         Me.ToolStripMenuItem15.Text = "Schnellverfolgung"
         Me.MaxGeschwindigkeitToolStripMenuItem.Image = CType(resources.GetObject("MaxGeschwindigkeitToolStripMenuItem.Image"), System.Drawing.Image)
         Me.MaxGeschwindigkeitToolStripMenuItem.Name = "MaxGeschwindigkeitToolStripMenuItem"
-        Me.MaxGeschwindigkeitToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.G), System.Windows.Forms.Keys)
+        Me.MaxGeschwindigkeitToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.T), System.Windows.Forms.Keys)
         Me.MaxGeschwindigkeitToolStripMenuItem.Size = New System.Drawing.Size(280, 22)
         Me.MaxGeschwindigkeitToolStripMenuItem.Text = "max.Geschwindigkeit"
         Me.MaxFlughöheToolStripMenuItem.Image = CType(resources.GetObject("MaxFlughöheToolStripMenuItem.Image"), System.Drawing.Image)
@@ -808,7 +808,7 @@ Partial Class Form1
         Me.ExtrasToolStripMenuItem.Text = "Extras"
         Me.BildanimationErtellenToolStripMenuItem.Enabled = False
         Me.BildanimationErtellenToolStripMenuItem.Name = "BildanimationErtellenToolStripMenuItem"
-        Me.BildanimationErtellenToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.A), System.Windows.Forms.Keys)
+        Me.BildanimationErtellenToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.B), System.Windows.Forms.Keys)
         Me.BildanimationErtellenToolStripMenuItem.Size = New System.Drawing.Size(275, 22)
         Me.BildanimationErtellenToolStripMenuItem.Text = "Bildanimation erstellen"
         Me.LogdateiAnalysierenToolStripMenuItem.Name = "LogdateiAnalysierenToolStripMenuItem"
