@@ -247,17 +247,17 @@ Partial Public Class Form1
 
                 ' Values above 99 are read as hundredths: 4250 becomes "42.5". If the guard fails,
                 ' Akku keeps its value from the previous line, or "0" before the first.
-                If MaxSplits >= 27 Then
+                If MaxSplits >= 28 Then
                     Akku = z1(28)
                     If Val(Akku) > 99 Then Akku = Format(Val(Akku) / 100, "#0.0#")
                 End If
 
                 ' Temp uses the same hundredths rule as Akku. FlugModus is not local: when the
                 ' guard fails it keeps whatever it held, even from a previous call.
-                If MaxSplits >= 32 Then
+                If MaxSplits >= 33 Then
                     Temp = z1(33)
                     If Val(Temp) > 99 Then Temp = Format(Val(Temp) / 100, "#0.0#")
-                    FlugModus = z1(35)
+                    If MaxSplits >= 35 Then FlugModus = z1(35)
                 End If
 
                 'Gesamt-Höhendifferenzen berechnen
@@ -332,9 +332,6 @@ Partial Public Class Form1
                                 lvitem = Nothing
                                 last_warn6 = last_warn6 + 1
                                 If var_AnalyseArt = 0 Then
-                                    ' Label240 is also written by the temperature and energy
-                                    ' checks, so it shows whichever of those counters changed
-                                    ' last.
                                     Label240.Text = Format(last_warn6, "#####0")
                                 End If
                                 ' The buttons are enabled once a matching row exists and are not
@@ -440,9 +437,6 @@ Partial Public Class Form1
                                 lvitem = Nothing
 
                                 last_warn1 = last_warn1 + 1
-                                If var_AnalyseArt = 0 Then
-                                    Label240.Text = Format(last_warn1, "#####0")
-                                End If
                                 Button20.Enabled = True
 
                             End With
@@ -468,9 +462,6 @@ Partial Public Class Form1
                                 lvitem = Nothing
 
                                 last_warn5 = last_warn5 + 1
-                                If var_AnalyseArt = 0 Then
-                                    Label240.Text = Format(last_warn5, "#####0")
-                                End If
                                 Button24.Enabled = True
 
                             End With
@@ -482,7 +473,7 @@ Partial Public Class Form1
                 If InStr(UCase(zeile), UCase("flightmode")) = 0 Then
 
                     '++++++++++++++++++++++++++++++++++++++++++ Unklarer Flugmodus -----------------------------------------------------------------------------------------------------------------------------------
-                    If (var_AnalyseArt = 1 Or var_AnalyseArt = 0) And MaxSplits >= 34 Then
+                    If (var_AnalyseArt = 1 Or var_AnalyseArt = 0) And MaxSplits > 34 Then
                         ' No keyword match counts as unknown, so an empty FlugModus is listed here
                         ' too.
                         If InStr(UCase(FlugModus), "ATTI") = 0 And _
@@ -572,15 +563,16 @@ Partial Public Class Form1
                     If InStr(zeile, "datetime") = 0 Then
                         ' Entries need more than 10 above the limit. With Limits_maxHöhe 120, a
                         ' value of 131 is entered as "-11" and 130 is not entered.
+                        If bericht = "Keine Auffälligkeiten!" Then bericht = ""
                         If Val(s1) > Val(Limits_maxHöhe) + 10 Then bericht = bericht & ZeitML & vbTab & Datum & vbTab & Zeit & vbTab & vbTab + Format(Limits_maxHöhe - s1, "###") & vbNewLine
                         ' The same 10 margin applies to s4 against Limits_maxRadius.
                         If Val(s4) > Val(Limits_maxRadius) + 10 Then berichtZivilState = berichtZivilState & ZeitML & vbTab & Datum & vbTab & Zeit & vbTab & vbTab + Format(Limits_maxRadius - s4, "###") & vbNewLine
 
                         'Wenn zu wenige SAtelliten: Eintragen
-                        If Val(AnzeigeSats) < 6 Then If InStr(zeile, "datetime") = 0 Then SATS = SATS & ZeitML & vbTab & Datum & vbTab & Zeit & vbTab & vbTab + Format(AnzeigeSats, "###") & vbNewLine
+                        If Val(AnzeigeSats) < 6 Then If InStr(zeile, "datetime") = 0 Then SATS = SATS & ZeitML & vbTab & Datum & vbTab & Zeit & vbTab & vbTab + Format(Val(AnzeigeSats), "###") & vbNewLine
 
                         'Wenn Spannung zu klein: Eintragen
-                        If Val(Var_Spannung) / Val(Var_Zellen) < 3.7 Then If InStr(zeile, "datetime") = 0 Then BODE = BODE & ZeitML & vbTab & Datum & vbTab & Zeit & vbTab & vbTab & Format(Val(Var_Spannung) / Val(Var_Zellen), "#0.0#") & vbNewLine
+                        If Val(AnzeigeGPS) / Val(Var_Zellen) < 3.7 Then If InStr(zeile, "datetime") = 0 Then BODE = BODE & ZeitML & vbTab & Datum & vbTab & Zeit & vbTab & vbTab & Format(Val(AnzeigeGPS) / Val(Var_Zellen), "#0.0#") & vbNewLine
 
                         ' The placeholder text counts as clean, so the color stays Lime until
                         ' bericht gets a real entry. Only bericht decides the color; SATS, BODE
@@ -598,6 +590,8 @@ Partial Public Class Form1
 
             End If
         Next
+
+        If var_AnalyseArt = 0 Then Flugbericht.Text = bericht & vbNewLine & berichtZivilState & SATS & BODE
 
         Panel15.Visible = False
 
