@@ -195,8 +195,8 @@ Partial Public Class Form1
     End Sub
     Private Sub ErmittelnHoechstwerte()
 
-        ' A row with fewer than three fields throws on the column index. The empty Catch then ends
-        ' the whole scan, and the scroll bar keeps its old range.
+        ' A row with fewer than three fields is skipped. Any other error ends the whole scan in the
+        ' empty Catch, and the scroll bar keeps its old range.
         Try
             Dim Zeile As String = ""
             Dim Summe As Integer = 0
@@ -215,7 +215,7 @@ Partial Public Class Form1
                     ' Column 2 is compared. Val returns a Double, but Summe is an Integer, so
                     ' values are rounded on assignment: 12.6 is stored as 13. Because Summe starts
                     ' at 0, an empty or all-negative log leaves it at 0.
-                    If Val(Spalten(2)) > Summe Then
+                    If Spalten.Length > 2 AndAlso Val(Spalten(2)) > Summe Then
                         Summe = Val(Spalten(2))
                     End If
 
@@ -361,6 +361,7 @@ Partial Public Class Form1
     Private Sub KeineToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KeineToolStripMenuItem.Click
 
         Me.Opacity = 1
+        ClearAllMenuTransparentForm1Checked()
         KeineToolStripMenuItem.Checked = True
         Me.Refresh()
 
