@@ -247,6 +247,8 @@ Partial Public Class Form10
         Konvertiere.Update()
 
         If CheckBox5.Checked = True Then
+            Dim stream As System.IO.FileStream = Nothing
+            Dim schreiben As System.IO.StreamWriter = Nothing
             Try
 
 
@@ -268,8 +270,8 @@ Partial Public Class Form10
 
 
                 Dim KMLDateiname As String = KMLGPXpfad + FileOnly(VollstaendigerDateinameLogfile, True) + ".kml"
-                Dim stream As New System.IO.FileStream(KMLDateiname, IO.FileMode.OpenOrCreate)
-                Dim schreiben As New System.IO.StreamWriter(stream, Encoding.Default)
+                stream = New System.IO.FileStream(KMLDateiname, IO.FileMode.Create)
+                schreiben = New System.IO.StreamWriter(stream, Encoding.Default)
                 Hinweis_KML.Visible = True
                 Hinweis_KML.Update()
 
@@ -292,7 +294,7 @@ Partial Public Class Form10
                 Lat1 = Werte(2)
                 Alt1 = Werte(29)
 
-                zeitanzeige = Format(Now(), "short date") + " 12: " + _
+                zeitanzeige = Format(Now(), "short date") + " 12:" + _
                     SecToTime(Val(Werte(30)) / 1000, 0, 0, 0)
                 Debug.WriteLine(zeitanzeige)
 
@@ -337,7 +339,7 @@ Partial Public Class Form10
                 schreiben.WriteLine("<IconStyle>")
                 schreiben.WriteLine("<scale>1.5</scale>")
                 schreiben.WriteLine("<Icon>")
-                schreiben.WriteLine("<href>" + Chr(34) + "http://earth.google.com/images/kml-icons/track-directional/track-none.png" + Chr(34) + "</href>")
+                schreiben.WriteLine("<href>" + "http://earth.google.com/images/kml-icons/track-directional/track-none.png" + "</href>")
                 schreiben.WriteLine("</Icon>")
                 schreiben.WriteLine("</IconStyle>")
                 schreiben.WriteLine("<LabelStyle>")
@@ -349,7 +351,7 @@ Partial Public Class Form10
                 schreiben.WriteLine("<IconStyle>")
                 schreiben.WriteLine("<scale>1.2</scale>")
                 schreiben.WriteLine("<Icon>")
-                schreiben.WriteLine("<href>" + Chr(34) + "http://earth.google.com/images/kml-icons/track-directional/track-none.png" + Chr(34) + "</href>")
+                schreiben.WriteLine("<href>" + "http://earth.google.com/images/kml-icons/track-directional/track-none.png" + "</href>")
                 schreiben.WriteLine("</Icon>")
                 schreiben.WriteLine("</IconStyle>")
                 schreiben.WriteLine("</Style>")
@@ -367,7 +369,7 @@ Partial Public Class Form10
                 schreiben.WriteLine("<Style id=" + Chr(34) + "multiTrack_n" + Chr(34) + ">")
                 schreiben.WriteLine("<IconStyle>")
                 schreiben.WriteLine("<Icon>")
-                schreiben.WriteLine("<href>" + Chr(34) + "http://earth.google.com/images/kml-icons/track-directional/track-0.png" + Chr(34) + "</href>")
+                schreiben.WriteLine("<href>" + "http://earth.google.com/images/kml-icons/track-directional/track-0.png" + "</href>")
                 schreiben.WriteLine("</Icon>")
                 schreiben.WriteLine("</IconStyle>")
                 schreiben.WriteLine("<LineStyle>")
@@ -381,7 +383,7 @@ Partial Public Class Form10
                 schreiben.WriteLine("<IconStyle>")
                 schreiben.WriteLine("<scale>1.2</scale>")
                 schreiben.WriteLine("<Icon>")
-                schreiben.WriteLine("<href>" + Chr(34) + "http://earth.google.com/images/kml-icons/track-directional/track-0.png" + Chr(34) + "</href>")
+                schreiben.WriteLine("<href>" + "http://earth.google.com/images/kml-icons/track-directional/track-0.png" + "</href>")
                 schreiben.WriteLine("</Icon>")
                 schreiben.WriteLine("</IconStyle>")
                 schreiben.WriteLine("<LineStyle>")
@@ -403,7 +405,7 @@ Partial Public Class Form10
                 schreiben.WriteLine("<Style id=" + Chr(34) + "waypoint_n" + Chr(34) + ">")
                 schreiben.WriteLine("<IconStyle>")
                 schreiben.WriteLine("<Icon>")
-                schreiben.WriteLine("<href>" + Chr(34) + "http://maps.google.com/mapfiles/kml/pal4/icon61.png" + Chr(34) + "</href>")
+                schreiben.WriteLine("<href>" + "http://maps.google.com/mapfiles/kml/pal4/icon61.png" + "</href>")
                 schreiben.WriteLine("</Icon>")
                 schreiben.WriteLine("</IconStyle>")
                 schreiben.WriteLine("</Style>")
@@ -412,7 +414,7 @@ Partial Public Class Form10
                 schreiben.WriteLine("<IconStyle>")
                 schreiben.WriteLine("<scale>1.2</scale>")
                 schreiben.WriteLine("<Icon>")
-                schreiben.WriteLine("<href>" + Chr(34) + "http://maps.google.com/mapfiles/kml/pal4/icon61.png" + Chr(34) + "</href>")
+                schreiben.WriteLine("<href>" + "http://maps.google.com/mapfiles/kml/pal4/icon61.png" + "</href>")
                 schreiben.WriteLine("</Icon>")
                 schreiben.WriteLine("</IconStyle>")
                 schreiben.WriteLine("</Style>")
@@ -611,6 +613,11 @@ Partial Public Class Form10
 
                 ProgressBar1.Value = 0
             Catch ex As Exception
+                If schreiben IsNot Nothing Then
+                    schreiben.Close()
+                ElseIf stream IsNot Nothing Then
+                    stream.Close()
+                End If
                 MsgBox(ex.ToString)
                 Exit Sub
             End Try
