@@ -146,7 +146,7 @@ Partial Public Class Form10
         TextBox2.Update()
         If e.KeyCode = Keys.Enter Then
             'prüfe ob was vernünftiges eingegeben wurde
-            If Val(TextBox2.Text) <= HScrollBar1.Maximum And Val(TextBox2.Text) > 1 Then
+            If Val(TextBox2.Text) < HScrollBar1.Maximum And Val(TextBox2.Text) > 1 Then
                 HScrollBar1.Value = Val(TextBox2.Text)
                 HScrollBar1.Update()
                 ' This writes the accepted record number to the debug output.
