@@ -6,7 +6,7 @@ Partial Public Class Form10
     Private Sub Label7_TextChanged(sender As Object, e As EventArgs) Handles Label7.TextChanged
 
         Dim MaxSpreadingSensor As Single = CSng(Val(Label7.Text))
-        If MaxSpreadingSensor > K_VoltSpread1 And MaxSpreadingSensor < K_VoltSpread2 Then
+        If MaxSpreadingSensor < K_VoltSpread1 Or MaxSpreadingSensor > K_VoltSpread2 Then
             MerkeSpreadzeit = 0
         End If
 
@@ -100,7 +100,7 @@ Partial Public Class Form10
 #End Region
 #Region "BEC"
     Private Sub Label37_TextChanged(sender As Object, e As EventArgs) Handles Label37.TextChanged
-        Label150.Text = Label31.Text
+        Label150.Text = Label37.Text
         Label150.Update()
     End Sub
 #End Region
