@@ -130,13 +130,11 @@ Partial Public Class Form10
                             Timearray(i - 1) = Format((Val(arr(0)) / 1000) / 60, "#0.00")
                             ARRAYWert1(i - 1) = Val(arr(29))
                             Chart5.Series(0).Points.AddXY(Timearray(i - 1), ARRAYWert1(i - 1))
-                            ' Once field 30 is positive, Timearray(i - 1) holds field 30's time
-                            ' instead of field 0's, so the gps and baro points added below also
-                            ' take that X value.
+                            ' Once field 30 is positive, Chart6 gets a point at field 30's time.
+                            ' Timearray(i - 1) keeps field 0's time for the gps and baro points
+                            ' added below.
                             If Val(arr(30)) > 0 Then
-                                Timearray(i - 1) = Format((Val(arr(30)) / 1000) / 60, "#0.00")
-                                ARRAYWert1(i - 1) = Val(arr(29))
-                                Chart6.Series(0).Points.AddXY(Timearray(i - 1), ARRAYWert1(i - 1))
+                                Chart6.Series(0).Points.AddXY(Format((Val(arr(30)) / 1000) / 60, "#0.00"), ARRAYWert1(i - 1))
                             End If
 
                             ARRAYWert2(i - 1) = Val(arr(5))
@@ -149,6 +147,7 @@ Partial Public Class Form10
             Next i
 
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         Finally
         End Try
 
