@@ -14,10 +14,10 @@ Partial Public Class Form10
         ' -------------------------------------------------------------------
         UseWaitCursor = True
         Label433.Text = "Schnellanalyse"
-        ' Only the warning counter is reset here; Counter_Criticals keeps increasing from whatever
-        ' number its text already holds. Both counters are stored as label text and updated by
+        ' Both counters are reset here. Both counters are stored as label text and updated by
         ' parsing that text with Val and adding one.
         Counter_Warnungen.Text = "0"
+        Counter_Criticals.Text = "0"
         ' Update() paints these controls now. Without it they would change only after the whole
         ' analysis, because the method never yields to the message loop.
         Label433.Update()
@@ -110,7 +110,7 @@ Partial Public Class Form10
                 Dim Motor17 As Long = Val(Zelle(16))
                 Dim GoHome As String = Zelle(17)
                 Dim Connection As String = Zelle(18)
-                Dim SinkSpeed As Long = Val(Zelle(19))
+                Dim SinkSpeed As Double = Val(Zelle(19))
                 Dim BattSpannung As Long = Val(Zelle(20))
                 Dim BattVerbrauch As Long = Val(Zelle(21))
                 Dim BattKapazität As Long = Val(Zelle(22))
@@ -294,14 +294,14 @@ Partial Public Class Form10
                 End If
                 '=================================================================================================================
 
-                If IMU_Temp > Val(W_IMUTemp) Then
+                If (IMU_Temp > Val(W_IMUTemp)) And (IMU_Temp <= Val(K_IMUTemp)) Then
                     NS_Temperature += 1
-                    Counter_Criticals.Text = Format(Val(Counter_Criticals.Text) + 1, "##0")
-                    Counter_Criticals.Update()
+                    Counter_Warnungen.Text = Format(Val(Counter_Warnungen.Text) + 1, "##0")
+                    Counter_Warnungen.Update()
                     With ListView2
                         .View = View.Details
                         Dim MyItem = .Items.Add(TimeStr3)       ' colunn[0]
-                        MyItem.SubItems.Add("Critical")         ' colunn[1]
+                        MyItem.SubItems.Add("Warning")          ' colunn[1]
                         MyItem.SubItems.Add("Prozessortemparatur >= Limit")  ' colunn[2]
                         MyItem.SubItems.Add(W_IMUTemp)        ' colunn[3]
                         MyItem.SubItems.Add(Format(IMU_Temp, "###0"))   ' colunn[4]
@@ -326,11 +326,11 @@ Partial Public Class Form10
                     End With
                 End If
 
-                ' Zero or non-numeric text in Label54 skips the magnet check. An entry is made
+                ' A MagWert of zero skips the magnet check. An entry is made
                 ' only when the value lies strictly between K_Mag2 and K_Mag1 and MerkeMagZeit has
                 ' reached K_MagZeit.
-                If Val(Label54.Text) > 0 Then
-                    If (Val(Label54.Text) < Val(K_Mag1)) And (Val(Label54.Text) > Val(K_Mag2)) And (MerkeMagZeit >= Val(K_MagZeit)) Then
+                If MagWert > 0 Then
+                    If (MagWert < Val(K_Mag1)) And (MagWert > Val(K_Mag2)) And (MerkeMagZeit >= Val(K_MagZeit)) Then
                         NS_Magnetmodule += 1
                         Counter_Criticals.Text = Format(Val(Counter_Criticals.Text) + 1, "##0")
                         Counter_Criticals.Update()
