@@ -980,7 +980,7 @@ Partial Public Class Form10
           End If
 
           ' Select Case takes the first matching case, so where the two limits overlap the high
-          ' branch wins. Temperatures of 0 or below match neither case. Both branches share the
+          ' branch wins. Temperatures of 0 or below match neither limit case. Both branches share the
           ' same start and value variables, so a high phase followed by a low phase keeps the
           ' first start time and the first value.
           Select Case Val(tmp_BattTemp)
@@ -994,9 +994,8 @@ Partial Public Class Form10
 
               End If
 
-              ' Reported only when the last row is itself in this range. A return to normal never
-              ' closes or resets the episode, so an excursion that ended before the last row
-              ' produces no entry.
+              ' Reported when the last row is itself in this range. An excursion that ends before
+              ' the last row is reported by Case Else on the first row back in the normal range.
               If i = numberOfLines - 1 And MerkStart_Akku <> "" Then
 
                 MerkEnde_Akku = STime
@@ -1059,7 +1058,7 @@ Partial Public Class Form10
 
                 MerkEnde_Akku = STime
 
-                FlugberichtGo.Text = FlugberichtGo.Text & MerkStart_Akku & " - " & MerkEnde_Akku & " * Akkutemperatur >= Limit (" & Wk_AkkuTemp & " ) *" & vbNewLine
+                FlugberichtGo.Text = FlugberichtGo.Text & MerkStart_Akku & " - " & MerkEnde_Akku & " * Akkutemperatur <= Limit (" & Kk_AkkuTemp & " ) *" & vbNewLine
                 FlugberichtGo.Text = FlugberichtGo.Text & "erkannte Satelliten         :  " & Format(tmp_SatsUsed, "00") & vbNewLine
                 FlugberichtGo.Text = FlugberichtGo.Text & "akt. Flugzeit (min:sek)     : " & STime & vbNewLine
                 FlugberichtGo.Text = FlugberichtGo.Text & "akt. Longitude              : " & tmp_LogLongitude & vbNewLine
@@ -1104,10 +1103,71 @@ Partial Public Class Form10
 
               End If
 
+            Case Else
+
+              ' An open episode closes on the first row back in the normal range.
+              If MerkStart_Akku <> "" Then
+
+                MerkEnde_Akku = STime
+
+                If MerkWert_Akku > Kk_AkkuTemp Then
+                  FlugberichtGo.Text = FlugberichtGo.Text & MerkStart_Akku & " - " & MerkEnde_Akku & " * Akkutemperatur >= Limit (" & Wk_AkkuTemp & " ) *" & vbNewLine
+                Else
+                  FlugberichtGo.Text = FlugberichtGo.Text & MerkStart_Akku & " - " & MerkEnde_Akku & " * Akkutemperatur <= Limit (" & Kk_AkkuTemp & " ) *" & vbNewLine
+                End If
+                FlugberichtGo.Text = FlugberichtGo.Text & "erkannte Satelliten         :  " & Format(tmp_SatsUsed, "00") & vbNewLine
+                FlugberichtGo.Text = FlugberichtGo.Text & "akt. Flugzeit (min:sek)     : " & STime & vbNewLine
+                FlugberichtGo.Text = FlugberichtGo.Text & "akt. Longitude              : " & tmp_LogLongitude & vbNewLine
+                FlugberichtGo.Text = FlugberichtGo.Text & "akt. Latitude               : " & tmp_LogLatitude & vbNewLine
+                FlugberichtGo.Text = FlugberichtGo.Text & "akt. Height (m)             : " & Format(tmp_Height, "###0.0#") & vbNewLine
+                FlugberichtGo.Text = FlugberichtGo.Text & "akt. Distance (m)           : " & Format(tmp_Distance, "###0.0#") & vbNewLine
+                FlugberichtGo.Text = FlugberichtGo.Text & "akt. Speed (km/h)           : " & Format(tmp_SpeedMs, "##0.0#") & vbNewLine
+                FlugberichtGo.Text = FlugberichtGo.Text & "akt. Flugmodus              : " & tmp_FlyMode & vbNewLine
+
+                FlugberichtGo.Text = FlugberichtGo.Text & "akt. Akku-Spannung (V)      : " & Format(Val(tmp_BattVoltage), "00.00") & " V" & vbNewLine
+                FlugberichtGo.Text = FlugberichtGo.Text & "akt. Akku-Capacity (mAh)    : " & tmp_ConsumedCap & vbNewLine
+                FlugberichtGo.Text = FlugberichtGo.Text & "akt. Akku-Temperatur (°C)   : " & Format(MerkWert_Akku, "##0.0#") & vbNewLine
+                FlugberichtGo.Text = FlugberichtGo.Text & "akt. IMU-Temperatur (°C)    : " & Format(tmp_IMUTemp, "##0.0#") & vbNewLine
+
+                FlugberichtGo.Text = FlugberichtGo.Text & "Stick_Elevator              : " & tmp_Pitch_String & vbNewLine
+                FlugberichtGo.Text = FlugberichtGo.Text & "Stick_Aileron               : " & tmp_Roll_String & vbNewLine
+                FlugberichtGo.Text = FlugberichtGo.Text & "Stick_Rudder                : " & tmp_Yaw_String & vbNewLine
+                FlugberichtGo.Text = FlugberichtGo.Text & "Stick_Throttle              : " & tmp_Throttle_String & vbNewLine
+                FlugberichtGo.Text = FlugberichtGo.Text & "is hovering                 : " & tmp_Hover & vbNewLine & vbNewLine
+
+                Counter_Criticals.Text = Format(Val(Counter_Criticals.Text) + 1, "##0")
+                Counter_Criticals.Update()
+
+                With ListView3
+                  .View = View.Details
+                  With .Items.Add(MerkStart_Akku & " - " & MerkEnde_Akku)
+                    .SubItems.Add(STime)
+                    .SubItems.Add("Critical")
+                    If MerkWert_Akku > Kk_AkkuTemp Then
+                      .SubItems.Add("Akkutemperatur zu hoch ")
+                      .SubItems.Add(Wk_AkkuTemp)
+                    Else
+                      .SubItems.Add("Akkutemperatur zu gering ")
+                      .SubItems.Add(Kk_AkkuTemp)
+                    End If
+                    .SubItems.Add(Format(MerkWert_Akku, "##0"))
+                    .SubItems.Add(tmp_LogLatitude)
+                    .SubItems.Add(tmp_LogLongitude)
+                    .SubItems.Add(Format(i, "0000"))
+                  End With
+                  .Update()
+                End With
+
+                MerkStart_Akku = ""
+                MerkEnde_Akku = ""
+                MerkWert_Akku = 0
+
+              End If
+
           End Select
 
           '------------------------- Imu Temperatur --------------------------------------------------------
-          If tmp_IMUTemp > Val(K_IMUTemp) And tmp_IMUTemp > 0 Then
+          If (tmp_IMUTemp > Val(K_IMUTemp) And tmp_IMUTemp > 0) Or MerkStart_ImuTemp <> "" Then
 
             If MerkStart_ImuTemp = "" Then
 
@@ -1117,7 +1177,8 @@ Partial Public Class Form10
 
             End If
 
-            If i = numberOfLines - 1 And MerkStart_ImuTemp <> "" Then
+            ' An open episode also closes on the first row back at or below the limit.
+            If (i = numberOfLines - 1 Or Not (tmp_IMUTemp > Val(K_IMUTemp) And tmp_IMUTemp > 0)) And MerkStart_ImuTemp <> "" Then
 
               MerkEnde_ImuTemp = STime
 
@@ -1401,7 +1462,7 @@ Partial Public Class Form10
               FlugberichtGo.Text = FlugberichtGo.Text & "akt. Speed (km/h)           : " & Format(tmp_SpeedMs, "##0.0#") & vbNewLine
               FlugberichtGo.Text = FlugberichtGo.Text & "akt. Flugmodus              : " & tmp_FlyMode & vbNewLine
 
-              FlugberichtGo.Text = FlugberichtGo.Text & "akt. Akku-Spannung (V)      : " & Format(Val(MerkWert_LiPoZellen) / 1000, "00.00") & " V" & vbNewLine
+              FlugberichtGo.Text = FlugberichtGo.Text & "akt. Akku-Spannung (V)      : " & Format(Val(MerkWert_LiPoZellen), "00.00") & " V" & vbNewLine
               FlugberichtGo.Text = FlugberichtGo.Text & "akt. Akku-Capacity (mAh)    : " & tmp_ConsumedCap & vbNewLine
               FlugberichtGo.Text = FlugberichtGo.Text & "akt. Akku-Temperatur (°C)   : " & tmp_BattTemp & vbNewLine
               FlugberichtGo.Text = FlugberichtGo.Text & "akt. IMU-Temperatur (°C)    : " & Format(tmp_IMUTemp, "##0.0#") & vbNewLine
@@ -1497,15 +1558,15 @@ Partial Public Class Form10
           End If
 
           '------------------------- Keine Longitude bzw. Latitude oder Empfang - I_F(optional)= 4 --------------------------------------------------------
-          If Val(tmp_LogLongitude) < 1 Or Val(tmp_LogLatitude) < 1 Or tmp_KopterControllStatus = 4 Then
+          If Math.Abs(Val(tmp_LogLongitude)) < 1 Or Math.Abs(Val(tmp_LogLatitude)) < 1 Or tmp_KopterControllStatus = 4 Then
             VerlustCountGPS_Start = VerlustCountGPS_Start + 1
             If VerlustCountGPS_Start = 1 Then
               MerkStart_GPSCut = ETime
             End If
           Else
 
-            ' The episode closes on the first row with both coordinates at 1 or above and a
-            ' control status other than 4.
+            ' The episode closes on the first row with both coordinates at 1 or above in absolute
+            ' value and a control status other than 4.
             If MerkStart_GPSCut <> "" Then
 
               MerkEnde_GPSCut = ETime
@@ -1561,7 +1622,7 @@ Partial Public Class Form10
           End If
 
           '------------------------- keine Koordinaten oder Speed > 0 --------------------------------------------------------
-          If (Val(tmp_LogLongitude) < 1 Or Val(tmp_LogLatitude) < 1) And tmp_SpeedMs > 0 Then
+          If (Math.Abs(Val(tmp_LogLongitude)) < 1 Or Math.Abs(Val(tmp_LogLatitude)) < 1) And tmp_SpeedMs > 0 Then
             VerlustCountGoHome_Start = VerlustCountGoHome_Start + 1
             If VerlustCountGoHome_Start = 1 Then
               MerkStart_AutoPilotVerlust = ETime
@@ -1742,12 +1803,11 @@ Partial Public Class Form10
           KomplettFlugBericht = KomplettFlugBericht & Space(26) & "Flug Modus               :  " & tmp_FlyMode & vbNewLine
           KomplettFlugBericht = KomplettFlugBericht & Space(26) & "Flug Regime              :  " & tmp_FlyRegime & vbNewLine
           KomplettFlugBericht = KomplettFlugBericht & Space(26) & "max. Hoehe               :  " & Format(MerkFlughöhe, "###0") & " m" & vbNewLine
-          KomplettFlugBericht = KomplettFlugBericht & Space(26) & "max. Geschwindigkeit     :  " & Format(MySpeed_max, "###0") & " km/h" & vbNewLine
+          KomplettFlugBericht = KomplettFlugBericht & Space(26) & "max. Geschwindigkeit     :  " & Format(MySpeed_max, "###0") & " m/s" & vbNewLine
           KomplettFlugBericht = KomplettFlugBericht & Space(26) & "max. Endfernung          :  " & Format(Entfernung_max, "###0") & " m" & vbNewLine
           KomplettFlugBericht = KomplettFlugBericht & Space(26) & "Flugzeit                 :  " & STime & " min" & vbNewLine
-          ' Label291 is written only after the loop, so this line shows the value the label held
-          ' before this call.
-          KomplettFlugBericht = KomplettFlugBericht & Space(26) & "Flugstrecke gesamt       :  " & Label291.Text & " m" & vbNewLine
+          ' This line uses the same value and format that Label291 receives after the loop.
+          KomplettFlugBericht = KomplettFlugBericht & Space(26) & "Flugstrecke gesamt       :  " & Format(MerkDistance, "###0.00") & " m" & vbNewLine
           ' OffsetTime is in milliseconds and is divided by 1000 before formatting.
           KomplettFlugBericht = KomplettFlugBericht & Space(26) & "OffsetTime               :  " & SecToTime(Val(tmp_OffsetTime) / 1000) & " m" & vbNewLine
 
