@@ -19,9 +19,9 @@ Partial Public Class Form10
                 Bericht = Bericht + "                                   LogAnalyzer PROBLEM-ZUSAMMENFASSUNG                                         " + vbNewLine
                 Bericht = Bericht + "---------------------------------------------------------------------------------------------------------------" + vbNewLine
                 Bericht = Bericht + ""
-                ' This line has no vbNewLine, so "Flug vom" follows on the same line as the app
+                ' This line ends with vbNewLine, so "Flug vom" starts on its own line after the app
                 ' version.
-                Bericht = Bericht + "App-Version                : DJI Go APP "
+                Bericht = Bericht + "App-Version                : DJI Go APP " + vbNewLine
                 Bericht = Bericht + "Flug vom                   : " + LogZeitpunkt + vbNewLine
                 Bericht = Bericht + "Problembericht erstellt am : " + Format(Now, "long Date") + vbNewLine
                 Bericht = Bericht + "Problembericht von Logfile : " + VollstaendigerDateinameLogfile + vbNewLine
@@ -36,7 +36,7 @@ Partial Public Class Form10
                 Bericht = Bericht + "                                          LogAnalyzer FLUGBERICHT                                              " + vbNewLine
                 Bericht = Bericht + "---------------------------------------------------------------------------------------------------------------" + vbNewLine
                 Bericht = Bericht + ""
-                Bericht = Bericht + "App-Version                : DJI Go App "
+                Bericht = Bericht + "App-Version                : DJI Go App " + vbNewLine
                 Bericht = Bericht + "Flug vom                   : " + LogZeitpunkt + vbNewLine
                 Bericht = Bericht + "Flugbericht erstellt am    : " + Format(Now, "long Date") + vbNewLine
                 Bericht = Bericht + "Flugbericht von Logfile    : " + VollstaendigerDateinameLogfile + vbNewLine
