@@ -98,8 +98,8 @@ Public Class Form4
                 Me.Chart1.Series.Item(4).Points.Clear()  'Entfernung  verbergen
             End If
 
-            ' Capacity is cleared and drawn only when AnzahlSplits exceeds 27, since column 31 is
-            ' read below.
+            ' Capacity is cleared only when AnzahlSplits exceeds 27; below, column 31 is read only
+            ' from lines that have it.
             If AnzahlSplits > 27 Then
                 '*************** Akku Kapazität **********************
                 If Me.CheckBox4.Checked Then 'Akku-Kapazität zeigen
@@ -177,7 +177,7 @@ Public Class Form4
                     End If
 
 
-                    If AnzahlSplits > 27 Then
+                    If UBound(Split_Chart) >= 31 Then
                         '************ Akku-Kapazität anzeigen **************
                         If Me.CheckBox4.Checked Then
                             Werte1(z) = Val(Split_Chart(31))
