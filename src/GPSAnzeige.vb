@@ -2,6 +2,7 @@ Imports System.IO
 Imports System.Console
 Imports System.Text
 Imports System.Math
+Imports System.Globalization
 
 
 ''' <summary>
@@ -76,10 +77,9 @@ Public Class GPSAnzeige
             Zeile = Split(LogZeilen(i), ",", -1) ' Neue Zeile einlesen
             Lattitude = Zeile(0)
             Longitude = Zeile(1)
-            ' Val always reads '.' as the decimal point, but Format writes the current culture's
-            ' separator. For example, 12.345 * 1 gives "12.35" or "12,35" depending on regional
-            ' settings.
-            Altitude = Format(Val(Zeile(2)) * Val(feet_faktor), "###0.0#")
+            ' Val always reads '.' as the decimal point, and the invariant culture writes '.' as
+            ' well. For example, 12.345 * 1 gives "12.35" whatever the regional settings.
+            Altitude = (Val(Zeile(2)) * Val(feet_faktor)).ToString("###0.0#", CultureInfo.InvariantCulture)
             Zeit = Zeile(11)
             Speed = Zeile(17)
             Staus = Zeile(18)
@@ -97,7 +97,7 @@ Public Class GPSAnzeige
             Debug.WriteLine((Zeile(11)))
             a += "<trkpt lat=" & """" & Lattitude & """" & " lon=" & """" & Longitude & """" & ">" & vbNewLine
             a += "<ele>" & Altitude & "</ele>" & vbNewLine
-            a += "<speed>" & Format(Val(Zeile(4)) * Val(mph_faktor), "#0.0#") & "</speed>" & vbNewLine
+            a += "<speed>" & (Val(Zeile(4)) * Val(mph_faktor)).ToString("#0.0#", CultureInfo.InvariantCulture) & "</speed>" & vbNewLine
             ' Field 11 is expected as "YYYY-MM-DD hh:mm:ss...". Characters 1-10 and 12-19 become
             ' "YYYY-MM-DDThh:mm:ssZ"; the separator at 11 and anything after 19 are dropped.
             a += "<time>" & Microsoft.VisualBasic.Left(Zeile(11), 10) & "T" & Mid(Zeile(11), 12, 8) & "Z</time>" & vbNewLine
@@ -106,8 +106,10 @@ Public Class GPSAnzeige
 
         Next i
 
-        a += "</trkseg>" & vbNewLine
-        a += "</trk>" & vbNewLine
+        If WegPoints > 1 Then
+            a += "</trkseg>" & vbNewLine
+            a += "</trk>" & vbNewLine
+        End If
         a += "</gpx>"
         Debug.WriteLine(KMLGPXpfad + "DJILogAnalyzer.gpx")
         ' KMLGPXpfad is joined without a separator, so it must already end with one.
@@ -175,6 +177,7 @@ Public Class GPSAnzeige
 
         Dim old_altitude As Integer = 0 ' Initiallisieren
         Dim old_speed As Integer = 0 ' Initiallisieren
+        Try
 
         ProgressBar1.Maximum = 0
         ' ProgressBar2 counts the six build phases (values 1-6 set along the way). ProgressBar3
@@ -205,7 +208,7 @@ Public Class GPSAnzeige
             a += "<kml xmlns=" & """" & "http://www.opengis.net/kml/2.2" & """" & " xmlns:gx=" & """" & "http://www.google.com/kml/ext/2.2" & """" & ">" & vbNewLine
             a += "<Document>" & vbNewLine
             a += "<name>GPS LogAnalyzer</name>" & vbNewLine
-            a += "<Snippet>Created " & Microsoft.VisualBasic.Left(Zeit, 10) & " " & Mid(Zeit, 12, 7) & "</Snippet>" & vbNewLine
+            a += "<Snippet>Created " & Microsoft.VisualBasic.Left(Zeit, 10) & " " & Mid(Zeit, 12, 8) & "</Snippet>" & vbNewLine
             a += "<!-- Normal track style -->" & vbNewLine
             a += "<LookAt>" & vbNewLine
             a += "<gx:TimeSpan>" & vbNewLine
@@ -227,7 +230,7 @@ Public Class GPSAnzeige
             a += "<IconStyle>" & vbNewLine
             a += "<scale>1.5</scale>" & vbNewLine
             a += "<Icon>" & vbNewLine
-            a += "<href>" & """" & "http://earth.google.com/images/kml-icons/track-directional/track-none.png" & """" & "</href>" & vbNewLine
+            a += "<href>" & "http://earth.google.com/images/kml-icons/track-directional/track-none.png" & "</href>" & vbNewLine
             a += "</Icon>" & vbNewLine
             a += "</IconStyle>" & vbNewLine
             a += "<LabelStyle>" & vbNewLine
@@ -365,16 +368,17 @@ Public Class GPSAnzeige
                 Zeile = Split(LogZeilen(i), ",", -1) 'Neue Zeile einlesen
                 Lattitude = Zeile(0)
                 Longitude = Zeile(1)
-                Altitude = Format(Val(Zeile(2)) * Val(feet_faktor), "###0.0#")
+                Altitude = (Val(Zeile(2)) * Val(feet_faktor)).ToString("###0.0#", CultureInfo.InvariantCulture)
                 Zeit = Zeile(11)
                 Speed = Zeile(17)
                 Staus = Zeile(18)
 
-                ' An altitude more than 100 above the last accepted value is replaced by that
-                ' value, and old_altitude is not updated. For example, with old_altitude = 50, a
+                ' The first altitude is always accepted. After it, an altitude more than 100
+                ' above the last accepted value is replaced by that value, and old_altitude is
+                ' not updated. For example, with old_altitude = 50, a
                 ' reading of 180.5 writes 50; a following reading of 120 is accepted. Drops in
                 ' altitude are always accepted.
-                If Val(Altitude) > old_altitude + 100 Then
+                If i > 1 AndAlso Val(Altitude) > old_altitude + 100 Then
                     a += "<gx:coord>" & Longitude & " " & Lattitude & " " & old_altitude.ToString & "</gx:coord>" & vbNewLine
                 Else
                     ' old_altitude is an Integer, so the accepted altitude is rounded: 120.5 is
@@ -419,11 +423,11 @@ Public Class GPSAnzeige
                 ' A speed above 100 writes old_speed + 1 and leaves old_speed unchanged. For
                 ' example, with old_speed = 13, a reading of 150 writes "14.0".
                 If Val(Zeile(4)) * Val(mph_faktor) > 100 Then
-                    a += "<gx:value>" & Format(old_speed + 1, "#0.0#") & "</gx:value>" & vbNewLine
+                    a += "<gx:value>" & (old_speed + 1).ToString("#0.0#", CultureInfo.InvariantCulture) & "</gx:value>" & vbNewLine
                 Else
                     ' old_speed is an Integer, so 12.7 is stored as 13.
                     old_speed = Val(Zeile(4)) * Val(mph_faktor)
-                    a += "<gx:value>" & Format(Val(Zeile(4)) * Val(mph_faktor), "#0.0#") & "</gx:value>" & vbNewLine
+                    a += "<gx:value>" & (Val(Zeile(4)) * Val(mph_faktor)).ToString("#0.0#", CultureInfo.InvariantCulture) & "</gx:value>" & vbNewLine
                 End If
 
             Next i
@@ -446,9 +450,9 @@ Public Class GPSAnzeige
                 ' Which field holds the voltage depends on MaxSplits: field 16 below 32, otherwise
                 ' field 32. It is divided by 1000, so 15200 becomes "15.2".
                 If MaxSplits < 32 Then
-                    a += "<gx:value>" & Format((Val(Zeile(16))) / 1000, "#0.0#") & "</gx:value>" & vbNewLine
+                    a += "<gx:value>" & (Val(Zeile(16)) / 1000).ToString("#0.0#", CultureInfo.InvariantCulture) & "</gx:value>" & vbNewLine
                 Else
-                    a += "<gx:value>" & Format((Val(Zeile(32))) / 1000, "#0.0#") & "</gx:value>" & vbNewLine
+                    a += "<gx:value>" & (Val(Zeile(32)) / 1000).ToString("#0.0#", CultureInfo.InvariantCulture) & "</gx:value>" & vbNewLine
                 End If
 
             Next i
@@ -472,8 +476,10 @@ Public Class GPSAnzeige
         ' WriteLine adds a line break after the closing </kml>.
         w.WriteLine(a)
 
+        Finally
         ' Close the file
         w.Close()
+        End Try
 
         TextBox1.Text = a
         If a <> "" Then
