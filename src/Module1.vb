@@ -297,10 +297,13 @@ Module Module1
     ''' rewritten on each save as "Key=Value" under its [Section].
     ''' </summary>
     Public Sub Ini_Speichern()
+        Dim lines As FileStream = Nothing
+        Dim Datei As StreamWriter = Nothing
+        IniSpeichernFlag = False
         Try
             Dim Pfad As String = sAppPath + "\LogAnalyzer.Ini"
-            Dim lines As FileStream = New FileStream(Pfad, FileMode.Create)
-            Dim Datei As New StreamWriter(lines) 'Führt den Substream aus
+            lines = New FileStream(Pfad, FileMode.Create)
+            Datei = New StreamWriter(lines) 'Führt den Substream aus
 
             Datei.WriteLine("GPS LogAnalyzer Einstellungen.")
             Datei.WriteLine("")  ' schreiben einer leeren Datei zeile
@@ -461,8 +464,13 @@ Module Module1
             MsgBox("Fehler beim schreiben der Ini-Datei!" & vbCrLf & ex.ToString, MsgBoxStyle.Exclamation)
             Debug.WriteLine(ex.ToString)
             IniSpeichernFlag = True
+        Finally
+            Try
+                If Datei IsNot Nothing Then Datei.Dispose()
+                If lines IsNot Nothing Then lines.Dispose()
+            Catch
+            End Try
         End Try
-        IniSpeichernFlag = False
     End Sub
 #End Region
 
@@ -572,14 +580,14 @@ Module Module1
         Dim merk_l_Datensatz As String = LogZeilen(l)
         Dim aufteilung_1_DS(40) As String 'Splittdefinition
         Dim content As String = ""
-        Form1.BufferDS.Text = LogZeilen(0)
+        Form1.BufferDS.Text = LogZeilen(e)
         content = Form1.BufferDS.Text
         aufteilung_1_DS = New String(40) {}
         If content <> "" Then
             aufteilung_1_DS = Split(content, ",")
             ' Field 16 is scaled by 1000, so "12.6" becomes 12600, the same scale as the default
             ' Akku_Voll.
-            Akku_Voll = CInt(Val(aufteilung_1_DS(16) * 1000)) 'momentane Restkapazität in mA
+            Akku_Voll = CInt(Val(aufteilung_1_DS(16)) * 1000) 'momentane Restkapazität in mA
         End If
         '--2--Letzter-Datensatz-------------------------------------------------
         Form1.BufferDS.Text = LogZeilen(l)
@@ -657,7 +665,7 @@ Module Module1
     End Function
 
     Public Function GetTxTLines2(ByVal oTextBox As System.Windows.Forms.TextBox) As String()
-        SendMessage(GPSAnzeige.GPSOriginal.Handle, EM_FMTLINES, 1, 0)
+        SendMessage(Form9.TextBox1.Handle, EM_FMTLINES, 1, 0)
         Dim Inhalt As String = Form9.TextBox1.Text
         SendMessage(Form9.TextBox1.Handle, EM_FMTLINES, 0, 0)
         Inhalt = Inhalt.Replace(vbCr, "")
@@ -726,6 +734,8 @@ Module Module1
 
         Catch
             Return IntPtr.Zero
+        Finally
+            KardenRechnerProcess.Dispose()
         End Try
     End Function
 
@@ -802,7 +812,7 @@ Module Module1
                                                     ControlResize1(Cont, X, Y)
                                                 Else
                                                     If TypeOf Cont Is TabControl Then
-                                                        ControlResize1(Cont, X * 2, Y)
+                                                        ControlResize1(Cont, X, Y)
                                                     Else
                                                         If TypeOf Cont Is TabPage Then
                                                             ControlResize1(Cont, X, Y)
