@@ -465,9 +465,9 @@ Partial Public Class Form1
 
                 ' Karte auf gegebenen Punkt verschieben 
                 With GMap1
-                    ' The map moves only when both values are above zero. Zero or negative
-                    ' coordinates leave it where the last valid line put it.
-                    If Val(Werte(0)) > 0 And Val(Werte(1)) > 0 Then .Position = New GMap.NET.PointLatLng(Val(Werte(0)), Val(Werte(1)))
+                    ' The map moves only when both values are non-zero. Zero coordinates leave
+                    ' it where the last valid line put it.
+                    If Val(Werte(0)) <> 0 And Val(Werte(1)) <> 0 Then .Position = New GMap.NET.PointLatLng(Val(Werte(0)), Val(Werte(1)))
                 End With
 
 
@@ -627,9 +627,9 @@ Partial Public Class Form1
 
                         ' Sammeln der polygone punkte
                         If PolygoneAktiv Then
-                            ' Empty lines and points with a coordinate of 1 or less are left out
-                            ' of the track.
-                            If y_Wert > 1 And ZWert > 1 Then points.Add(New PointLatLng(y_Wert, ZWert))
+                            ' Empty lines and points with a coordinate between -1 and 1 are left
+                            ' out of the track.
+                            If Math.Abs(y_Wert) > 1 And Math.Abs(ZWert) > 1 Then points.Add(New PointLatLng(y_Wert, ZWert))
                         End If
                     End If
                 Next

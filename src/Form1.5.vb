@@ -160,10 +160,10 @@ Partial Public Class Form1
                         LogSplits = Split(LogZeile, ",")
 
                         If PolygoneAktiv Then
-                            ' Fields of 12 or more characters are skipped. Then only values above
-                            ' 1 are kept, which drops blank fields that Val reads as 0.
+                            ' Fields of 12 or more characters are skipped. Then only values beyond
+                            ' +-1 are kept, which drops blank fields that Val reads as 0.
                             If Len(LogSplits(0)) < 12 And Len(LogSplits(1)) < 12 Then
-                                If Val(LogSplits(0)) > 1 And Val((LogSplits(1))) > 1 Then
+                                If Math.Abs(Val(LogSplits(0))) > 1 And Math.Abs(Val(LogSplits(1))) > 1 Then
                                     points.Add(New PointLatLng(Val(LogSplits(0)), Val(LogSplits(1))))
                                 End If
                             End If

@@ -391,7 +391,7 @@ Partial Public Class Form1
 
 
                 ' GPS Signal
-                If Val(AktuellerBreitengrad) < 1 Or Val(AktuellerLängengrad) < 1 Then
+                If Math.Abs(Val(AktuellerBreitengrad)) < 1 Or Math.Abs(Val(AktuellerLängengrad)) < 1 Then
                     GPS_Ausfall_Zaehler = GPS_Ausfall_Zaehler + 1
                     If (GPS_Ausfall_Zaehler = 1) Then
                         GPS_Ausfall_Zeit_Min_Start = AktuellerZeitpunkt

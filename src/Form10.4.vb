@@ -248,10 +248,10 @@ Partial Public Class Form10
 
 
                 With GMap1
-                    ' The map moves only when both values are above zero. Zero, missing or
-                    ' negative coordinates leave the map at the last position. Field 3 is used as
-                    ' latitude and field 2 as longitude.
-                    If Val(LogFeld(3)) > 0 And Val(LogFeld(2)) > 0 Then
+                    ' The map moves only when both values are non-zero. Zero or missing
+                    ' coordinates leave the map at the last position. Field 3 is used as latitude
+                    ' and field 2 as longitude.
+                    If Val(LogFeld(3)) <> 0 And Val(LogFeld(2)) <> 0 Then
                         .Position = New GMap.NET.PointLatLng(Val(LogFeld(3)), Val(LogFeld(2)))
                         .ShowCenter = False
                     End If
