@@ -12,6 +12,7 @@ Public Class EinstellungenTests
                                    If E Is Nothing Then f.DialogResult = DialogResult.OK : Exit Sub
                                    E.TextBox2.Text = "/TMP/BILDER"
                                    E.TextBox7.Text = "120"
+                                   E.TextBox15.Text = "1.8"                     ' Temperaturfaktor
                                    E.CheckBox1.Checked = False
                                    E.Button1.PerformClick()
                                End Sub
@@ -27,7 +28,8 @@ Public Class EinstellungenTests
                    Assert.Contains("Speedfaktor=1.609344", Ini)
                    Assert.Contains("AnzeigeBallons=False", Ini)
 
-                   Bildpfad = "" : Limits_maxHöhe = "" : feet_faktor = "" : Ballons = "True"
+                   Bildpfad = "" : Limits_maxHöhe = "" : feet_faktor = "" : Ballons = "True" : Temperaturfaktor = ""
+                   Formen.Einstellungen.Dispose()
                    Dim Vorher = Meldungen.Count
                    StartTests.Starte(Sub()
                                          ' Form1_Paint shows or hides the balloons; the window is painted first.
@@ -37,6 +39,7 @@ Public Class EinstellungenTests
                    Assert.Equal("/TMP/BILDER", Bildpfad)
                    Assert.Equal("120", Limits_maxHöhe)
                    Assert.Equal("0.3048", feet_faktor)
+                   Assert.Equal("1.8", Temperaturfaktor)
                    Assert.Equal(Vorher, Meldungen.Count)      ' no first-start dialogs on the second start
                End Sub)
     End Sub

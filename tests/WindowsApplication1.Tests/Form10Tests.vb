@@ -33,6 +33,20 @@ Public Class Form10Tests
                End Sub)
     End Sub
 
+    ''' <summary>A copy of flyxxx_test.csv in which Aendern changes the fields of each record
+    ''' (numbered as Form10 counts them, 2 to 6).</summary>
+    Private Shared Function Abgewandelt(ByVal Aendern As Action(Of Integer, String())) As String
+        Dim Zeilen = File.ReadAllLines(Testlog())
+        For Nr = 2 To Zeilen.Length
+            Dim Felder = Zeilen(Nr - 1).Split(","c)
+            Aendern(Nr, Felder)
+            Zeilen(Nr - 1) = String.Join(",", Felder)
+        Next
+        Dim Datei = Path.Combine(Path.GetTempPath(), "flyxxx_" & Guid.NewGuid().ToString("N") & ".csv")
+        File.WriteAllLines(Datei, Zeilen)
+        Return Datei
+    End Function
+
     ''' <summary>Raises a control's event as the user's mouse or key would (OnClick, OnKeyDown, ...).</summary>
     Private Shared Sub Ereignis(ByVal c As Control, ByVal Methode As String, ByVal e As EventArgs)
         c.GetType().GetMethod(Methode, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
@@ -142,6 +156,37 @@ Public Class Form10Tests
     End Sub
 
     <Fact>
+    Public Sub Temperaturphasen_die_vor_dem_letzten_Datensatz_enden_werden_gemeldet()
+        ' IMU 70 °C in record 3 (warning limit 66) and 80 °C in record 4 (critical limit 75); the
+        ' battery is above 69 °C in record 4 only.
+        Dim Log = Abgewandelt(Sub(Nr, Felder) Felder(72) = If(Nr = 3, "70.0", If(Nr = 4, "80.0", Felder(72))))
+        MitTestlog(Sub(f)
+                       Assert.Equal({"0002 Warning", "0003 Critical"},
+                                    f.ListView2.Items.Cast(Of ListViewItem)().Where(Function(i) i.SubItems(2).Text.StartsWith("Prozessortemparatur")).Select(Function(i) i.SubItems(7).Text & " " & i.SubItems(1).Text))
+                       Assert.Contains(" * Akkutemperatur >= Limit (69 ) *", f.FlugberichtGo.Text)
+                       Assert.Contains(" * IMU-Temperatur >= Limit (75) * ", f.FlugberichtGo.Text)
+                       Assert.Contains("Akkutemperatur zu hoch ", Spalte(f.ListView3, 3))
+                       Assert.Contains("Prozessortemperatur zu hoch ", Spalte(f.ListView3, 3))
+                   End Sub, Log:=Log)
+    End Sub
+
+    <Fact>
+    Public Sub Flug_westlich_und_suedlich_zeigt_Flugweg_und_Position_ohne_GPS_Verlust()
+        Dim Log = Abgewandelt(Sub(Nr, Felder)
+                                  Felder(2) = "-" & Felder(2)
+                                  Felder(3) = "-" & Felder(3)
+                              End Sub)
+        MitTestlog(Sub(f)
+                       Assert.Equal(5, f.GMap1.Overlays.Single(Function(o) o.Id = "polygons").Polygons.Single().Points.Count)
+                       Assert.DoesNotContain("SIGNALVERLUST", f.FlugberichtGo.Text)
+                       Assert.DoesNotContain("GOHOME-MODE", f.FlugberichtGo.Text)
+                       f.HScrollBar1.Value = 5
+                       Assert.Equal(-49.8703, f.GMap1.Position.Lat, 7)
+                       Assert.Equal(-8.6506, f.GMap1.Position.Lng, 7)
+                   End Sub, Log:=Log)
+    End Sub
+
+    <Fact>
     Public Sub Befundliste_oeffnet_von_den_Zaehlern_wechselt_Details_Summary_und_springt_zum_Befund()
         MitTestlog(Sub(f)
                        f.TabControl2.SelectedTab = f.weitereDaten
@@ -218,11 +263,12 @@ Public Class Form10Tests
                    Sub(Ordner)
                        KmlOrdner = Ordner & Path.DirectorySeparatorChar
                        KMLGPXpfad = KmlOrdner                          ' as set in the settings
+                       File.WriteAllText(KmlOrdner & "flyxxx_test.kml", New String("x"c, 100000))   ' a longer earlier export
                    End Sub)
         Assert.Contains(Meldungen, Function(m) m.Contains("Erweiterte KML-Datei wurde erfolgreich erstellt"))
         Dim Kml = File.ReadAllText(KmlOrdner & "flyxxx_test.kml")
         Assert.Contains("<gx:coord>8.6500000 49.8700000 0.0</gx:coord>", Kml)
-        Assert.Contains("</kml>", Kml)
+        Assert.EndsWith("</kml>", Kml.TrimEnd())
     End Sub
 
     <Fact>

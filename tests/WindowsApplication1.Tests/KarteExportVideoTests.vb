@@ -126,31 +126,40 @@ Public Class KarteExportVideoTests
     Public Sub KML_und_GPX_Export_mit_Anzeige_und_Kopie()
         MitLog(Sub(Ordner)
                    Dim F = Formen.Form1
-                   F.ToolStripMenuItem6.PerformClick()            ' KML-Datei generieren
-                   Gemeldet(" Erzeuge KML-Datei: Erweiterte KML-Datei wurde erfolgreich erstellt")
-                   Dim Kml = File.ReadAllText(Path.Combine(Ordner, "KML", "DJILogAnalyzer.kml"))
-                   Assert.Equal(12, Kml.Split({"<when>"}, StringSplitOptions.None).Length - 1)
-                   Assert.Contains("<when>2017-06-18T08:12:05Z</when>", Kml)
-                   Assert.Contains("<when>2017-06-18T08:12:16Z</when>", Kml)
-                   Assert.Contains("<gx:coord>8.179440 49.463840 3.05</gx:coord>", Kml)
-                   Assert.Contains("<gx:value>12.48</gx:value>", Kml)
+                   ' Regional settings with a decimal comma, as on a German system; the files keep
+                   ' decimal points.
+                   Dim Vorher = Threading.Thread.CurrentThread.CurrentCulture
+                   Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+                   Try
+                       F.ToolStripMenuItem6.PerformClick()            ' KML-Datei generieren
+                       Gemeldet(" Erzeuge KML-Datei: Erweiterte KML-Datei wurde erfolgreich erstellt")
+                       Dim Kml = File.ReadAllText(Path.Combine(Ordner, "KML", "DJILogAnalyzer.kml"))
+                       Assert.Equal(12, Kml.Split({"<when>"}, StringSplitOptions.None).Length - 1)
+                       Assert.Contains("<when>2017-06-18T08:12:05Z</when>", Kml)
+                       Assert.Contains("<when>2017-06-18T08:12:16Z</when>", Kml)
+                       Assert.Contains("<gx:coord>8.179440 49.463840 3.05</gx:coord>", Kml)
+                       Assert.Contains("<gx:value>12.48</gx:value>", Kml)
 
-                   Formen.GPSAnzeige.ZeigeGPX.PerformClick()      ' Einblenden KML/GPX-Ansicht
-                   Assert.True(Formen.GPSAnzeige.Panel1.Visible)
-                   Assert.Equal("KML", Formen.GPSAnzeige.Label3.Text)
-                   Assert.Contains("<gx:coord>8.179440 49.463840 3.05</gx:coord>", Formen.GPSAnzeige.TextBox1.Text)
+                       Formen.GPSAnzeige.ZeigeGPX.PerformClick()      ' Einblenden KML/GPX-Ansicht
+                       Assert.True(Formen.GPSAnzeige.Panel1.Visible)
+                       Assert.Equal("KML", Formen.GPSAnzeige.Label3.Text)
+                       Assert.Contains("<gx:coord>8.179440 49.463840 3.05</gx:coord>", Formen.GPSAnzeige.TextBox1.Text)
 
-                   Dim Kopie = Path.Combine(Ordner, "kopie.kml")
-                   Ui.Dialog = Sub(d) DateiAngeben(d, Kopie)
-                   Formen.GPSAnzeige.Button5.PerformClick()       ' Speichern KML/GPX Datei
-                   Ui.Dialog = Nothing
-                   Assert.Equal(Kml, File.ReadAllText(Kopie))
+                       Dim Kopie = Path.Combine(Ordner, "kopie.kml")
+                       Ui.Dialog = Sub(d) DateiAngeben(d, Kopie)
+                       Formen.GPSAnzeige.Button5.PerformClick()       ' Speichern KML/GPX Datei
+                       Ui.Dialog = Nothing
+                       Assert.Equal(Kml, File.ReadAllText(Kopie))
 
-                   F.ToolStripMenuItem2.PerformClick()            ' GPX-Datei generieren
-                   Dim Gpx = File.ReadAllText(Path.Combine(Ordner, "KML", "DJILogAnalyzer.gpx"))
-                   Assert.Equal(12, Gpx.Split({"<trkpt "}, StringSplitOptions.None).Length - 1)
-                   Assert.Contains("<trkpt lat=""49.463840"" lon=""8.179440"">", Gpx)
-                   Assert.Contains("<time>2017-06-18T08:12:16Z</time>", Gpx)
+                       F.ToolStripMenuItem2.PerformClick()            ' GPX-Datei generieren
+                       Dim Gpx = File.ReadAllText(Path.Combine(Ordner, "KML", "DJILogAnalyzer.gpx"))
+                       Assert.Equal(12, Gpx.Split({"<trkpt "}, StringSplitOptions.None).Length - 1)
+                       Assert.Contains("<trkpt lat=""49.463840"" lon=""8.179440"">", Gpx)
+                       Assert.Contains("<time>2017-06-18T08:12:16Z</time>", Gpx)
+                       Assert.Contains("<ele>3.05</ele>" & vbCrLf & "<speed>8.05</speed>", Gpx)
+                   Finally
+                       Threading.Thread.CurrentThread.CurrentCulture = Vorher
+                   End Try
                End Sub)
     End Sub
 

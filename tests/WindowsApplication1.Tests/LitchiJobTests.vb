@@ -81,6 +81,20 @@ Public Class LitchiJobTests
     End Sub
 
     <Fact>
+    Public Sub Flug_westlich_und_suedlich_zeigt_Spur_und_Kartenposition()
+        Dim Log = Path.Combine(Path.GetTempPath(), "westen_" & Guid.NewGuid().ToString("N") & ".csv")
+        File.WriteAllText(Log, File.ReadAllText(Daten("flug.csv")).Replace("50.000", "-50.000").Replace(",8.000", ",-8.000"))
+        MitLog(Log,
+               Sub()
+                   With Formen.Form1
+                       Assert.Equal(9, .GMap1.Overlays.SelectMany(Function(o) o.Polygons).Single().Points.Count)
+                       .HScrollBar1.Value = 4
+                       Assert.Equal(-50.0004, .GMap1.Position.Lat)
+                   End With
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Sprungtasten_zeigen_Start_Ende_Hoechsten_Weitesten_Schnellsten()
         MitLog(Daten("flug.csv"),
                Sub()
@@ -298,6 +312,19 @@ Public Class LitchiJobTests
     End Sub
 
     <Fact>
+    Public Sub Abgebrochenes_Laden_eines_FLYxxx_Logs_laesst_das_Hauptfenster_mit_dem_Litchi_Log()
+        MitLog(Daten("flug.csv"),
+               Sub()
+                   Ui.Dialog = Sub(d) d.DialogResult = DialogResult.Cancel
+                   Formen.Form1.FLYxxxLOGLadenToolStripMenuItem.PerformClick()
+                   Ui.Dialog = Nothing
+                   Assert.True(Formen.Form1.Visible)
+                   Assert.False(Formen.Form10.Visible)
+                   Assert.Equal(Daten("flug.csv"), Formen.Form1.T_OpenFileName.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Flugmodus_Schluesselwoerter_ordnen_die_Listen()
         MitLog(Daten("modi.csv"),
                Sub()
@@ -319,6 +346,7 @@ Public Class LitchiJobTests
         MitLog(Daten("flug.csv"),
                Sub()
                    With Formen.Form1
+                       Assert.StartsWith(" 08:00:15.000" & vbTab, .Flugbericht.Text)    ' the load's problem summary: record 4 more than 10 m above
                        .Button24.PerformClick()
                        Assert.Equal("7|8|9", Liste())                                  ' Akkustand <= 30 %
                        .Button20.PerformClick()
@@ -326,6 +354,7 @@ Public Class LitchiJobTests
                        .TabControl1.SelectedTab = .TabPage4
                        .Button27.PerformClick()
                        Assert.Contains("08:00:15 - 08:00:25" & vbCrLf & " * HÖHENLIMIT ÜBERSCHRITTEN *" & vbCrLf & " Limit(50) um 11m überschritten", .Flugbericht.Text)
+                       Assert.Contains("08:00:20 - 08:00:25" & vbCrLf & " * AKKU-TEMPERATUR ÜBER LIMIT *" & vbCrLf & " Es wurde(n) 1.5°C über Limit gemessen", .Flugbericht.Text)
                        Assert.Contains("08:00:30 - 08:00:40" & vbCrLf & " * AKKU-TEMPERATUR ÜBER LIMIT *", .Flugbericht.Text)
                    End With
                End Sub, "Limits_maxHöhe=50", "Limits_CriticalBatteryLevel=30", "Limits_CriticalBatteryTemperatur=44.5")
