@@ -405,7 +405,7 @@ L1:
         ' Playback is detected by this substring in the player's status text, not by e.newState.
         ' Any other status stops the timer and rewinds to record 1.
         If InStr(UCase(AxWindowsMediaPlayer1.status), "WIEDERGABE") <> 0 Then
-            Timer1.Interval = CInt(Int(100.0))
+            Timer1.Interval = 100
             HScrollBar1.Value = 1
             Timer1.Enabled = True
         Else
