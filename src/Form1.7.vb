@@ -30,8 +30,8 @@ Partial Public Class Form1
         Dim call1 As String = ""
         Dim call2 As String = ""
         Dim s1, s2, s3, s4, s5, s6, s7, s8 As String
-        Dim Datum As String
-        Dim Zeit As String
+        Dim Breitengrad As String
+        Dim Längengrad As String
         Dim FlugZeit As String
         Dim Temp As String = "0"
         Dim Akku As String = "0"
@@ -184,9 +184,10 @@ Partial Public Class Form1
 
         ''ENDE 
 
-        Dim call_last As String = ""
-        ' call_last and name_last hold fields 0 and 1 of the last listed row, across all checks.
-        Dim name_last As String = ""
+        Dim LetzterBreitengrad As String = ""
+        ' LetzterBreitengrad and LetzterLängengrad hold fields 0 and 1 of the last listed row,
+        ' across all checks.
+        Dim LetzterLängengrad As String = ""
 
         Dim last_warn1 As Integer = 0
         Dim last_warn2 As Integer = 0
@@ -224,13 +225,13 @@ Partial Public Class Form1
                 s8 = Format(Val(z1(9)) * Val(feet_faktor), "##0.00")
 
                 Dim AnzeigeSats As String = z1(13)
-                Dim AnzeigeGPS As String = z1(16)
+                Dim AnzeigeSpannung As String = z1(16)
 
                 Dim Flightzeit As String = z1(24)
                 Dim Akkustand As String = z1(25)
 
-                Datum = z1(0)
-                Zeit = z1(1)
+                Breitengrad = z1(0)
+                Längengrad = z1(1)
 
                 ' This keeps the last 13 characters of field 11; a shorter field is kept whole.
                 Dim ZeitML As String = Microsoft.VisualBasic.Right(z1(11), 13)
@@ -302,19 +303,19 @@ Partial Public Class Form1
                     If (InStr(UCase(FlugModus), "SIGNAL LOST") Or InStr(UCase(FlugModus), "GOHOME") Or InStr(UCase(FlugModus), "FAIL")) Then
                         Label464.Text = "Signal Lost, GoHome, FAIL"
                         ' Dedup rule: a row is listed only when fields 0 and 1 differ from the
-                        ' last listed row. call_last and name_last are shared by every check, so
-                        ' when one log line matches several checks, only the first check lists and
-                        ' counts it. Later checks only set Label464. Consecutive lines with equal
+                        ' last listed row. LetzterBreitengrad and LetzterLängengrad are shared by
+                        ' every check, so when one log line matches several checks, only the first
+                        ' check lists and counts it. Later checks only set Label464. Consecutive lines with equal
                         ' fields 0 and 1 also collapse into one row.
-                        If Datum <> call_last Or Zeit <> name_last Then
-                            call_last = Datum
-                            name_last = Zeit
+                        If Breitengrad <> LetzterBreitengrad Or Längengrad <> LetzterLängengrad Then
+                            LetzterBreitengrad = Breitengrad
+                            LetzterLängengrad = Längengrad
                             With ListView1
                                 .View = View.Details
                                 Dim lvitem As ListViewItem = .Items.Add(Format(i2, "#####"), 0)
                                 lvitem.SubItems.Add(ZeitML)
-                                lvitem.SubItems.Add(Datum)
-                                lvitem.SubItems.Add(Zeit)
+                                lvitem.SubItems.Add(Breitengrad)
+                                lvitem.SubItems.Add(Längengrad)
                                 lvitem.SubItems.Add(AnzeigeSats)
                                 lvitem.SubItems.Add(s1 & " m")
                                 lvitem.SubItems.Add(s4 & " m")
@@ -346,15 +347,15 @@ Partial Public Class Form1
                 If var_AnalyseArt = 5 Or var_AnalyseArt = 0 Then
                     If (InStr(UCase(FlugModus), "GPS") Or InStr(UCase(FlugModus), "WAYPOINT") Or InStr(UCase(FlugModus), "HOT_POINT") Or InStr(UCase(FlugModus), "ORBIT") And InStr(UCase(FlugModus), "ATTI") = 0) Then
                         Label464.Text = "GPS/WAYPOINT/ORBIT-Flugmode"
-                        If Datum <> call_last Or Zeit <> name_last Then
-                            call_last = Datum
-                            name_last = Zeit
+                        If Breitengrad <> LetzterBreitengrad Or Längengrad <> LetzterLängengrad Then
+                            LetzterBreitengrad = Breitengrad
+                            LetzterLängengrad = Längengrad
                             With ListView1
                                 .View = View.Details
                                 Dim lvitem As ListViewItem = .Items.Add(Format(i2, "#####"), 0)
                                 lvitem.SubItems.Add(ZeitML)
-                                lvitem.SubItems.Add(Datum)
-                                lvitem.SubItems.Add(Zeit)
+                                lvitem.SubItems.Add(Breitengrad)
+                                lvitem.SubItems.Add(Längengrad)
                                 lvitem.SubItems.Add(AnzeigeSats)
                                 lvitem.SubItems.Add(s1 & " m")
                                 lvitem.SubItems.Add(s4 & " m")
@@ -383,15 +384,15 @@ Partial Public Class Form1
                     ' position keeps that position only when "GPS" is absent from the mode text.
                     If (InStr(UCase(FlugModus), "ATTI") And InStr(UCase(FlugModus), "GPS") = 0) Then
                         Label464.Text = "ATTI-Flugmode"
-                        If Datum <> call_last Or Zeit <> name_last Then
-                            call_last = Datum
-                            name_last = Zeit
+                        If Breitengrad <> LetzterBreitengrad Or Längengrad <> LetzterLängengrad Then
+                            LetzterBreitengrad = Breitengrad
+                            LetzterLängengrad = Längengrad
                             With ListView1
                                 .View = View.Details
                                 Dim lvitem As ListViewItem = .Items.Add(Format(i2, "#####"), 0)
                                 lvitem.SubItems.Add(ZeitML)
-                                lvitem.SubItems.Add(Datum)
-                                lvitem.SubItems.Add(Zeit)
+                                lvitem.SubItems.Add(Breitengrad)
+                                lvitem.SubItems.Add(Längengrad)
                                 lvitem.SubItems.Add(AnzeigeSats)
                                 lvitem.SubItems.Add(s1 & " m")
                                 lvitem.SubItems.Add(s4 & " m")
@@ -420,19 +421,19 @@ Partial Public Class Form1
                     ' Limits_CriticalBatteryTemperatur is already listed.
                     If Val(Temp) >= Val(Limits_CriticalBatteryTemperatur) Then
                         Label464.Text = "AKKU-Temperatur-Problem"
-                        If Datum <> call_last Or Zeit <> name_last Then
-                            call_last = Datum
-                            name_last = Zeit
+                        If Breitengrad <> LetzterBreitengrad Or Längengrad <> LetzterLängengrad Then
+                            LetzterBreitengrad = Breitengrad
+                            LetzterLängengrad = Längengrad
                             With ListView1
                                 .View = View.Details
                                 Dim lvitem As ListViewItem = .Items.Add(Format(i2, "#####"), 0)
                                 lvitem.SubItems.Add(ZeitML)
-                                lvitem.SubItems.Add(Datum)
-                                lvitem.SubItems.Add(Zeit)
+                                lvitem.SubItems.Add(Breitengrad)
+                                lvitem.SubItems.Add(Längengrad)
                                 lvitem.SubItems.Add(Temp & " °C")
                                 lvitem.SubItems.Add(FlugZeit & " min")
                                 lvitem.SubItems.Add(Akku & "%")
-                                lvitem.SubItems.Add(AnzeigeGPS & "V")
+                                lvitem.SubItems.Add(AnzeigeSpannung & "V")
                                 lvitem.SubItems.Add(s1 & " m")
                                 lvitem = Nothing
 
@@ -448,15 +449,15 @@ Partial Public Class Form1
                     ' The limit is inclusive: Akku equal to Limits_CriticalBatteryLevel is listed.
                     If Val(Akku) <= Val(Limits_CriticalBatteryLevel) Then
                         Label464.Text = "AKKU Spannungsproblem"
-                        If Datum <> call_last Or Zeit <> name_last Then
-                            call_last = Datum
-                            name_last = Zeit
+                        If Breitengrad <> LetzterBreitengrad Or Längengrad <> LetzterLängengrad Then
+                            LetzterBreitengrad = Breitengrad
+                            LetzterLängengrad = Längengrad
                             With ListView1
                                 .View = View.Details
                                 Dim lvitem As ListViewItem = .Items.Add(Format(i2, "#####"), 0)
                                 lvitem.SubItems.Add(ZeitML)
-                                lvitem.SubItems.Add(Datum)
-                                lvitem.SubItems.Add(Zeit)
+                                lvitem.SubItems.Add(Breitengrad)
+                                lvitem.SubItems.Add(Längengrad)
                                 lvitem.SubItems.Add(FlugZeit & " min")
                                 lvitem.SubItems.Add(Akku & "%")
                                 lvitem = Nothing
@@ -486,16 +487,16 @@ Partial Public Class Form1
                            InStr(UCase(FlugModus), "FAIL") = 0 Then
 
                             Label464.Text = "Unbekannter Flugmodus"
-                            If Datum <> call_last Or Zeit <> name_last Then
-                                call_last = Datum
-                                name_last = Zeit
+                            If Breitengrad <> LetzterBreitengrad Or Längengrad <> LetzterLängengrad Then
+                                LetzterBreitengrad = Breitengrad
+                                LetzterLängengrad = Längengrad
                                 With ListView1
                                     .View = View.Details
 
                                     Dim lvitem As ListViewItem = .Items.Add(Format(i2, "#####"), 0)
                                     lvitem.SubItems.Add(ZeitML)
-                                    lvitem.SubItems.Add(Datum)
-                                    lvitem.SubItems.Add(Zeit)
+                                    lvitem.SubItems.Add(Breitengrad)
+                                    lvitem.SubItems.Add(Längengrad)
                                     lvitem.SubItems.Add(AnzeigeSats)
                                     lvitem.SubItems.Add(s1 & " m")
                                     lvitem.SubItems.Add(s4 & " m")
@@ -524,16 +525,16 @@ Partial Public Class Form1
                         If var_AnalyseArt = 2 Or var_AnalyseArt = 0 Then
                             Label464.Text = "Ausgelöste Foto-Koordinaten"
                             Button4.Enabled = True
-                            If Datum <> call_last Or Zeit <> name_last Then
-                                call_last = Datum
-                                name_last = Zeit
+                            If Breitengrad <> LetzterBreitengrad Or Längengrad <> LetzterLängengrad Then
+                                LetzterBreitengrad = Breitengrad
+                                LetzterLängengrad = Längengrad
                                 With ListView1
                                     .View = View.Details
 
                                     Dim lvitem As ListViewItem = .Items.Add(Format(i2, "#####"), 0)
                                     lvitem.SubItems.Add(ZeitML)
-                                    lvitem.SubItems.Add(Datum)
-                                    lvitem.SubItems.Add(Zeit)
+                                    lvitem.SubItems.Add(Breitengrad)
+                                    lvitem.SubItems.Add(Längengrad)
                                     lvitem.SubItems.Add(AnzeigeSats)
                                     lvitem.SubItems.Add(s1 & " m")
                                     lvitem.SubItems.Add(s4 & " m")
@@ -564,15 +565,15 @@ Partial Public Class Form1
                         ' Entries need more than 10 above the limit. With Limits_maxHöhe 120, a
                         ' value of 131 is entered as "-11" and 130 is not entered.
                         If bericht = "Keine Auffälligkeiten!" Then bericht = ""
-                        If Val(s1) > Val(Limits_maxHöhe) + 10 Then bericht = bericht & ZeitML & vbTab & Datum & vbTab & Zeit & vbTab & vbTab + Format(Limits_maxHöhe - s1, "###") & vbNewLine
+                        If Val(s1) > Val(Limits_maxHöhe) + 10 Then bericht = bericht & ZeitML & vbTab & Breitengrad & vbTab & Längengrad & vbTab & vbTab + Format(Limits_maxHöhe - s1, "###") & vbNewLine
                         ' The same 10 margin applies to s4 against Limits_maxRadius.
-                        If Val(s4) > Val(Limits_maxRadius) + 10 Then berichtZivilState = berichtZivilState & ZeitML & vbTab & Datum & vbTab & Zeit & vbTab & vbTab + Format(Limits_maxRadius - s4, "###") & vbNewLine
+                        If Val(s4) > Val(Limits_maxRadius) + 10 Then berichtZivilState = berichtZivilState & ZeitML & vbTab & Breitengrad & vbTab & Längengrad & vbTab & vbTab + Format(Limits_maxRadius - s4, "###") & vbNewLine
 
                         'Wenn zu wenige SAtelliten: Eintragen
-                        If Val(AnzeigeSats) < 6 Then If InStr(zeile, "datetime") = 0 Then SATS = SATS & ZeitML & vbTab & Datum & vbTab & Zeit & vbTab & vbTab + Format(Val(AnzeigeSats), "###") & vbNewLine
+                        If Val(AnzeigeSats) < 6 Then If InStr(zeile, "datetime") = 0 Then SATS = SATS & ZeitML & vbTab & Breitengrad & vbTab & Längengrad & vbTab & vbTab + Format(Val(AnzeigeSats), "###") & vbNewLine
 
                         'Wenn Spannung zu klein: Eintragen
-                        If Val(AnzeigeGPS) / Val(Var_Zellen) < 3.7 Then If InStr(zeile, "datetime") = 0 Then BODE = BODE & ZeitML & vbTab & Datum & vbTab & Zeit & vbTab & vbTab & Format(Val(AnzeigeGPS) / Val(Var_Zellen), "#0.0#") & vbNewLine
+                        If Val(AnzeigeSpannung) / Val(Var_Zellen) < 3.7 Then If InStr(zeile, "datetime") = 0 Then BODE = BODE & ZeitML & vbTab & Breitengrad & vbTab & Längengrad & vbTab & vbTab & Format(Val(AnzeigeSpannung) / Val(Var_Zellen), "#0.0#") & vbNewLine
 
                         ' The placeholder text counts as clean, so the color stays Lime until
                         ' bericht gets a real entry. Only bericht decides the color; SATS, BODE
