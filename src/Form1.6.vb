@@ -74,7 +74,7 @@ Partial Public Class Form1
         Dim FotoNr As Integer = 0
         Dim Videonr As Integer = 0
 
-        Dim AuswertungStartDistanz As String = "No Support"
+        Dim AkkuTemperaturText As String = "No Support"
         ' Index 0 of LogZeilen is never read. The array needs at least WegPoints + 1 entries.
         For zaehler = 1 To WegPoints
             a_leweiteS = LogZeilen(zaehler)
@@ -155,20 +155,20 @@ Partial Public Class Form1
                 End If
             End If
 
-            ' AuswertungStartDistanz holds the temperature text printed in every interval entry.
+            ' AkkuTemperaturText holds the temperature text printed in every interval entry.
             ' Readings under 100 are taken as °C and rounded by "00", so 25.6 gives "26". It
             ' starts as "No Support".
             If MaxSplits > 32 Then
                 If Val(Lesezeile(33)) < 100 Then
-                    AuswertungStartDistanz = Format((Val(Lesezeile(33))), "00")
+                    AkkuTemperaturText = Format((Val(Lesezeile(33))), "00")
                 ElseIf Val(Lesezeile(33)) > 1000 Then
                     ' Readings above 1000 are taken as tenths of a kelvin, so 3031 gives 303.1 -
                     ' 273.15 = 29.95. Readings from 100 to 1000 match neither branch, so the value
                     ' from an earlier row stays in place.
-                    AuswertungStartDistanz = Format(((Val(Lesezeile(33)) / 10) - 273.15), "####.##")
+                    AkkuTemperaturText = Format(((Val(Lesezeile(33)) / 10) - 273.15), "####.##")
                 End If
             Else
-                AuswertungStartDistanz = "No Support"
+                AkkuTemperaturText = "No Support"
 
             End If
 
@@ -336,7 +336,7 @@ Partial Public Class Form1
                             Flugbericht.Text = Flugbericht.Text & "akt. Akku-Spannung (V)      : " & Format(Val(Lesezeile(32)) / 1000, "#0.0#") & vbCrLf
                             Flugbericht.Text = Flugbericht.Text & "akt. Akku-Kapazität (mAh)   : " & Lesezeile(31) & vbCrLf
                             Flugbericht.Text = Flugbericht.Text & "akt. Akku-Rest-Enegie (%)   : " & Lesezeile(28) & vbCrLf
-                            Flugbericht.Text = Flugbericht.Text & "akt. Akku-Temperatur (°C)   : " & AuswertungStartDistanz & vbCrLf & vbCrLf
+                            Flugbericht.Text = Flugbericht.Text & "akt. Akku-Temperatur (°C)   : " & AkkuTemperaturText & vbCrLf & vbCrLf
                         End If
                         ' Any reading of 15 or more ends the weak-uplink phase and clears its
                         ' state.
@@ -379,7 +379,7 @@ Partial Public Class Form1
                             Flugbericht.Text = Flugbericht.Text & "akt. Akku-Spannung (V)      : " & Format(Val(Lesezeile(32)) / 1000, "#0.0#") & vbCrLf
                             Flugbericht.Text = Flugbericht.Text & "akt. Akku-Kapazität (mAh)   : " & Lesezeile(31) & vbCrLf
                             Flugbericht.Text = Flugbericht.Text & "akt. Akku-Rest-Enegie (%)   : " & Lesezeile(28) & vbCrLf
-                            Flugbericht.Text = Flugbericht.Text & "akt. Akku-Temperatur (°C)   : " & AuswertungStartDistanz & vbCrLf & vbCrLf
+                            Flugbericht.Text = Flugbericht.Text & "akt. Akku-Temperatur (°C)   : " & AkkuTemperaturText & vbCrLf & vbCrLf
                         End If
                         ' The counter and both times are cleared so the next weak phase starts a
                         ' new interval.
@@ -411,7 +411,7 @@ Partial Public Class Form1
                         Flugbericht.Text = Flugbericht.Text & "akt. Akku-Spannung (V)      : " & Format(Val(Lesezeile(32)) / 1000, "#0.0#") & vbCrLf
                         Flugbericht.Text = Flugbericht.Text & "akt. Akku-Kapazität (mAh)   : " & Lesezeile(31) & vbCrLf
                         Flugbericht.Text = Flugbericht.Text & "akt. Akku-Rest-Enegie (%)   : " & Lesezeile(28) & vbCrLf
-                        Flugbericht.Text = Flugbericht.Text & "akt. Akku-Temperatur (°C)   : " & AuswertungStartDistanz & vbCrLf & vbCrLf
+                        Flugbericht.Text = Flugbericht.Text & "akt. Akku-Temperatur (°C)   : " & AkkuTemperaturText & vbCrLf & vbCrLf
                     End If
                     ' A valid fix always clears the counter, whether or not an interval was
                     ' written.
@@ -463,7 +463,7 @@ Partial Public Class Form1
                             Flugbericht.Text = Flugbericht.Text & "akt. Akku-Spannung (V)      : " & Format(Val(Lesezeile(32)) / 1000, "#0.0#") & vbCrLf
                             Flugbericht.Text = Flugbericht.Text & "akt. Akku-Kapazität (mAh)   : " & Lesezeile(31) & vbCrLf
                             Flugbericht.Text = Flugbericht.Text & "akt. Akku-Rest-Enegie (%)   : " & Lesezeile(28) & vbCrLf
-                            Flugbericht.Text = Flugbericht.Text & "akt. Akku-Temperatur (°C)   : " & AuswertungStartDistanz & vbCrLf & vbCrLf
+                            Flugbericht.Text = Flugbericht.Text & "akt. Akku-Temperatur (°C)   : " & AkkuTemperaturText & vbCrLf & vbCrLf
                         End If
                         UpLink_Anz_Sat = 0
                         UpLinkSignal_Zeit_Min_Start = ""
@@ -541,7 +541,7 @@ Partial Public Class Form1
                             Flugbericht.Text = Flugbericht.Text & "akt. Akku-Spannung (V)      : " & Format(Val(Lesezeile(32)) / 1000, "#0.0#") & vbCrLf
                             Flugbericht.Text = Flugbericht.Text & "akt. Akku-Kapazität (mAh)   : " & Lesezeile(31) & vbCrLf
                             Flugbericht.Text = Flugbericht.Text & "akt. Akku-Rest-Enegie (%)   : " & Lesezeile(28) & vbCrLf
-                            Flugbericht.Text = Flugbericht.Text & "akt. Akku-Temperatur (°C)   : " & AuswertungStartDistanz & vbCrLf & vbCrLf
+                            Flugbericht.Text = Flugbericht.Text & "akt. Akku-Temperatur (°C)   : " & AkkuTemperaturText & vbCrLf & vbCrLf
                         End If
                         MotorStart = ""
                         MotorEnde = ""
@@ -602,7 +602,7 @@ Partial Public Class Form1
                             Flugbericht.Text = Flugbericht.Text & "akt. Akku-Spannung (V)      : " & Format(Val(Lesezeile(32)) / 1000, "#0.0#") & vbCrLf
                             Flugbericht.Text = Flugbericht.Text & "akt. Akku-Kapazität (mAh)   : " & Lesezeile(31) & vbCrLf
                             Flugbericht.Text = Flugbericht.Text & "akt. Akku-Rest-Enegie (%)   : " & Lesezeile(28) & vbCrLf
-                            Flugbericht.Text = Flugbericht.Text & "akt. Akku-Temperatur (°C)   : " & AuswertungStartDistanz & vbCrLf & vbCrLf
+                            Flugbericht.Text = Flugbericht.Text & "akt. Akku-Temperatur (°C)   : " & AkkuTemperaturText & vbCrLf & vbCrLf
 
                         End If
 
@@ -632,7 +632,7 @@ Partial Public Class Form1
                         Flugbericht.Text = Flugbericht.Text & "akt. Akku-Spannung (V)      : " & Format(Val(Lesezeile(32)) / 1000, "#0.0#") & vbCrLf
                         Flugbericht.Text = Flugbericht.Text & "akt. Akku-Kapazität (mAh)   : " & Lesezeile(31) & vbCrLf
                         Flugbericht.Text = Flugbericht.Text & "akt. Akku-Rest-Enegie (%)   : " & Lesezeile(28) & vbCrLf
-                        Flugbericht.Text = Flugbericht.Text & "akt. Akku-Temperatur (°C)   : " & AuswertungStartDistanz & vbCrLf & vbCrLf
+                        Flugbericht.Text = Flugbericht.Text & "akt. Akku-Temperatur (°C)   : " & AkkuTemperaturText & vbCrLf & vbCrLf
 
                         AkkuTemperaturMax = 0
                         AkkuTemperatur_Zeit_Min_Start = ""
