@@ -720,9 +720,9 @@ Module Module1
     ''' though the process may already be running.
     ''' </summary>
     Public Function StartApplication(ByVal ApplicationName As String) As IntPtr
-        Dim KardenRechnerProcess As New Process()
+        Dim AnwendungsProzess As New Process()
         Try
-            With KardenRechnerProcess
+            With AnwendungsProzess
                 .StartInfo.FileName = ApplicationName
                 .StartInfo.WindowStyle = ProcessWindowStyle.Normal
                 .Start()
@@ -735,7 +735,7 @@ Module Module1
         Catch
             Return IntPtr.Zero
         Finally
-            KardenRechnerProcess.Dispose()
+            AnwendungsProzess.Dispose()
         End Try
     End Function
 
