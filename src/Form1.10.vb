@@ -413,7 +413,6 @@ Partial Public Class Form1
       ' Refresh runs once, after all option buttons and text boxes have been set from the file, so
       ' they redraw together.
       Me.Refresh()
-      reader.Close()
     Catch ex As Exception
     Finally
       If reader IsNot Nothing Then reader.Close()
