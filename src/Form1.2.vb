@@ -295,6 +295,15 @@ Partial Public Class Form1
 
     End Sub
 #End Region
+    ''' <summary>
+    ''' Shows the newly drawn gauge picture and frees the one it replaces.
+    ''' </summary>
+    Private Sub ZeigeGaugeBild(ByVal Gauge As PictureBox, ByVal Bild As Bitmap)
+        Dim altesBild As Image = Gauge.Image
+        Gauge.Image = Bild
+        If altesBild IsNot Nothing Then altesBild.Dispose()
+    End Sub
+
     Private Sub ZeichneGauge(ByVal GH As Integer)
         ' schreibt Flughöhe
         Try
@@ -321,9 +330,7 @@ Partial Public Class Form1
             g.ResetTransform()
 
             g.Dispose()
-            Dim altesBild As Image = Gauge_Flughoehe.Image
-            Gauge_Flughoehe.Image = b
-            If altesBild IsNot Nothing Then altesBild.Dispose()
+            ZeigeGaugeBild(Gauge_Flughoehe, b)
 
             Label196.Text = Str(GH)
 
@@ -358,9 +365,7 @@ Partial Public Class Form1
             g.ResetTransform()
 
             g.Dispose()
-            Dim altesBild As Image = Gauge_Speed.Image
-            Gauge_Speed.Image = b
-            If altesBild IsNot Nothing Then altesBild.Dispose()
+            ZeigeGaugeBild(Gauge_Speed, b)
             Label197.Text = Str(GH)
             Label197.Update()
             Label197.BringToFront()
@@ -393,9 +398,7 @@ Partial Public Class Form1
             g.ResetTransform()
 
             g.Dispose()
-            Dim altesBild As Image = GaugeDistance.Image
-            GaugeDistance.Image = b
-            If altesBild IsNot Nothing Then altesBild.Dispose()
+            ZeigeGaugeBild(GaugeDistance, b)
             Label199.Text = Str(GH)
             Label199.Update()
             Label199.BringToFront()
@@ -427,9 +430,7 @@ Partial Public Class Form1
             g.ResetTransform()
 
             g.Dispose()
-            Dim altesBild As Image = GaugeSat.Image
-            GaugeSat.Image = b
-            If altesBild IsNot Nothing Then altesBild.Dispose()
+            ZeigeGaugeBild(GaugeSat, b)
             Label200.Text = Str(GH)
             Label200.Update()
             Label200.BringToFront()
@@ -491,9 +492,7 @@ Partial Public Class Form1
             g.ResetTransform()
 
             g.Dispose()
-            Dim altesBild As Image = modus.Image
-            modus.Image = b
-            If altesBild IsNot Nothing Then altesBild.Dispose()
+            ZeigeGaugeBild(modus, b)
 
             ' The mode text is copied from Label189, not derived from GH. Label189 must already
             ' hold the current mode.
