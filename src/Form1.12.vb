@@ -47,8 +47,12 @@ Partial Public Class Form1
         ' var_von and leaves.
         Do
             If RadioButton5.Checked Then
+                ' Clamped to 1..Label57 as on a map double-click, so HScrollBar1.Value stays in
+                ' range.
                 var_von = Val(von.Text)
                 var_bis = Val(bis.Text)
+                If var_bis > Val(Label57.Text) Then var_bis = Val(Label57.Text)
+                If var_von < 1 Then var_von = 1
             Else
                 var_von = 1
                 var_bis = Val(Label57.Text)
@@ -225,9 +229,9 @@ L1:
             If AnimationsFlag = True Then Button13.Text = "STOP Animation" Else Button13.Text = "PLAY Animation"
             Do
                 If CheckBox1.Checked = False Then
-                    ' LV_SelectFocus clamps the index, so i = Count selects the last item.
+                    ' i counts from 1 and LV_SelectFocus takes a 0-based index, hence i - 1.
                     For i = 1 To ListView1.Items.Count Step 1
-                        LV_SelectFocus(CInt(i))
+                        LV_SelectFocus(CInt(i) - 1)
                         wertmin = ListView1.SelectedItems.Item(0).SubItems.Item(0).Text
                         ' The cell text is converted to Integer implicitly. Non-numeric text
                         ' throws, and the Catch below shows the message.
@@ -244,7 +248,8 @@ L1:
                         End If
                         If i >= ListView1.Items.Count Then
                             If PingPong = False Then
-                                i = 1
+                                ' Next raises i to 1, so the next pass starts at the first item.
+                                i = 0
                                 schleifenindex = 1
                             Else
                                 GoTo L1
@@ -260,7 +265,7 @@ L1:
 
 L1:
                 For i = ListView1.Items.Count To 1 Step -1
-                    LV_SelectFocus(CInt(i))
+                    LV_SelectFocus(CInt(i) - 1)
                     wertmin = ListView1.SelectedItems.Item(0).SubItems.Item(0).Text
                     HScrollBar1.Value = wertmin
                     schleifenindex = schleifenindex - 1
