@@ -313,16 +313,16 @@ Partial Public Class Form1
                     If UCase(opt_ManualModellTyp) = "FALSE" Then
                         If MaxSplits >= 31 Then
                             ' In VB, comparing a string to Nothing with = is true for an empty
-                            ' string. So a blank column 52 falls back to guessing the model from
-                            ' voltage.
-                            If Trim(Werte(52)) = Nothing Then
-                                If (Val(Werte(32)) <= 13) Then
+                            ' string. So a blank or missing column 52 falls back to guessing the
+                            ' model from the voltage, which column 32 holds in mV.
+                            If MaxSplits < 52 OrElse Trim(Werte(52)) = Nothing Then
+                                If (Val(Werte(32)) / 1000 <= 13) Then
                                     Opt_P2VP.Checked = True
                                     Label405.Text = "Phantom 2 Vision (Plus)"
-                                ElseIf (Val(Werte(32)) > 13 And Val(Werte(32)) <= 18) Then
+                                ElseIf (Val(Werte(32)) / 1000 > 13 And Val(Werte(32)) / 1000 <= 18) Then
                                     Opt_P3P.Checked = True
                                     Label405.Text = "Phantom 3 Professional"
-                                ElseIf (Val(Werte(32)) > 22 And Val(Werte(32)) <= 26) Then
+                                ElseIf (Val(Werte(32)) / 1000 > 22 And Val(Werte(32)) / 1000 <= 26) Then
                                     Opt_I1.Checked = True
                                     Label405.Text = "Inspire 1"
                                 Else
@@ -652,9 +652,12 @@ Partial Public Class Form1
                 Dim m1 As New Markers.GMarkerGoogle(New PointLatLng(Val(Werte(3)), Val(Werte(2))), New Bitmap(PictureBox20.BackgroundImage))
                 routes.Markers.Add(m1)
 
-                ' End Mark as POIB
+                ' End Mark as POIB. Empty lines at the end of the log are stepped over.
 
                 pictureNr = Val(Form10.Label138.Text) - 1
+                Do While pictureNr > 1 AndAlso LogZeilen(pictureNr) = ""
+                    pictureNr = pictureNr - 1
+                Loop
                 Zeile = (LogZeilen(pictureNr))
                 Werte = New String(78) {}
                 Werte = Split(Zeile, ",", -1, CompareMethod.Binary) 'Kommaseparierte Sätze erstellen
