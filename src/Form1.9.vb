@@ -20,8 +20,10 @@ Partial Public Class Form1
         Dim AnimationsZähler As Integer
 
         ' Val returns 0 for empty or non-numeric text. Assigning the Double to an Integer rounds
-        ' it, so "2.5" gives 2 and "3.5" gives 4.
+        ' it, so "2.5" gives 2 and "3.5" gives 4. A step below 1 would never advance the loop, so
+        ' it becomes 1.
         xStep = Val(StepWert.Text)
+        If xStep < 1 Then xStep = 1
 
         maxVal = HScrollBar1.Maximum
         AnimationsZähler = 0
@@ -60,8 +62,8 @@ Partial Public Class Form1
                         "am Bildschirm durchgeführt werden!" + vbNewLine + _
                         "Der Bildschirmschoner ist vorübergehend zu deaktivieren!" + vbNewLine + _
                         "Sie werden informiert sobald die Aktion abgeschlossen wurde." + vbNewLine + vbNewLine + _
-                        "Sprungweite : " & Format(Val(StepWert.Text), "####0") & "    Ton an : " & txt_ton & vbNewLine & _
-                        Format(Int(WegPoints / Val(StepWert.Text)), "##0") & " Serienbilder jetzt erstellen ? (JA/Nein)", MsgBoxStyle.YesNo, "Serienbilderstellung")
+                        "Sprungweite : " & Format(xStep, "####0") & "    Ton an : " & txt_ton & vbNewLine & _
+                        Format(Int(WegPoints / xStep), "##0") & " Serienbilder jetzt erstellen ? (JA/Nein)", MsgBoxStyle.YesNo, "Serienbilderstellung")
         If sicher = vbYes Then
             Animation_Laeuft = True
         Else
@@ -133,8 +135,9 @@ Partial Public Class Form1
             End If
 
         Catch ex As Exception
-            ' Callers receive a plain Exception that carries only the message text.
-            Throw New Exception(ex.Message.ToString())
+            ' The error is shown and the run ends in the cleanup, which enables Button14 again.
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Serienbilderstellung")
+            GoTo Schleifenabbruch
         End Try
 
         Try
@@ -143,7 +146,8 @@ Partial Public Class Form1
                 Directory.CreateDirectory(Animationspfad & "\" & _ShotFile)
             End If
         Catch ex As Exception
-            Throw New Exception(ex.Message.ToString())
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Serienbilderstellung")
+            GoTo Schleifenabbruch
         End Try
 
 
@@ -231,11 +235,13 @@ Partial Public Class Form1
             End Select
 
         Catch ex As Exception
-            Throw New Exception(ex.Message.ToString())
+            ' A frame that can't be saved ends the run. S = 0 leaves out the completion message
+            ' below, and the cleanup still runs.
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Serienbilderstellung")
+            S = 0
         End Try
 
-' This cleanup also runs after cancelling at the prompt. It is skipped when an exception leaves
-' the method.
+' This cleanup also runs after cancelling at the prompt or after an error.
 Schleifenabbruch:
         For t = 0 To 500000
             Application.DoEvents()
