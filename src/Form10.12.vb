@@ -294,7 +294,7 @@ Partial Public Class Form10
                 Lat1 = Werte(2)
                 Alt1 = Werte(29)
 
-                zeitanzeige = Format(Now(), "short date") + " 12:" + _
+                zeitanzeige = Format(Now(), "yyyy-MM-dd") + " 12:" + _
                     SecToTime(Val(Werte(30)) / 1000, 0, 0, 0)
                 Debug.WriteLine(zeitanzeige)
 
@@ -306,9 +306,8 @@ Partial Public Class Form10
                 schreiben.WriteLine("<kml xmlns=" + Chr(34) + "http://www.opengis.net/kml/2.2" + Chr(34) + " xmlns:gx=" + Chr(34) + "http://www.google.com/kml/ext/2.2" + Chr(34) + ">")
                 schreiben.WriteLine("<Document>")
                 schreiben.WriteLine("<name>GPS LogAnalyzer V2.5.22.17 P3</name>")
-                ' Left(…, 10) and Mid(…, 12, 8) assume the short date is exactly 10 characters
-                ' with a space at position 11. With any other date length the date and time parts
-                ' shift.
+                ' Left(…, 10) and Mid(…, 12, 8) take the 10-character date yyyy-MM-dd and the
+                ' time after the space at position 11.
                 schreiben.WriteLine("<Snippet>Created " + Microsoft.VisualBasic.Left(zeitanzeige, 10) + " " + Mid(zeitanzeige, 12, 8) + "</Snippet>")
 
                 schreiben.WriteLine("<!-- Normal track style -->")
@@ -325,7 +324,7 @@ Partial Public Class Form10
                 Lat1 = Werte(2)
                 Alt1 = Werte(29)
 
-                zeitanzeige = Format(Now(), "short date") + " 12:" + SecToTime(Val(Werte(30)) / 1000, 0, 0, 0)
+                zeitanzeige = Format(Now(), "yyyy-MM-dd") + " 12:" + SecToTime(Val(Werte(30)) / 1000, 0, 0, 0)
 
                 schreiben.WriteLine("<end>" + Microsoft.VisualBasic.Left(zeitanzeige, 10) + "T" + Mid(zeitanzeige, 12, 8) + "Z</end>")
                 schreiben.WriteLine("</gx:TimeSpan>")
@@ -469,10 +468,11 @@ Partial Public Class Form10
                         Lat1 = Werte(2)
                         Alt1 = Werte(29)
 
-                        ' The timestamp is today's short date plus a fixed hour 12, followed by
-                        ' the SecToTime text of column 30 divided by 1000. Only the SecToTime part
-                        ' changes from row to row.
-                        zeitanzeige = Format(Now(), "short date") + " 12:" + SecToTime(Val(Werte(30)) / 1000, 0, 0, 0)
+                        ' The log holds no date, so the timestamp is today's date, written as
+                        ' yyyy-MM-dd as KML needs it in any culture, plus a fixed hour 12, followed
+                        ' by the SecToTime text of column 30 divided by 1000. Only the SecToTime
+                        ' part changes from row to row.
+                        zeitanzeige = Format(Now(), "yyyy-MM-dd") + " 12:" + SecToTime(Val(Werte(30)) / 1000, 0, 0, 0)
 
                         schreiben.WriteLine("<when>" + Microsoft.VisualBasic.Left(zeitanzeige, 10) + "T" + Mid(zeitanzeige, 12, 8) + "Z</when>")
                     End If
@@ -495,7 +495,7 @@ Partial Public Class Form10
                         Lat1 = Werte(2)
                         Alt1 = Werte(29)
 
-                        zeitanzeige = Format(Now(), "short date") + " 12:" + SecToTime(Val(Werte(30)) / 1000, 0, 0, 0)
+                        zeitanzeige = Format(Now(), "yyyy-MM-dd") + " 12:" + SecToTime(Val(Werte(30)) / 1000, 0, 0, 0)
 
                         ' gx:coord expects longitude, latitude and altitude. Columns 2, 3 and 29
                         ' go out in that order, matching how LookAt uses column 2 as longitude and
@@ -526,7 +526,7 @@ Partial Public Class Form10
                         Lat1 = Werte(2)
                         Alt1 = Werte(29)
 
-                        zeitanzeige = Format(Now(), "short date") + " 12:" + SecToTime(Val(Werte(30)) / 1000, 0, 0, 0)
+                        zeitanzeige = Format(Now(), "yyyy-MM-dd") + " 12:" + SecToTime(Val(Werte(30)) / 1000, 0, 0, 0)
                         schreiben.WriteLine("<gx:value>" + Werte(4) + "</gx:value>")
                     End If
                     myKopter = myKopter + 1
@@ -552,7 +552,7 @@ Partial Public Class Form10
                         Lat1 = Werte(2)
                         Alt1 = Werte(29)
 
-                        zeitanzeige = Format(Now(), "short date") + " 12:" + SecToTime(Val(Werte(30)) / 1000, 0, 0, 0)
+                        zeitanzeige = Format(Now(), "yyyy-MM-dd") + " 12:" + SecToTime(Val(Werte(30)) / 1000, 0, 0, 0)
                         schreiben.WriteLine("<gx:value>" + Werte(20) + "</gx:value>")
                     End If
                     myKopter = myKopter + 1
@@ -579,7 +579,7 @@ Partial Public Class Form10
                         Lat1 = Werte(2)
                         Alt1 = Werte(29)
 
-                        zeitanzeige = Format(Now(), "short date") + " 12:" + SecToTime(Val(Werte(30)) / 1000, 0, 0, 0)
+                        zeitanzeige = Format(Now(), "yyyy-MM-dd") + " 12:" + SecToTime(Val(Werte(30)) / 1000, 0, 0, 0)
                         ' The progress bar moves only during the last loop. j stays below Maximum
                         ' because the loop ends at i - 1.
                         ProgressBar1.Value = j
