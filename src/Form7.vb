@@ -85,7 +85,10 @@ Public Class Form7
 
 
         ' Closing stays disabled while this handler plays. It is re-enabled at the end or by Stop.
+        ' Play and restart stay disabled until the end, so no second loop starts inside this one.
         Button1.Enabled = False
+        Button22.Enabled = False
+        Button20.Enabled = False
 
         Dim dateiAnzahl As String = Val(CStr(filelist1.Count))
 
@@ -139,6 +142,8 @@ Public Class Form7
         ' 10 and the next start runs no frames until Button20 resets it.
         AniPos = CInt(bildNummer)
         Button1.Enabled = True
+        Button22.Enabled = True
+        Button20.Enabled = True
     End Sub
 
     Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
