@@ -19,17 +19,20 @@ Public Class DiagrammTests
         Return s.Points.Select(Function(p) CSng(p.YValues(0))).ToArray()
     End Function
 
-    ''' <summary>Starts the program, loads the log through Datei > Flugdatei laden > "P3 FLYxxx
-    ''' 30Hz DatCon 2.0" (Form10 opens), clicks Form10's button, and runs Pruefe.</summary>
+    ''' <summary>Starts the program, loads the log, ending with an empty line, through Datei >
+    ''' Flugdatei laden > "P3 FLYxxx 30Hz DatCon 2.0" (Form10 opens), clicks Form10's button, and
+    ''' runs Pruefe.</summary>
     Private Shared Sub Oeffne(ByVal Knopf As Func(Of Button), ByVal Pruefe As Action)
         Ui.Run(Sub()
-                   NeuerProgrammOrdner("Feetfaktor=0.3048", "Speedfaktor=1.609344")
+                   Dim Log = Path.Combine(NeuerProgrammOrdner("Feetfaktor=0.3048", "Speedfaktor=1.609344"), "Diagramm_flyxxx.csv")
+                   File.WriteAllText(Log, File.ReadAllText(Datei) & vbLf)
                    StartTests.Starte(Sub()
-                                         Ui.Dialog = Sub(f) DateiAngeben(f, Datei)
+                                         Ui.Dialog = Sub(f) DateiAngeben(f, Log)
                                          Formen.Form1.FLYxxxLOGLadenToolStripMenuItem.PerformClick()
                                          Ui.Dialog = Nothing
                                          Assert.True(Formen.Form10.Visible)
                                          Knopf().PerformClick()
+                                         Assert.DoesNotContain(Meldungen, Function(m) m.Contains("Exception"))
                                          Pruefe()
                                      End Sub)
                End Sub)

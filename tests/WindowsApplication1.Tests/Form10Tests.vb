@@ -258,7 +258,14 @@ Public Class Form10Tests
                        f.Button3.PerformClick()
                        Assert.True(f.Konvertiere.Visible)
                        Assert.Equal(KmlOrdner & "flyxxx_test.kml", f.Label418.Text)
-                       f.Button17.PerformClick()
+                       ' On a German system too the times are KML dateTimes (today, as the log has no date).
+                       Dim Vorher = Threading.Thread.CurrentThread.CurrentCulture
+                       Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+                       Try
+                           f.Button17.PerformClick()
+                       Finally
+                           Threading.Thread.CurrentThread.CurrentCulture = Vorher
+                       End Try
                    End Sub,
                    Sub(Ordner)
                        KmlOrdner = Ordner & Path.DirectorySeparatorChar
@@ -268,6 +275,7 @@ Public Class Form10Tests
         Assert.Contains(Meldungen, Function(m) m.Contains("Erweiterte KML-Datei wurde erfolgreich erstellt"))
         Dim Kml = File.ReadAllText(KmlOrdner & "flyxxx_test.kml")
         Assert.Contains("<gx:coord>8.6500000 49.8700000 0.0</gx:coord>", Kml)
+        Assert.Matches("<when>\d{4}-\d\d-\d\dT12:\d\d:\d\dZ</when>", Kml)
         Assert.EndsWith("</kml>", Kml.TrimEnd())
     End Sub
 

@@ -212,6 +212,18 @@ Public Class KarteExportVideoTests
                End Sub)
     End Sub
 
+    ''' <summary>A running timer that does Tun once, as soon as the file Datei is there.</summary>
+    Private Shared Function Sobald(ByVal Datei As String, ByVal Tun As Action) As Timer
+        Dim Uhr As New Timer With {.Interval = 20}
+        AddHandler Uhr.Tick, Sub()
+                                 If Not File.Exists(Datei) Then Exit Sub
+                                 Uhr.Stop()
+                                 Tun()
+                             End Sub
+        Uhr.Start()
+        Return Uhr
+    End Function
+
     <Fact>
     Public Sub Serienbilder_in_den_Animationsordner_und_STOP()
         MitLog(Sub(Ordner)
@@ -226,21 +238,31 @@ Public Class KarteExportVideoTests
                    Gemeldet("Serienbilderstellung: Wichtig!")
                    Assert.Contains(Meldungen, Function(m) m.Contains("Serienbilderstellung war erfolgreich!") And m.Contains("3 Bilder liegen im Ordner :"))
 
-                   ' STOP once the first image of a new series is there.
+                   ' STOP once the second image of a new series is there. A step of 0 runs as 1.
                    Directory.Delete(Bilder, True)
-                   F.StepWert.Text = "1"
-                   Dim Stopper As New Timer With {.Interval = 20}
-                   AddHandler Stopper.Tick, Sub()
-                                                If Not File.Exists(Path.Combine(Bilder, "Animation0001.Png")) Then Exit Sub
-                                                Stopper.Stop()
-                                                F.Button22.PerformClick()
-                                            End Sub
-                   Stopper.Start()
-                   F.BildanimationErtellenToolStripMenuItem.PerformClick()
-                   Stopper.Dispose()
-                   Assert.InRange(Directory.GetFiles(Bilder).Length, 1, 2)
+                   F.StepWert.Text = "0"
+                   Using Sobald(Path.Combine(Bilder, "Animation0002.Png"), Sub() F.Button22.PerformClick())
+                       F.BildanimationErtellenToolStripMenuItem.PerformClick()
+                   End Using
+                   Assert.InRange(Directory.GetFiles(Bilder).Length, 2, 3)
+                   Assert.InRange(F.HScrollBar1.Value, 2, 3)
+                   Assert.Contains(Meldungen, Function(m) m.Contains("Sprungweite : 1 "))
                    Assert.Contains(Meldungen, Function(m) m.Contains("Serienbilderstellung wurde vom User abgebrochen!"))
                    Assert.False(F.Button22.Visible)
+
+                   ' The folder is deleted after the first image: the next one fails, the error is
+                   ' shown and the window is ready again.
+                   Meldungen.Clear()
+                   Directory.Delete(Bilder, True)
+                   F.StepWert.Text = "5"
+                   Using Sobald(Path.Combine(Bilder, "Animation0001.Png"), Sub() Directory.Delete(Bilder, True))
+                       F.Button17.PerformClick()
+                   End Using
+                   Assert.Contains(Meldungen, Function(m) m.StartsWith("Serienbilderstellung: ") And Not m.Contains("Wichtig!"))
+                   Assert.DoesNotContain(Meldungen, Function(m) m.Contains("Fertig"))
+                   Assert.True(F.Button14.Enabled)
+                   Assert.False(F.Button22.Visible)
+                   Assert.False(Animation_Laeuft)
                End Sub)
     End Sub
 
@@ -255,7 +277,7 @@ Public Class KarteExportVideoTests
                            Bild.Save(Path.Combine(Bilder, "Animation000" & (i + 1) & ".Png"), Imaging.ImageFormat.Png)
                        End Using
                    Next
-                   Dim Gespielt As String = "", Farbe As Color, Gestoppt As Boolean
+                   Dim Gespielt As String = "", Farbe As Color, Gestoppt As Boolean, ZweitesPlay As Boolean = True
                    Ui.Dialog = Sub(d)
                                    Dim F7 = TryCast(d, Form7)
                                    If F7 Is Nothing Then
@@ -271,6 +293,10 @@ Public Class KarteExportVideoTests
                                        Dim Stopper As New Timer With {.Interval = 300}
                                        AddHandler Stopper.Tick, Sub()
                                                                     Stopper.Stop()
+                                                                    ' Play again while it plays: no second playback runs and ends.
+                                                                    F7.looping.Checked = False
+                                                                    F7.Button22.PerformClick()
+                                                                    ZweitesPlay = F7.Button1.Enabled
                                                                     F7.Button21.PerformClick()
                                                                 End Sub
                                        Stopper.Start()
@@ -286,6 +312,7 @@ Public Class KarteExportVideoTests
                    Assert.Equal("Bild  0002  von  0002", Gespielt)            ' the folder's count minus one
                    Assert.Equal(Color.Lime.ToArgb(), Farbe.ToArgb())
                    Assert.True(Gestoppt)
+                   Assert.False(ZweitesPlay)
                End Sub)
     End Sub
 

@@ -54,8 +54,11 @@ Public Class LitchiJobTests
                        Dim Marker = .GMap1.Overlays.SelectMany(Function(o) o.Markers).Select(Function(m) m.Position.Lat).ToList()
                        Assert.Contains(50.0001, Marker)                                ' start
                        Assert.Contains(50.0009, Marker)                                ' last position
+                       ' Record 1 (36 fields, 12400 mV) gives the model and, further on, the battery state.
+                       Assert.Equal("Phantom 2 Vision (Plus)", .Label405.Text)
+                       Assert.Equal("Unbedenklicher Akkustand!", .Label162.Text)
                    End With
-               End Sub)
+               End Sub, "ManualModellTyp=FALSE")
     End Sub
 
     <Fact>
@@ -162,8 +165,8 @@ Public Class LitchiJobTests
                        End Using
                        Assert.Equal("STOP Animation", Beschriftung)
                        Assert.Equal("PLAY Animation", .Button13.Text)
-                       Assert.Equal({2, 5, 2, 5}, Gezeigt.Take(4))
-                       Assert.All(Gezeigt, Sub(Wert) Assert.Contains(Wert, {2, 5}))
+                       Assert.Equal({2, 5, 2, 1}, Gezeigt.Take(4))                     ' from record 1 (shown), back from 5
+                       Assert.All(Gezeigt, Sub(Wert) Assert.Contains(Wert, {1, 2, 5}))
                    End With
                End Sub)
     End Sub
@@ -211,6 +214,14 @@ Public Class LitchiJobTests
                        .RadioButton4.Checked = True                                    ' Alles
                        GetType(Control).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(.GMap1, {New MouseEventArgs(MouseButtons.Left, 2, 100, 100, 0)})
                        Assert.Equal({1, 6, 1}, Gezeigt)
+
+                       Gezeigt.Clear()
+                       .RadioButton5.Checked = True
+                       .von.Text = "0"                                                 ' beyond the records: 1 to 9
+                       .bis.Text = "99"
+                       .RadioButton2.Checked = True
+                       .CheckBox11.Checked = True
+                       Assert.Equal({6, 1}, Gezeigt)
                        .RadioButton1.Checked = True
                    End With
                End Sub)
