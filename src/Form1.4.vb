@@ -654,10 +654,7 @@ Partial Public Class Form1
 
                 ' End Mark as POIB. Empty lines at the end of the log are stepped over.
 
-                pictureNr = Val(Form10.Label138.Text) - 1
-                Do While pictureNr > 1 AndAlso LogZeilen(pictureNr) = ""
-                    pictureNr = pictureNr - 1
-                Loop
+                pictureNr = LetzteDatenzeile(Val(Form10.Label138.Text) - 1)
                 Zeile = (LogZeilen(pictureNr))
                 Werte = New String(78) {}
                 Werte = Split(Zeile, ",", -1, CompareMethod.Binary) 'Kommaseparierte Sätze erstellen

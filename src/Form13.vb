@@ -120,13 +120,9 @@ Public Class Form13
 
                 End If
             Next
-            ' After the loop X equals anzzeilen. Empty lines at the end are stepped over, so this
-            ' reads the last line that holds data. The labels show its raw text, and it too needs
-            ' 15 fields.
-            Do While X > 1 AndAlso LogZeilen(X - 1) = ""
-                X = X - 1
-            Loop
-            zeile = LogZeilen(X - 1)
+            ' After the loop X equals anzzeilen, so this reads the last line that holds data, past
+            ' any empty lines at the end. The labels show its raw text, and it too needs 15 fields.
+            zeile = LogZeilen(LetzteDatenzeile(X - 1))
             teil = Split(zeile, ",")
             Label3.Text = Form10.ZeigeMAPZeit.Text
             Label4.Text = teil(6)       'accelX

@@ -154,13 +154,9 @@ Public Class Form14
                 End If
             Next
 
-            ' After the For loop, i is one past the last index. Empty lines at the end are stepped
-            ' over, so i - 1 reads the last line that holds data. The labels show its raw field
-            ' text, unformatted.
-            Do While i > 1 AndAlso LogZeilen(i - 1) = ""
-                i = i - 1
-            Loop
-            LZ = LogZeilen(i - 1)
+            ' After the For loop, i is one past the last index, so i - 1 is the final log line; empty
+            ' lines at the end are stepped over. The labels show its raw field text, unformatted.
+            LZ = LogZeilen(LetzteDatenzeile(i - 1))
             TempStrings = Split(LZ, ",")
             Label3.Text = Form10.ZeigeMAPZeit.Text
             Label4.Text = TempStrings(29)

@@ -67,14 +67,10 @@ Public Class Form18
 
 Naechste:
             Next
-            ' After the loop Zaehler equals AnzahlLogZeilen. Empty lines at the end are stepped
-            ' over, so this is the last line that holds data. With a count of 0 it indexes -1,
-            ' and a line with fewer than 21 fields fails at Feld(20); both end in the Catch
-            ' message.
-            Do While Zaehler > 1 AndAlso LogZeilen(Zaehler - 1) = ""
-                Zaehler = Zaehler - 1
-            Loop
-            ZeileLog = LogZeilen(Zaehler - 1)
+            ' After the loop Zaehler equals AnzahlLogZeilen, so this is the last line that holds
+            ' data, past any empty lines at the end. With a count of 0 it indexes -1, and a line
+            ' with fewer than 21 fields fails at Feld(20); both end in the Catch message.
+            ZeileLog = LogZeilen(LetzteDatenzeile(Zaehler - 1))
 
 
             Feld = Split(ZeileLog, ",")

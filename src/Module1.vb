@@ -655,6 +655,17 @@ Module Module1
 
     End Sub
 
+    ''' <summary>
+    ''' The index of the last line of LogZeilen, at or before Index, that holds data: empty lines at
+    ''' the end of a log are stepped over, down to line 1. An Index below 1 is returned as it is.
+    ''' </summary>
+    Public Function LetzteDatenzeile(ByVal Index As Integer) As Integer
+        Do While Index > 1 AndAlso LogZeilen(Index) = ""
+            Index = Index - 1
+        Loop
+        Return Index
+    End Function
+
     Public Function GetTxTLines(ByVal oTextBox As System.Windows.Forms.TextBox) As String()
         ' Same soft-break technique as tbGetLines, applied to GPSAnzeige.GPSOriginal.
         SendMessage(GPSAnzeige.GPSOriginal.Handle, EM_FMTLINES, 1, 0)
